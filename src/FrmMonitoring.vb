@@ -1,0 +1,133 @@
+Public Class FrmMonitoring
+    Dim login_check As Integer
+    Dim INBOX, PENGADUAN, PTS, Peg_Struktural, peg_dpk, honor, KGB, Pangkat, BUP As Integer
+    Dim Cek As String
+    Private Sub FrmMonitoring_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.WindowState = FormWindowState.Maximized
+        Me.TopMost = True
+        Call Dg()
+    End Sub
+    Public Sub Dg()
+        DgPenjualan.Rows.Clear()
+        DgPenjualan.Rows.Add("Jum Perguruan Tinggi ", ":", "0 PTS")
+        DgPenjualan.Rows.Add("Jum Pegawai Struktural", ":", "0 Orang")
+        DgPenjualan.Rows.Add("Jum Dosen DPK", ":", "0 Orang")
+        DgPenjualan.Rows.Add("Jum Honorer", ":", "0 Orang")
+        DgPenjualan.Rows.Add("KGB Tahun " & CStr(SS_003_Pendukung.Tanggal_Server.Year), ":", "0 Orang")
+        DgPenjualan.Rows.Add("Kenaikan Pangkat " & CStr(SS_003_Pendukung.Tanggal_Server.Year), ":", "0 Orang")
+        DgPenjualan.Rows.Add("BUP Tahun " & CStr(SS_003_Pendukung.Tanggal_Server.Year), ":", "0 Orang")
+
+        On Error GoTo lanjutdata
+        ' With no current row this line throws, and the handler jumps to starting the timer.
+        DgPenjualan.CurrentRow.Selected = False
+lanjutdata:
+        Timer2.Enabled = True
+        ' Starting at 18 lets the counter reach 20 after two ticks, so the first fetch starts on
+        ' the third tick, about 750 ms after load.
+        login_check = 18
+
+    End Sub
+    Sub Runtext()
+        On Error GoTo Pass
+        Dim sub1, sub2 As String
+
+        sub1 = Microsoft.VisualBasic.Left(Me.Text, 1)
+        ' Moves the first character to the end, so "ABC" becomes "BCA". An empty title makes the
+        ' length -1, and the error skips to Pass.
+        sub2 = Microsoft.VisualBasic.Right(Me.Text, Len(Me.Text) - 1)
+        Me.Text = sub2 & sub1
+
+        Exit Sub
+Pass:
+    End Sub
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+        Call DataLoadGrid()
+        Call Runtext()
+
+        ' Zero holds while a fetch runs. A failed fetch never sets 1, so polling stops for good.
+        If login_check = 0 Then
+
+        ElseIf login_check = 20 Then
+            login_check = 0
+            If LoginCheck.IsBusy Then LoginCheck.CancelAsync()
+            LoginCheck.WorkerReportsProgress = True
+            LoginCheck.RunWorkerAsync()
+
+        Else
+            login_check = login_check + 1
+        End If
+
+
+        On Error GoTo Pass
+        DgPenjualan.CurrentRow.Selected = False
+        Exit Sub
+Pass:
+    End Sub
+    Sub Warna(ByVal Ind As Integer)
+
+        DgPenjualan.Rows(0).DefaultCellStyle.ForeColor = FrmHome.Label2.ForeColor
+        DgPenjualan.Rows(1).DefaultCellStyle.ForeColor = FrmHome.Label2.ForeColor
+        DgPenjualan.Rows(2).DefaultCellStyle.ForeColor = FrmHome.Label2.ForeColor
+        DgPenjualan.Rows(3).DefaultCellStyle.ForeColor = FrmHome.Label2.ForeColor
+        DgPenjualan.Rows(4).DefaultCellStyle.ForeColor = FrmHome.Label2.ForeColor
+        DgPenjualan.Rows(5).DefaultCellStyle.ForeColor = FrmHome.Label2.ForeColor
+        DgPenjualan.Rows(6).DefaultCellStyle.ForeColor = FrmHome.Label2.ForeColor
+
+        DgPenjualan.Rows(Ind).DefaultCellStyle.ForeColor = Color.Red
+        ' Indexes 5 and 6 both move the green mark to row 0.
+        If Val(Ind + 1) >= 6 Then
+            DgPenjualan.Rows(0).DefaultCellStyle.ForeColor = Color.Green
+        Else
+            DgPenjualan.Rows(Ind + 1).DefaultCellStyle.ForeColor = Color.Green
+        End If
+    End Sub
+    Sub DataLoadGrid()
+        DgPenjualan.Rows(0).Cells(2).Value = SS_003_Pendukung.ValueMoney(PTS) & " PTS"
+        DgPenjualan.Rows(1).Cells(2).Value = SS_003_Pendukung.ValueMoney(Peg_Struktural) & " Orang"
+        DgPenjualan.Rows(2).Cells(2).Value = SS_003_Pendukung.ValueMoney(peg_dpk) & " Orang"
+        DgPenjualan.Rows(3).Cells(2).Value = SS_003_Pendukung.ValueMoney(honor) & " Orang"
+        DgPenjualan.Rows(4).Cells(2).Value = SS_003_Pendukung.ValueMoney(KGB) & " Orang"
+        DgPenjualan.Rows(5).Cells(2).Value = SS_003_Pendukung.ValueMoney(Pangkat) & " Orang"
+        DgPenjualan.Rows(6).Cells(2).Value = SS_003_Pendukung.ValueMoney(BUP) & " Orang"
+        ' Tag cycles 1 to 6 and then 0, so each of the seven rows turns red in turn. Warna needs
+        ' an index from 0 to 6.
+        Me.Tag = Me.Tag + 1
+        If Me.Tag = 7 Then Me.Tag = 0
+        Call Warna(Me.Tag)
+    End Sub
+    Private Sub BackgroundWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles LoginCheck.DoWork
+
+        On Error GoTo Kesalahan
+
+        Cek = SS_003_Pendukung.ReadBodyTextWeb(SS_001_Database.Domain & "/pts.php")
+        ' Keeps the text after the first "#", for example "x#12" gives 12. Without "#" the whole
+        ' body is used, and text that is not a number jumps to Kesalahan.
+        PTS = Mid(Cek, InStr(Cek, "#") + 1, Len(Cek))
+
+        Cek = SS_003_Pendukung.ReadBodyTextWeb(SS_001_Database.Domain & "/peg_struktural.php")
+        Peg_Struktural = Mid(Cek, InStr(Cek, "#") + 1, Len(Cek))
+
+
+        Cek = SS_003_Pendukung.ReadBodyTextWeb(SS_001_Database.Domain & "/peg_dpk.php")
+        peg_dpk = Mid(Cek, InStr(Cek, "#") + 1, Len(Cek))
+
+        Cek = SS_003_Pendukung.ReadBodyTextWeb(SS_001_Database.Domain & "/honor.php")
+        honor = Mid(Cek, InStr(Cek, "#") + 1, Len(Cek))
+
+        Cek = SS_003_Pendukung.ReadBodyTextWeb(SS_001_Database.Domain & "/report_.php?file=KGB&tahun=" & SS_003_Pendukung.Tanggal_Server.Year)
+        KGB = Mid(Cek, InStr(Cek, "#") + 1, Len(Cek))
+
+        Cek = SS_003_Pendukung.ReadBodyTextWeb(SS_001_Database.Domain & "/report_.php?file=PANGKAT&tahun=" & SS_003_Pendukung.Tanggal_Server.Year)
+        Pangkat = Mid(Cek, InStr(Cek, "#") + 1, Len(Cek))
+
+        Cek = SS_003_Pendukung.ReadBodyTextWeb(SS_001_Database.Domain & "/report_.php?file=BUP&tahun=" & SS_003_Pendukung.Tanggal_Server.Year)
+        BUP = CInt(Mid(Cek, InStr(Cek, "#") + 1, Len(Cek)))
+
+        ' Restarts the counter, so the next fetch begins twenty 250 ms ticks later, about 5
+        ' seconds.
+        login_check = 1
+        Exit Sub
+Kesalahan:
+        MsgBox("Gagal Menghubungi Data Center", vbInformation)
+    End Sub
+End Class
