@@ -9,7 +9,7 @@ Public Class FrmDataGajiPokok
         Cursor = Cursors.WaitCursor
         Dgdata.Rows.Clear()
         ' The subquery swaps the operator id for its name from si_pengguna.
-        If SS_001_Database.SqlDaAdapter("SELECT aiu,golongan,nominal,last_update,(SELECT si_pengguna.nama from si_pengguna WHERE si_pengguna.aiu=si_gaji_pkok.opt) as opt FROM `si_gaji_pkok` order by golongan asc") = True Then
+        If SS_001_Database.SqlDaAdapter("SELECT aiu,golongan,nominal,last_update,(SELECT si_pengguna.nama from si_pengguna WHERE si_pengguna.aiu=si_gaji_pkok.opt) as opt FROM `si_gaji_pkok` order by golongan asc", "si_gaji_pkok") = True Then
             For I = 0 To DtTable.Rows.Count - 1
                 Dgdata.Rows.Add(I + 1, DtTable.Rows(I).Item("golongan").ToString, "Rp. " & ValueMoney(DtTable.Rows(I).Item("nominal").ToString), DtTable.Rows(I).Item("opt").ToString, ReplaceTanggalViewFULL(DtTable.Rows(I).Item("last_update").ToString))
                 ' The row key aiu is kept in Tag, and edit and delete read it from CurrentRow.

@@ -212,10 +212,10 @@ Partial Public Class FrmDetailPegawaiMaster
     ''' <summary>
     ''' Stops the scrolling title while the form closes.
     ''' </summary>
-    Private Sub FrmDetailPegawai_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub FrmDetailPegawai_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         RunTEXT.Enabled = False
     End Sub
-    Private Sub FrmDetailPegawai_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub FrmDetailPegawai_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             Close()
         End If
@@ -224,7 +224,7 @@ Partial Public Class FrmDetailPegawaiMaster
     ''' The form stays above other windows. PictureBox7 appears only for the DOSEN role, matched
     ''' without regard to case.
     ''' </summary>
-    Private Sub FrmDetailPegawai_Load(sender As Object, e As EventArgs)
+    Private Sub FrmDetailPegawai_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         TopMost = True
         PictureBox6.Image = Nothing
         BackgroundImage = My.Resources.resize_img

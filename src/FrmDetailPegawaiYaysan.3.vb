@@ -51,16 +51,16 @@ Partial Public Class FrmDetailPegawaiYaysan
         Me.WindowState = FormWindowState.Maximized
     End Sub
 
-    Private Sub FrmDetailPegawai_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub FrmDetailPegawai_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         RunTEXT.Enabled = False
     End Sub
 
-    Private Sub FrmDetailPegawai_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub FrmDetailPegawai_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Close()
         End If
     End Sub
-    Private Sub FrmDetailPegawai_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FrmDetailPegawai_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.TopMost = True
 
         PictureBox6.Image = Nothing

@@ -92,7 +92,7 @@ Public Class FrmSuamiIstri
 
         If Me.Tag = True Then
             If Konfirmasi("simpan") = True Then
-                If SqlDb.ExecuteNonQuery("insert into si_suami_istri " & _
+                If SS_001_Database.ExecuteNonQuery("insert into si_suami_istri " & _
                                       "(id_peg,status_kel,	ck_nip,	nip,	nama_lengkap,kota_lahir,tgl_lahir,	tgl_menikah,	st_tgl_cerai,	tgl_cerai,no_bpjs,no_telpon,id_opt,	last_upadate,ket_cerai) " & _
                                       "values " & _
                                       "('" & Peg & "','" & CmbStatus.Text & "','" & CkPNS.Checked.ToString & "','" & KarakterInjection(TxtNIP.Text) & "','" & KarakterInjection(TxtNamaLengkap.Text) & "','" & KarakterInjection(TxtKotaLahir.Text) & "','" & ReplaceTangganentry(DtTglLahir.Value) & "','" & ReplaceTangganentry(DtTglMenikah.Value) & "','" & DtTglCerai.Checked.ToString & "','" & ReplaceTangganentry(DtTglCerai.Value) & "','" & KarakterInjection(TxtNoBPJS.Text) & "','" & KarakterInjection(TxtNoTelpon.Text) & "','" & ID_User & "','" & ReplaceTangganentry(Tanggal_Server) & "','" & StBeribisah & " ' )") = True Then
@@ -103,7 +103,7 @@ Public Class FrmSuamiIstri
             End If
         Else
             If Konfirmasi("ubah") = True Then
-                If SqlDb.ExecuteNonQuery("update si_suami_istri set status_kel='" & CmbStatus.Text & "',ket_cerai='" & StBeribisah & "',ck_nip='" & CkPNS.Checked.ToString & "',nip='" & KarakterInjection(TxtNIP.Text) & "',nama_lengkap='" & KarakterInjection(TxtNamaLengkap.Text) & "',kota_lahir='" & KarakterInjection(TxtKotaLahir.Text) & "',tgl_lahir='" & ReplaceTangganentry(DtTglLahir.Value) & "',tgl_menikah='" & ReplaceTangganentry(DtTglMenikah.Value) & "',st_tgl_cerai='" & DtTglCerai.Checked.ToString & "',tgl_cerai='" & ReplaceTangganentry(DtTglCerai.Value) & "',no_bpjs='" & KarakterInjection(TxtNoBPJS.Text) & "',no_telpon='" & KarakterInjection(TxtNoTelpon.Text) & "',id_opt='" & ID_User & "',last_upadate='" & ReplaceTangganentry(Tanggal_Server) & "' where aiu='" & TxtNamaLengkap.Tag & "'") = True Then
+                If SS_001_Database.ExecuteNonQuery("update si_suami_istri set status_kel='" & CmbStatus.Text & "',ket_cerai='" & StBeribisah & "',ck_nip='" & CkPNS.Checked.ToString & "',nip='" & KarakterInjection(TxtNIP.Text) & "',nama_lengkap='" & KarakterInjection(TxtNamaLengkap.Text) & "',kota_lahir='" & KarakterInjection(TxtKotaLahir.Text) & "',tgl_lahir='" & ReplaceTangganentry(DtTglLahir.Value) & "',tgl_menikah='" & ReplaceTangganentry(DtTglMenikah.Value) & "',st_tgl_cerai='" & DtTglCerai.Checked.ToString & "',tgl_cerai='" & ReplaceTangganentry(DtTglCerai.Value) & "',no_bpjs='" & KarakterInjection(TxtNoBPJS.Text) & "',no_telpon='" & KarakterInjection(TxtNoTelpon.Text) & "',id_opt='" & ID_User & "',last_upadate='" & ReplaceTangganentry(Tanggal_Server) & "' where aiu='" & TxtNamaLengkap.Tag & "'") = True Then
                     MsgBox("Data " & CmbStatus.Text & " telah diubah !", MsgBoxStyle.Information, "Pesan")
                     StAksi = True
                     Me.Close()

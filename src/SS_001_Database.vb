@@ -9,7 +9,7 @@ Module SS_001_Database
     Public SS As New SS_002_Security
     Public DtTable As New DataTable()
     Public DtTable_Cek As New DataTable()
-    Public Domain As String = "https://apps.example/simpeg_app/"
+    Public Domain As String = If(Environment.GetEnvironmentVariable("ZALNONEX_DOMAIN"), "https://apps.example/simpeg_app/")
     Public URLJSON_ONLINE As String = Domain & "/config@vendor.example/"
     Private JumDigitAutoNumber As String
     Public Email, Pass As String
