@@ -10,7 +10,7 @@ cp "$packages"/xunit.runner.console/2.9.3/tools/net48/* "$out/"
 export ZALNONEX_DOMAIN=$(bash stubs/server/start.sh | tail -1)
 trap "bash stubs/server/start.sh stop >/dev/null" EXIT
 status=0
-MONO_IOMAP=all xvfb-run -a mono "$out/xunit.console.exe" "$out/ZALNONEX.Tests.dll" -xml "$out/results.xml" || status=$?
+MONO_IOMAP=all xvfb-run -a mono "$out/xunit.console.exe" "$out/ZALNONEX.Tests.exe" -xml "$out/results.xml" || status=$?
 passed=$(grep -o 'passed="[0-9]*"' "$out/results.xml" | head -1 | tr -dc 0-9)
 failed=$(grep -o 'failed="[0-9]*"' "$out/results.xml" | head -1 | tr -dc 0-9)
 echo "${passed:-0} passed, ${failed:-0} failed"

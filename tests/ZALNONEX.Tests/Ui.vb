@@ -3,37 +3,78 @@ Imports System.Threading
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Drives the program's windows from a test: the program's default form instances live per
-''' thread, so each test body runs on a fresh STA thread, and modal dialogs are answered from a
-''' WinForms timer on that thread.
+''' Drives the program's windows from a test: every test body runs on one UI thread, and modal
+''' dialogs are answered from a WinForms timer on that thread.
 ''' </summary>
 Public Module Ui
+    Private ReadOnly Antrian As New System.Collections.Concurrent.BlockingCollection(Of Action)
+    Private UiThread As Thread
     Private ReadOnly Jawaban As New List(Of KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form)))
     Private WithEvents Pemantau As Windows.Forms.Timer
+    Private Salah As Exception
     Public ReadOnly Pesan As New List(Of String)
 
+    ''' <summary>
+    ''' Runs body on the UI thread (under Mono, timers serve only the first thread that shows
+    ''' windows) and returns when it ends; then the program's default form instances are disposed,
+    ''' so the next test starts fresh.
+    ''' </summary>
     Public Sub Run(ByVal body As Action, Optional ByVal detik As Integer = 120)
-        Dim salah As Exception = Nothing
-        Dim t As New Thread(Sub()
-                                Try
-                                    Jawaban.Clear()
-                                    Pesan.Clear()
-                                    Pemantau = New Windows.Forms.Timer With {.Interval = 100}
-                                    Pemantau.Start()
-                                    body()
-                                Catch ex As Exception
-                                    salah = ex
-                                Finally
-                                    Pemantau.Stop()
-                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                        f.Hide()
-                                    Next
-                                End Try
-                            End Sub)
-        t.SetApartmentState(ApartmentState.STA)
-        t.Start()
-        If Not t.Join(detik * 1000) Then Throw New TimeoutException("UI test did not finish")
-        If salah IsNot Nothing Then Throw New Exception(salah.Message, salah)
+        If UiThread Is Nothing Then
+            UiThread = New Thread(Sub()
+                                      Pemantau = New Windows.Forms.Timer With {.Interval = 100}
+                                      Pemantau.Start()
+                                      For Each kerja In Antrian.GetConsumingEnumerable()
+                                          kerja()
+                                      Next
+                                  End Sub)
+            UiThread.IsBackground = True
+            UiThread.SetApartmentState(ApartmentState.STA)
+            UiThread.Start()
+        End If
+        Dim selesai As New ManualResetEventSlim(False)
+        Salah = Nothing
+        Pesan.Clear()
+        Antrian.Add(Sub()
+                        Try
+                            Jawaban.Clear()
+                            body()
+                        Catch ex As Exception
+                            If Salah Is Nothing Then Salah = ex
+                        Finally
+                            Jawaban.Clear()
+                            BuangForm()
+                            selesai.Set()
+                        End Try
+                    End Sub)
+        If Not selesai.Wait(detik * 1000) Then Throw New TimeoutException("UI test did not finish")
+        If Salah IsNot Nothing Then Throw New Exception(Salah.Message, Salah)
+    End Sub
+
+    ''' <summary>
+    ''' Disposes the program's default form instances (My.Forms) of the UI thread.
+    ''' </summary>
+    Private Sub BuangForm()
+        Dim proyek = GetType(ZALNONEX.FrmLogin).Assembly.GetType("ZALNONEX.My.MyProject")
+        Dim forms = proyek.GetProperty("Forms", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        For Each fi In forms.GetType().GetFields(Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Dim f = TryCast(fi.GetValue(forms), Form)
+            If f Is Nothing Then Continue For
+            TutupTanpaTanya(f)
+            f.Dispose()
+            fi.SetValue(forms, Nothing)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Closes a window whose closing would end the program (FrmLogin and FrmHome ask, then end the
+    ''' process): the test drops the window's FormClosing handlers first.
+    ''' </summary>
+    Public Sub TutupTanpaTanya(ByVal f As Form)
+        Dim kunci = GetType(Form).GetField("FormClosingEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        Dim daftar = CType(GetType(System.ComponentModel.Component).GetProperty("Events", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), System.ComponentModel.EventHandlerList)
+        If daftar(kunci) IsNot Nothing Then daftar.RemoveHandler(kunci, daftar(kunci))
+        f.Close()
     End Sub
 
     ''' <summary>
@@ -92,7 +133,15 @@ Public Module Ui
             For Each j In Jawaban.ToList()
                 If j.Key.Invoke(f) Then
                     Jawaban.Remove(j)
-                    j.Value.Invoke(f)
+                    Dim aksi As Action(Of Form) = Sub(x)
+                                                      Try
+                                                          j.Value.Invoke(x)
+                                                      Catch ex As Exception
+                                                          If Salah Is Nothing Then Salah = ex
+                                                      End Try
+                                                  End Sub
+                    ' A message box raised by a BackgroundWorker lives on that worker's thread.
+                    If f.InvokeRequired Then f.BeginInvoke(aksi, f) Else aksi(f)
                     Exit For
                 End If
             Next
@@ -103,6 +152,10 @@ Public Module Ui
         Dim fi = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Return If(fi Is Nothing, f.Text, CStr(fi.GetValue(f)))
     End Function
+
+    Public Sub Sql(ByVal Query As String)
+        If Not ZALNONEX.ExecuteNonQuery(Query) Then Throw New Exception("SQL failed: " & Query)
+    End Sub
 
     ''' <summary>
     ''' Forgets the login level and the other values the program keeps in the registry.
