@@ -3,6 +3,8 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 export ZALNONEX_DOMAIN=$(bash stubs/server/start.sh | tail -1)
+export ZALNONEX_SMTP_HOST=${ZALNONEX_SMTP_HOST:-127.0.0.1}
+bash stubs/smtp/start.sh >/dev/null
 dotnet build src -nologo -v q
 cd src/bin/Debug
 export MONO_IOMAP=all

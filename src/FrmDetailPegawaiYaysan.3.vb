@@ -74,6 +74,8 @@ Partial Public Class FrmDetailPegawaiYaysan
     End Sub
 
     Private Sub ProgresLogo_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles ProgresLogo.DoWork
+        ' Mono's X11 driver hangs when a worker thread touches controls: run on the form's.
+        If InvokeRequired Then Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf ProgresLogo_DoWork), sender, e) : Exit Sub
         Img.Cursor = Cursors.WaitCursor
 
         If Nama_File_Gambar = "" Then
@@ -99,6 +101,7 @@ Partial Public Class FrmDetailPegawaiYaysan
 
 
     Private Sub ProgresIstri_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles ProgresSuami_Istri.DoWork
+        If InvokeRequired Then Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf ProgresIstri_DoWork), sender, e) : Exit Sub
 
         STLoad = 1
         GroupBox2.Cursor = Cursors.WaitCursor

@@ -1,11 +1,13 @@
 Public Class FrmHome
 
     ''' <summary>
-    ''' Sets the list number that FrmMasterData dispatches on, then shows the list.
+    ''' Sets the list number that FrmMasterData dispatches on, then shows the list; the closed
+    ''' window is disposed, so the next list opens fresh and runs its own load.
     ''' </summary>
     Sub BukaData(ByVal Nomor As String)
         Number_Menu = Nomor
         FrmMasterData.ShowDialog()
+        FrmMasterData.Dispose()
     End Sub
 
     Private Sub FrmHome_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

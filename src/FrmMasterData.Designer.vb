@@ -44,6 +44,8 @@ Partial Class FrmMasterData
         Me.PrintOutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RincianToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ValidasiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MutasiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.KP4ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.Panel1.SuspendLayout()
         CType(Me.BtnTambah, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -204,6 +206,7 @@ Partial Class FrmMasterData
         Me.DgPenjualan.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
         Me.DgPenjualan.BackgroundColor = System.Drawing.Color.WhiteSmoke
         Me.DgPenjualan.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DgPenjualan.ContextMenuStrip = Me.ContextMenuStrip1
         Me.DgPenjualan.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DgPenjualan.Location = New System.Drawing.Point(0, 40)
         Me.DgPenjualan.MultiSelect = False
@@ -216,7 +219,7 @@ Partial Class FrmMasterData
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ProsesToolStripMenuItem, Me.ToolStripMenuItem1, Me.PrintOutToolStripMenuItem, Me.RincianToolStripMenuItem, Me.ValidasiToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ProsesToolStripMenuItem, Me.ToolStripMenuItem1, Me.PrintOutToolStripMenuItem, Me.RincianToolStripMenuItem, Me.ValidasiToolStripMenuItem, Me.MutasiToolStripMenuItem, Me.KP4ToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(160, 114)
         '
@@ -249,6 +252,18 @@ Partial Class FrmMasterData
         Me.ValidasiToolStripMenuItem.Name = "ValidasiToolStripMenuItem"
         Me.ValidasiToolStripMenuItem.Text = "Validasi"
         Me.ValidasiToolStripMenuItem.Visible = False
+        '
+        'MutasiToolStripMenuItem
+        '
+        Me.MutasiToolStripMenuItem.Name = "MutasiToolStripMenuItem"
+        Me.MutasiToolStripMenuItem.Text = "Pindah Home Base"
+        Me.MutasiToolStripMenuItem.Visible = False
+        '
+        'KP4ToolStripMenuItem
+        '
+        Me.KP4ToolStripMenuItem.Name = "KP4ToolStripMenuItem"
+        Me.KP4ToolStripMenuItem.Text = "Buat KP4"
+        Me.KP4ToolStripMenuItem.Visible = False
         '
         'FrmMasterData
         '
@@ -297,5 +312,7 @@ Partial Class FrmMasterData
     Friend WithEvents PrintOutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RincianToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ValidasiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MutasiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KP4ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
 End Class

@@ -14,6 +14,8 @@ Public Class FrmMasterData
             Case "4" : Me.Text = "Data Koreksi" : QueryDataPengaduan(DgPenjualan)
             Case "5" : Me.Text = "Data Pegawai Honorer" : QueryDataHonor(DgPenjualan)
             Case "6" : Me.Text = "Data Pendataan Dosen" : QueryDataPendataanDosenYayasan(DgPenjualan)
+            Case "10" : Me.Text = "Data Combo Box" : QueryDataPendukung(DgPenjualan)
+            Case "7", "8", "9" : Me.Text = "Data Pegawai " & JenisPegawai() : QueryDataPegawai(DgPenjualan)
         End Select
         Me.Cursor = Cursors.Default
     End Sub
@@ -30,6 +32,8 @@ Public Class FrmMasterData
             Case "4" : AddROwDataPengaduan(DgPenjualan)
             Case "5" : AddROwDataHonor(DgPenjualan)
             Case "6" : AddROwDataPendataanDosenYayasan(DgPenjualan)
+            Case "10" : AddROwDataPendukung(DgPenjualan)
+            Case "7", "8", "9" : AddROwDataPegawai(DgPenjualan)
         End Select
         LblHalaman.Text = "Halaman " & Page & " dari " & JumPage & "  |  Jumlah data : " & JumROw
     End Sub
@@ -45,6 +49,8 @@ Public Class FrmMasterData
             Case "4" : DataPengaduan(QueryUJI, DgPenjualan, QueryCt)
             Case "5" : DataHonor(QueryUJI, DgPenjualan, QueryCt)
             Case "6" : DataPendataanDosenYayasan(QueryUJI, DgPenjualan, QueryCt)
+            Case "10" : DataPendukung(QueryUJI, DgPenjualan, QueryCt)
+            Case "7", "8", "9" : DataPegawai(QueryUJI, DgPenjualan, QueryCt)
         End Select
     End Sub
 
@@ -61,6 +67,8 @@ Public Class FrmMasterData
             Case "4" : QueryPencarianDataPengaduan(DgPenjualan, TxtCari.Text)
             Case "5" : QueryPencarianDataHonor(DgPenjualan, TxtCari.Text)
             Case "6" : QueryPencarianDataPendataanDosenYayasan(DgPenjualan, TxtCari.Text)
+            Case "10" : QueryPencarianDataPendukung(DgPenjualan, TxtCari.Text)
+            Case "7", "8", "9" : QueryPencarianDataPegawai(DgPenjualan, TxtCari.Text)
         End Select
     End Sub
 
@@ -102,6 +110,9 @@ Public Class FrmMasterData
     Private Sub BtnTambah_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnTambah.Click
         Select Case Number_Menu
             Case "1" : FrmPenngguna.TambahData()
+            Case "10" : FrmTambahComboBox.Tambahdata()
+            Case "7", "8" : FrmPegawai.TambahData(JenisPegawai(), 0, "Unit-Pusat")
+            Case "9" : FrmPegwaiYaysan.TambahData(JenisPegawai(), 0, "Torlalio-I")
         End Select
         RefreshData()
     End Sub
@@ -110,6 +121,9 @@ Public Class FrmMasterData
         If Not BarisDipilih() Then Exit Sub
         Select Case Number_Menu
             Case "1" : FrmPenngguna.CariDataUbah(DgPenjualan.CurrentRow.Tag, True)
+            Case "10" : FrmTambahComboBox.CariUbah(DgPenjualan.CurrentRow.Tag)
+            Case "7", "8" : FrmPegawai.CariUbah(DgPenjualan.CurrentRow.Tag, JenisPegawai(), DgPenjualan.CurrentRow.Cells(1).Tag, DgPenjualan.CurrentRow.Cells(2).Tag)
+            Case "9" : FrmPegwaiYaysan.CariUbah(DgPenjualan.CurrentRow.Tag, JenisPegawai(), DgPenjualan.CurrentRow.Cells(1).Tag, DgPenjualan.CurrentRow.Cells(2).Tag)
         End Select
         RefreshData()
     End Sub
@@ -132,9 +146,10 @@ Public Class FrmMasterData
     End Sub
 
     ''' <summary>
-    ''' The row's cells and tags are those AddROwDataGajiBerkala and AddROwDataGajiKP write.
+    ''' The review of a request; Cari offers the analyst's or finance's choices by HakAkses. The
+    ''' row's cells and tags are those AddROwDataGajiBerkala and AddROwDataGajiKP write.
     ''' </summary>
-    Private Sub ProsesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProsesToolStripMenuItem.Click
+    Private Sub ProsesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProsesToolStripMenuItem.Click, ToolStripMenuItem1.Click
         If Not BarisDipilih() Then Exit Sub
         Dim Baris As DataGridViewRow = DgPenjualan.CurrentRow
         Select Case Number_Menu
@@ -150,6 +165,58 @@ Public Class FrmMasterData
         RefreshData()
     End Sub
 
+    Private Sub ValidasiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ValidasiToolStripMenuItem.Click
+        If Not BarisDipilih() Then Exit Sub
+        ValidasiDataPendataanDosenYayasan(DgPenjualan.CurrentRow.Tag)
+    End Sub
+
+    ''' <summary>
+    ''' A staff row's detail (the Yaysan form for Yayasan staff); the cells' tags are those
+    ''' AddROwDataPegawai writes.
+    ''' </summary>
+    Private Sub DgPenjualan_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DgPenjualan.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
+        Select Case Number_Menu
+            Case "7", "8" : FrmDetailPegawaiMaster.Detail(DgPenjualan.Rows(e.RowIndex).Tag, True)
+            Case "9" : FrmDetailPegawaiYaysan.Detail(DgPenjualan.Rows(e.RowIndex).Tag, True)
+        End Select
+    End Sub
+
+    Private Sub MutasiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MutasiToolStripMenuItem.Click
+        If Not BarisDipilih() Then Exit Sub
+        FrmMutasiDosen.CariUbah(DgPenjualan.CurrentRow.Tag, DgPenjualan.CurrentRow.Cells(0).Tag, DgPenjualan.CurrentRow.Cells(1).Tag, DgPenjualan.CurrentRow.Cells(2).Tag)
+        RefreshData()
+    End Sub
+
+    Private Sub KP4ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KP4ToolStripMenuItem.Click
+        If Not BarisDipilih() Then Exit Sub
+        FrmKP4.BuatKP4(DgPenjualan.CurrentRow.Tag)
+    End Sub
+
+    ''' <summary>
+    ''' The KP4 form of the picked KP4 request (row Tag = si_kp4.aiu) in the report viewer; masa
+    ''' kerja seluruhnya adds up as FrmKP4 does, anak counts the family rows of a child. Nothing in
+    ''' the program says what the KGB decree (DbReport.Berkala) holds, so the KGB list prints nothing.
+    ''' </summary>
+    Private Sub PrintOutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintOutToolStripMenuItem.Click
+        If Not BarisDipilih() OrElse Number_Menu <> "3" Then Exit Sub
+        Dim Id As Integer = CInt(Val(DgPenjualan.CurrentRow.Tag))
+        Dim Data As New DbReport
+        If SqlDaAdapter("SELECT p.nip,p.nama_lengakap,CONCAT(IFNULL(p.kota_lahir,''),'/ ',IFNULL(DATE_FORMAT(p.tgl_lahir,'%d %b %Y'),'')) as ttl,p.agama,k.status_peg,k.jabatan_struktural,k.fungsional,k.pangkat_gol,k.unit_kerja,p.jekel,k.masa_kerja_awal_tahun as a1,k.masa_kerja_awal_bulan as b1,k.masa_kerja_tambahan_tahun as a2,k.masa_kerja_tambahan_bulan as b2,k.gapok,p.alamat,k.pekerjaan_lain,k.penghasilan,k.pensiun,(SELECT count(*) FROM si_kp4_detail d WHERE d.id_relasi=k.aiu AND d.status_kel LIKE 'Anak%') as anak FROM si_kp4 k LEFT JOIN si_pegawai p ON p.aiu=k.id_peg WHERE k.aiu=" & Id, "kp4") AndAlso DtTable.Rows.Count > 0 Then
+            Dim r As DataRow = DtTable.Rows(0)
+            Data.KP4.Rows.Add(r("nip"), r("nama_lengakap"), r("ttl"), r("agama"), r("status_peg"), r("jabatan_struktural"), r("fungsional"), r("pangkat_gol"), r("unit_kerja"), r("jekel"), r("a1"), r("b1"), r("a2"), r("b2"), Val(r("a1").ToString) + Val(r("a2").ToString), Val(r("b1").ToString) + Val(r("b2").ToString), ValueMoney(r("gapok").ToString), r("alamat"), r("pekerjaan_lain"), ValueMoney(r("penghasilan").ToString), ValueMoney(r("pensiun").ToString), r("anak"))
+        End If
+        If SqlDaAdapter("SELECT nama_keluarga,tgl_lahir,tgl_menikah,pekeraan,status_kel FROM si_kp4_detail WHERE id_relasi=" & Id & " ORDER BY aiu", "kp4d") Then
+            For i = 0 To DtTable.Rows.Count - 1
+                Data.KP4Detail.Rows.Add(New Object() {i + 1}.Concat(DtTable.Rows(i).ItemArray).ToArray())
+            Next
+        End If
+        Dim Laporan As New CrKP4
+        Laporan.SetDataSource(Data)
+        FrmReportViewer.CrystalReportViewer1.ReportSource = Laporan
+        FrmReportViewer.ShowDialog()
+    End Sub
+
     ''' <summary>
     ''' A right click picks the row under the mouse before the row's context menu opens.
     ''' </summary>
@@ -162,12 +229,5 @@ Public Class FrmMasterData
 
     Private Sub FrmMasterData_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then Me.Close()
-    End Sub
-
-    ''' <summary>
-    ''' Disposed on close, so the next list opens a fresh window and runs its own load.
-    ''' </summary>
-    Private Sub FrmMasterData_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        Me.Dispose()
     End Sub
 End Class

@@ -44,7 +44,6 @@ Partial Class FrmReportViewer
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PrintToolStripMenuItem, Me.ExportToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(331, 24)
@@ -65,6 +64,8 @@ Partial Class FrmReportViewer
         Me.ExportToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.S), System.Windows.Forms.Keys)
         Me.ExportToolStripMenuItem.Size = New System.Drawing.Size(52, 20)
         Me.ExportToolStripMenuItem.Text = "export"
+        ' Added after the items' ShortcutKeys: Mono registers a menu shortcut only when its item joins the strip.
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PrintToolStripMenuItem, Me.ExportToolStripMenuItem})
         '
         'FrmReportViewer
         '

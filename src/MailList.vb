@@ -10,7 +10,7 @@ Public Class MailList
             smtps.Credentials = New System.Net.NetworkCredential(Email, Pass)
             smtps.Port = 587
             smtps.EnableSsl = True
-            smtps.Host = "smtp.gmail.com"
+            smtps.Host = If(Environment.GetEnvironmentVariable("ZALNONEX_SMTP_HOST"), "smtp.gmail.com")
 
             Mailmes = New System.Net.Mail.MailMessage()
             'Pengirim

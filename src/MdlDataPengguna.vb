@@ -23,7 +23,7 @@ Module MdlDataPengguna
     End Sub
     Sub DataUser(ByVal Query As String, ByVal DgData As DataGridView, ByVal QueryCount As String)
         DataGridUser(DgData)
-        ProsesQueryExecuteDataSET(Query, DgData, Query_Count)
+        ProsesQueryExecuteDataSET(Query, DgData, QueryCount)
         FrmMasterData.BtnRelasi.Visible = True
     End Sub
     Sub DataGridUser(ByVal DgData As DataGridView)

@@ -119,4 +119,22 @@ Module PendataanDataDosen
         End If
     End Sub
 
+    ''' <summary>
+    ''' Takes a census row in as a Yayasan lecturer (si_pegawai, active, username the NIDN and the
+    ''' first password the staff forms give), whose login the mailing robot then sends (st_email
+    ''' '0'); the home base is the university whose code the row holds. The row then leaves the
+    ''' census.
+    ''' </summary>
+    Sub ValidasiDataPendataanDosenYayasan(ByVal Id As String)
+        If Konfirmasi("validasi data dosen") Then
+            Dim IdAman As String = Replace(Replace(Id, "\", "\\"), "'", "''")
+            If ExecuteNonQuery("insert into si_pegawai (jenis,nama_lengakap,nidn_nidk,email,no_telpon,unit_kerja,prodi,st_peg,username,password,st_email,id_opt,last_update) select 'YAYASAN',nama,nidn,email,nohp,IFNULL((SELECT si_perguruan_tinggi.aiu FROM si_perguruan_tinggi WHERE si_perguruan_tinggi.kode_pts=tb_pendataan_dosen_yayasan.home_base_pt LIMIT 1),0),prodi,'True',nidn,'123456','0','" & ID_User & "','" & ReplaceTangganentry(Tanggal_Server) & "' from tb_pendataan_dosen_yayasan where aiu='" & IdAman & "'") Then
+                If ExecuteNonQuery("delete from tb_pendataan_dosen_yayasan where aiu='" & IdAman & "'") Then
+                    MsgBox("Data dosen berhasil divalidasi!", vbOKOnly + vbInformation, "Pesan")
+                    FrmMasterData.RefreshData()
+                End If
+            End If
+        End If
+    End Sub
+
 End Module

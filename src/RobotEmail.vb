@@ -10,6 +10,7 @@ Public Class RobotEmail
 
     Private Sub RobotEmail_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = "Mailing List  | " & My.Application.Info.Title
+        IsMdiContainer = True : MailList.MdiParent = Me : MailList.Show()
     End Sub
 
     ''' <summary>

@@ -66,10 +66,13 @@ Namespace CrystalDecisions.Windows.Forms
         End Sub
 
         Private Sub PrintPage(sender As Object, e As PrintPageEventArgs)
+            ' A line wider than the margins is printed smaller, so that no column is cut off (Mono draws text up to a fifth wider than it measures it).
+            Dim widest = Lines.Select(Function(l) e.Graphics.MeasureString(l, Box.Font).Width).DefaultIfEmpty(0).Max()
+            Dim font = If(widest > e.MarginBounds.Width * 0.8, New Font(Box.Font.FontFamily, Box.Font.Size * e.MarginBounds.Width * 0.8 / widest), Box.Font)
             Dim y As Single = e.MarginBounds.Top
-            Dim height = Box.Font.GetHeight(e.Graphics)
+            Dim height = font.GetHeight(e.Graphics)
             While NextLine < Lines.Length AndAlso y + height <= e.MarginBounds.Bottom
-                e.Graphics.DrawString(Lines(NextLine), Box.Font, Brushes.Black, e.MarginBounds.Left, y)
+                e.Graphics.DrawString(Lines(NextLine), font, Brushes.Black, e.MarginBounds.Left, y)
                 y += height
                 NextLine += 1
             End While

@@ -85,7 +85,7 @@ Public Class LoginTests
     Public Sub J2_AkunNonaktifDitolakDenganPesannya()
         Ui.Run(Sub()
                    Sql("delete from si_pengguna where nama='Nonaktif'")
-                   Sql("insert into si_pengguna (nama,hak_akses,username,password,status,pesan) values ('Nonaktif','ADMIN','" & SS.Encrypt("non") & "','" & SS.Encrypt("aktif") & "','NONACTIVE','Hubungi bagian umum')")
+                   Sql("insert into si_pengguna (nama,hak_akses,username,password,status,pesan,tanggal_lahir) values ('Nonaktif','ADMIN','" & SS.Encrypt("non") & "','" & SS.Encrypt("aktif") & "','NONACTIVE','Hubungi bagian umum','1990-01-01')")
                    JawabPesan("OK")
                    Dim login = Masuk("ADMIN", "non", "aktif")
                    Assert.Contains("Sorry,your account is Nonactive, please contact admin !" & vbNewLine & "Hubungi bagian umum", Pesan)
@@ -98,7 +98,7 @@ Public Class LoginTests
         Dim akses As String = "", pengguna As Boolean = True, pengaturan As Boolean = True, akun As Boolean
         Ui.Run(Sub()
                    Sql("delete from si_pengguna where nama='Operator'")
-                   Sql("insert into si_pengguna (nama,hak_akses,username,password,status,pesan) values ('Operator','ADMIN','" & SS.Encrypt("opr") & "','" & SS.Encrypt("opr1") & "','ACTIVE','')")
+                   Sql("insert into si_pengguna (nama,hak_akses,username,password,status,pesan,tanggal_lahir) values ('Operator','ADMIN','" & SS.Encrypt("opr") & "','" & SS.Encrypt("opr1") & "','ACTIVE','','1990-01-01')")
                    Masuk("ADMIN", "opr", "opr1", Sub(home)
                                                      akses = home.Lblakses.Text
                                                      pengguna = home.BtnPengguna.Enabled
@@ -166,6 +166,9 @@ Public Class LoginTests
         IO.File.Delete(IO.Path.Combine(folder, "UPDATE.log"))
         Ui.Run(Sub() Sql("update tb_pengaturan set versi_aplikasi='SIMPEG KEU 2.0', url_aplikasi='http://127.0.0.1/baru.zip'"))
         Dim p As Process
+        ' Mono writes registry changes to disk 3 s after they are made: this process's earlier
+        ' logins must not overwrite what the child writes.
+        Threading.Thread.Sleep(3500)
         Try
             p = Process.Start(New ProcessStartInfo("mono", String.Format("""{0}"" masuk ADMIN admin admin", IO.Path.Combine(folder, "ZALNONEX.Tests.exe"))) With {.UseShellExecute = False, .WorkingDirectory = folder})
             Assert.True(p.WaitForExit(60000))

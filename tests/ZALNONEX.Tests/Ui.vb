@@ -13,6 +13,8 @@ Public Module Ui
     Private WithEvents Pemantau As Windows.Forms.Timer
     Private Salah As Exception
     Public ReadOnly Pesan As New List(Of String)
+    ' Windows whose action has not ended: they get no other answer meanwhile.
+    Private ReadOnly Bertindak As New HashSet(Of Form)
 
     ''' <summary>
     ''' Runs body on the UI thread (under Mono, timers serve only the first thread that shows
@@ -95,6 +97,17 @@ Public Module Ui
         Saat(Function(f) f.GetType().Name = "MessageBoxForm", Sub(f) Klik(f, tombol))
     End Sub
 
+    ''' <summary>
+    ''' Answers the next open or save file dialog (under Mono a form of its own) with this path.
+    ''' </summary>
+    Public Sub JawabFile(ByVal path As String)
+        Saat(Function(f) f.GetType().Name = "DialogForm" AndAlso Cari(Of ComboBox)(f).Any(),
+             Sub(f)
+                 Cari(Of ComboBox)(f).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                 Cari(Of Button)(f).First(Function(b) b.Text.Replace("&", "") = "Save" OrElse b.Text.Replace("&", "") = "Open").PerformClick()
+             End Sub)
+    End Sub
+
     Public Sub Klik(ByVal induk As Control, ByVal teks As String)
         Dim b = Cari(Of Button)(induk).FirstOrDefault(Function(x) x.Text.Replace("&", "") = teks)
         If b Is Nothing Then Throw New Exception("no button " & teks & " in " & induk.Name)
@@ -128,7 +141,8 @@ Public Module Ui
 
     Private Sub Pemantau_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Pemantau.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If Not f.Visible Then Continue For
+            ' A window is answered once it is shown, not while its Load still runs (DoEvents).
+            If Not f.Visible OrElse Not CBool(GetType(Form).GetField("shown_raised", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)) OrElse Bertindak.Contains(f) Then Continue For
             If f.GetType().Name = "MessageBoxForm" AndAlso Not Pesan.Contains(TeksPesan(f)) Then Pesan.Add(TeksPesan(f))
             For Each j In Jawaban.ToList()
                 If j.Key.Invoke(f) Then
@@ -138,10 +152,16 @@ Public Module Ui
                                                           j.Value.Invoke(x)
                                                       Catch ex As Exception
                                                           If Salah Is Nothing Then Salah = ex
+                                                          TutupTanpaTanya(x)
+                                                      Finally
+                                                          Bertindak.Remove(x)
                                                       End Try
                                                   End Sub
-                    ' A message box raised by a BackgroundWorker lives on that worker's thread.
-                    If f.InvokeRequired Then f.BeginInvoke(aksi, f) Else aksi(f)
+                    ' Posted, not run here: Mono's timer does not tick inside its own handler, so
+                    ' an action that opens a modal window would leave that window unanswered. A
+                    ' message box raised by a BackgroundWorker lives on that worker's thread.
+                    Bertindak.Add(f)
+                    f.BeginInvoke(aksi, f)
                     Exit For
                 End If
             Next
@@ -151,6 +171,36 @@ Public Module Ui
     Private Function TeksPesan(ByVal f As Form) As String
         Dim fi = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Return If(fi Is Nothing, f.Text, CStr(fi.GetValue(f)))
+    End Function
+
+    ''' <summary>
+    ''' The program's default instance of a form (My.Forms) on the UI thread.
+    ''' </summary>
+    Public Function Bawaan(Of T As Form)() As T
+        Dim proyek = GetType(ZALNONEX.FrmLogin).Assembly.GetType("ZALNONEX.My.MyProject")
+        Dim forms = proyek.GetProperty("Forms", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        Return forms.GetType().GetProperty(GetType(T).Name).GetValue(forms)
+    End Function
+
+    ''' <summary>
+    ''' Shows the main window as an admin login leaves it: an active account with this role (made
+    ''' if missing) and the values LoginAdmin keeps (ID_User, Password, HakAkses, NamaUser, the
+    ''' server's date).
+    ''' </summary>
+    Public Function Beranda(ByVal hak As String) As ZALNONEX.FrmHome
+        Dim nama = "Uji " & hak
+        If Not SqlDaAdapter("select aiu from si_pengguna where nama='" & nama & "'", "t") OrElse DtTable.Rows.Count = 0 Then
+            Sql("insert into si_pengguna (nama,hak_akses,username,password,email,tanggal_lahir,status,pesan) values ('" & nama & "','" & hak & "','" & SS.Encrypt(hak) & "','" & SS.Encrypt("uji") & "','uji@localhost','1990-01-01','ACTIVE','')")
+        End If
+        SqlDaAdapter("select aiu,password,now() as tgl from si_pengguna where nama='" & nama & "'", "t")
+        ID_User = DtTable.Rows(0)("aiu").ToString
+        Password = DtTable.Rows(0)("password").ToString
+        Tanggal_Server = CDate(DtTable.Rows(0)("tgl").ToString)
+        HakAkses = hak
+        NamaUser = nama
+        Dim home = Bawaan(Of ZALNONEX.FrmHome)()
+        home.Show()
+        Return home
     End Function
 
     Public Sub Sql(ByVal Query As String)
