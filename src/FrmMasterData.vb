@@ -1,6 +1,7 @@
 ''' <summary>
 ''' One grid window for every list. Number_Menu (set by FrmHome) picks the list: 1 users, 2 KGB
-''' requests, 3 KP4 requests, 4 data corrections, 5 honorary staff, 6 lecturer census.
+''' requests, 3 KP4 requests, 4 data corrections, 5 honorary staff, 6 lecturer census, 7 to 9
+''' staff by kind, 10 combo values.
 ''' </summary>
 Public Class FrmMasterData
     Public StExport As Boolean
@@ -171,14 +172,15 @@ Public Class FrmMasterData
     End Sub
 
     ''' <summary>
-    ''' A staff row's detail (the Yaysan form for Yayasan staff); the cells' tags are those
-    ''' AddROwDataPegawai writes.
+    ''' A staff row's detail (the Yaysan form for Yayasan staff), editable when the role may edit
+    ''' the list (BtnUbah, as HakAksesTombol left it); the cells' tags are those AddROwDataPegawai
+    ''' writes.
     ''' </summary>
     Private Sub DgPenjualan_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DgPenjualan.CellDoubleClick
         If e.RowIndex < 0 Then Exit Sub
         Select Case Number_Menu
-            Case "7", "8" : FrmDetailPegawaiMaster.Detail(DgPenjualan.Rows(e.RowIndex).Tag, True)
-            Case "9" : FrmDetailPegawaiYaysan.Detail(DgPenjualan.Rows(e.RowIndex).Tag, True)
+            Case "7", "8" : FrmDetailPegawaiMaster.Detail(DgPenjualan.Rows(e.RowIndex).Tag, BtnUbah.Enabled)
+            Case "9" : FrmDetailPegawaiYaysan.Detail(DgPenjualan.Rows(e.RowIndex).Tag, BtnUbah.Enabled)
         End Select
     End Sub
 

@@ -5,7 +5,7 @@ Public Class StaffTests
     ''' <summary>
     ''' A small PNG to pick as a photo.
     ''' </summary>
-    Private Shared Function Foto() As String
+    Private Shared Function BuatFoto() As String
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "staf_uji.png")
         Using b As New Drawing.Bitmap(8, 8)
             b.SetPixel(1, 1, Drawing.Color.Red)
@@ -35,8 +35,20 @@ Public Class StaffTests
         Return r
     End Function
 
+    Private Shared Function K(Of T As Control)(ByVal f As Control, ByVal nama As String) As T
+        Return DirectCast(f.Controls.Find(nama, True)(0), T)
+    End Function
+
     Private Shared Sub Tekan(ByVal c As Control, ByVal k As Keys)
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {New KeyEventArgs(k)})
+    End Sub
+
+    ''' <summary>
+    ''' Double-clicks the list's row of this staff member, which opens the detail.
+    ''' </summary>
+    Private Shared Sub Rinci(ByVal md As FrmMasterData, ByVal nama As String)
+        Dim r = Pilih(md.DgPenjualan, nama)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(md.DgPenjualan, New Object() {New DataGridViewCellEventArgs(1, r.Index)})
     End Sub
 
     Private Shared Function Nilai(ByVal query As String) As String
@@ -51,22 +63,19 @@ Public Class StaffTests
     Private Shared Sub Tambah(ByVal tile As Control, ByVal form As String, ByVal nama As String, ByVal nip As String, ByVal foto As String)
         Daftar(tile, Sub(md)
                          SaatForm(form, Sub(f)
-                                            Dim p = TryCast(f, FrmPegawai), y = TryCast(f, FrmPegwaiYaysan)
-                                            f.Controls.Find("TxtNamaLengkap", True)(0).Text = nama
-                                            f.Controls.Find("TXTNIPP", True)(0).Text = nip
-                                            f.Controls.Find("TxtNIDN", True)(0).Text = nip
+                                            K(Of TextBox)(f, "TxtNamaLengkap").Text = nama
+                                            K(Of TextBox)(f, "TXTNIPP").Text = nip
+                                            K(Of TextBox)(f, "TxtNIDN").Text = nip
                                             If foto IsNot Nothing Then
                                                 JawabFile(foto)
-                                                If p Is Nothing Then y.CariFotoToolStripMenuItem.PerformClick() Else p.CariFotoToolStripMenuItem.PerformClick()
+                                                If TypeOf f Is FrmPegawai Then DirectCast(f, FrmPegawai).CariFotoToolStripMenuItem.PerformClick() Else DirectCast(f, FrmPegwaiYaysan).CariFotoToolStripMenuItem.PerformClick()
                                                 JawabPesan("Yes")
                                             End If
-                                            JawabPesan("Yes")
-                                            JawabPesan("OK")
-                                            CType(f.Controls.Find("Button1", True)(0), Button).PerformClick()
+                                            Simpan(K(Of Button)(f, "Button1"))
                                             f.Close()
                                         End Sub)
                          KlikKontrol(md.BtnTambah)
-                         Assert.NotNull(Pilih(md.DgPenjualan, nama))
+                         Pilih(md.DgPenjualan, nama)
                      End Sub)
     End Sub
 
@@ -77,7 +86,7 @@ Public Class StaffTests
                    Sql("delete from si_perguruan_tinggi where kode_pts='UJI01'")
                    Sql("insert into si_perguruan_tinggi (kode_pts,nama) values ('UJI01','Universitas Uji')")
                    Dim home = Beranda("SUPER USER")
-                   Dim foto = StaffTests.Foto()
+                   Dim foto = BuatFoto()
                    Dim loading = 0
                    AddHandler Bawaan(Of FrmLoading)().VisibleChanged, Sub(s, e) If CType(s, Form).Visible Then loading += 1
                    Tambah(home.PictureBox1, "FrmPegawai", "Staf Uji Struktural", "198001012005011001", foto)
@@ -93,9 +102,7 @@ Public Class StaffTests
                                                 SaatForm("FrmPegawai", Sub(x)
                                                                            Dim f = DirectCast(x, FrmPegawai)
                                                                            f.TxtAlamat.Text = "Jl. Uji 1"
-                                                                           JawabPesan("Yes")
-                                                                           JawabPesan("OK")
-                                                                           f.Button1.PerformClick()
+                                                                           Simpan(f.Button1)
                                                                        End Sub)
                                                 KlikKontrol(md.BtnUbah)
                                             End Sub)
@@ -108,9 +115,7 @@ Public Class StaffTests
                                                                                f.TxtKodePTS.Text = "UJI01"
                                                                                Tekan(f.TxtKodePTS, Keys.Enter)
                                                                                Assert.Equal("Universitas Uji", f.TxtNamaPTS.Text)
-                                                                               JawabPesan("Yes")
-                                                                               JawabPesan("OK")
-                                                                               f.Button1.PerformClick()
+                                                                               Simpan(f.Button1)
                                                                            End Sub)
                                                 md.MutasiToolStripMenuItem.PerformClick()
                                                 Assert.Equal("Universitas Uji", Pilih(md.DgPenjualan, "Staf Uji DPK").Cells(6).Value)
@@ -118,9 +123,7 @@ Public Class StaffTests
                                                                        Dim f = DirectCast(x, FrmKP4)
                                                                        Assert.Equal("Universitas Uji", f.txt_unit_kp4.Text)
                                                                        f.txt_status_peg_kp4.Text = "Dosen DPK"
-                                                                       JawabPesan("Yes")
-                                                                       JawabPesan("OK")
-                                                                       f.btn_simpan.PerformClick()
+                                                                       Simpan(f.btn_simpan)
                                                                    End Sub)
                                                 md.KP4ToolStripMenuItem.PerformClick()
                                             End Sub)
@@ -128,10 +131,6 @@ Public Class StaffTests
                    Assert.Contains("Proses pindah home base DPK telah dilakukan dengan baik !", Pesan)
                End Sub, 180)
     End Sub
-
-    Private Shared Function K(Of T As Control)(ByVal f As Control, ByVal nama As String) As T
-        Return DirectCast(f.Controls.Find(nama, True)(0), T)
-    End Function
 
     ''' <summary>
     ''' Waits for the row whose column kolom shows teks (the tabs reload in BackgroundWorkers), then
@@ -188,7 +187,7 @@ Public Class StaffTests
     ''' A staff member with a photo in the stand-in, and the combo values the detail tabs offer.
     ''' </summary>
     Private Shared Function PegawaiDetail(ByVal jenis As String, ByVal nama As String) As String
-        Dim foto = StaffTests.Foto()
+        Dim foto = BuatFoto()
         Using w As New Net.WebClient()
             w.UploadFile(Domain & "/file_apps.php?id=UJI." & jenis & ".PNG", foto)
         End Using
@@ -247,6 +246,7 @@ Public Class StaffTests
         JawabPesan("OK")
         KlikKontrol(K(Of PictureBox)(f, "BtnHapus"))
         Assert.Contains("Password anda salah !", Pesan)
+        Assert.NotNull(Nilai("select aiu from si_suami_istri where nama_lengkap='Istri Uji'"))
         Sandi("uji")
         Simpan(Nothing)
         KlikKontrol(K(Of PictureBox)(f, "BtnHapus"))
@@ -322,8 +322,7 @@ Public Class StaffTests
                                                                                  Riwayat(f, foto)
                                                                                  f.Close()
                                                                              End Sub)
-                                                Dim r = Pilih(md.DgPenjualan, "Staf Uji Detail")
-                                                GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(md.DgPenjualan, New Object() {New DataGridViewCellEventArgs(1, r.Index)})
+                                                Rinci(md, "Staf Uji Detail")
                                             End Sub)
                End Sub, 300)
     End Sub
@@ -340,8 +339,7 @@ Public Class StaffTests
                                                                                        Tab(f, "TxtNamaJurnal", "Jurnal Uji", "TxtJudulArtikel", "Button5", "DgaryaIlmiah", 3, 4)
                                                                                        f.Close()
                                                                                    End Sub)
-                                                Dim r = Pilih(md.DgPenjualan, "Staf Uji Detail Yayasan")
-                                                GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(md.DgPenjualan, New Object() {New DataGridViewCellEventArgs(1, r.Index)})
+                                                Rinci(md, "Staf Uji Detail Yayasan")
                                             End Sub)
                End Sub, 300)
     End Sub
