@@ -196,24 +196,42 @@ Public Class FrmMasterData
     End Sub
 
     ''' <summary>
-    ''' The KP4 form of the picked KP4 request (row Tag = si_kp4.aiu) in the report viewer; masa
-    ''' kerja seluruhnya adds up as FrmKP4 does, anak counts the family rows of a child. Nothing in
-    ''' the program says what the KGB decree (DbReport.Berkala) holds, so the KGB list prints nothing.
+    ''' The picked request (row Tag = its aiu) in the report viewer. KGB: the decree's row of
+    ''' Berkala from the request and its staff, the amounts also in words (Terbilang); what the
+    ''' program holds nowhere (official, regulation, copies) stays empty. KP4: the KP4 form; masa
+    ''' kerja seluruhnya adds up as FrmKP4 does, anak counts the family rows of a child.
     ''' </summary>
     Private Sub PrintOutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintOutToolStripMenuItem.Click
-        If Not BarisDipilih() OrElse Number_Menu <> "3" Then Exit Sub
+        If Not BarisDipilih() Then Exit Sub
         Dim Id As Integer = CInt(Val(DgPenjualan.CurrentRow.Tag))
         Dim Data As New DbReport
-        If SqlDaAdapter("SELECT p.nip,p.nama_lengakap,CONCAT(IFNULL(p.kota_lahir,''),'/ ',IFNULL(DATE_FORMAT(p.tgl_lahir,'%d %b %Y'),'')) as ttl,p.agama,k.status_peg,k.jabatan_struktural,k.fungsional,k.pangkat_gol,k.unit_kerja,p.jekel,k.masa_kerja_awal_tahun as a1,k.masa_kerja_awal_bulan as b1,k.masa_kerja_tambahan_tahun as a2,k.masa_kerja_tambahan_bulan as b2,k.gapok,p.alamat,k.pekerjaan_lain,k.penghasilan,k.pensiun,(SELECT count(*) FROM si_kp4_detail d WHERE d.id_relasi=k.aiu AND d.status_kel LIKE 'Anak%') as anak FROM si_kp4 k LEFT JOIN si_pegawai p ON p.aiu=k.id_peg WHERE k.aiu=" & Id, "kp4") AndAlso DtTable.Rows.Count > 0 Then
-            Dim r As DataRow = DtTable.Rows(0)
-            Data.KP4.Rows.Add(r("nip"), r("nama_lengakap"), r("ttl"), r("agama"), r("status_peg"), r("jabatan_struktural"), r("fungsional"), r("pangkat_gol"), r("unit_kerja"), r("jekel"), r("a1"), r("b1"), r("a2"), r("b2"), Val(r("a1").ToString) + Val(r("a2").ToString), Val(r("b1").ToString) + Val(r("b2").ToString), ValueMoney(r("gapok").ToString), r("alamat"), r("pekerjaan_lain"), ValueMoney(r("penghasilan").ToString), ValueMoney(r("pensiun").ToString), r("anak"))
+        Dim Laporan As CrystalDecisions.CrystalReports.Engine.ReportClass
+        If Number_Menu = "2" Then
+            Laporan = New CrBerkala
+            If SqlDaAdapter("SELECT k.no as NoSK,k.prihal as Prihal,p.nama_lengakap as Nama,p.nip as NIP,p.golongan_aktif as `Pangkat/Gol`,k.unit_kerja as UnitKerja,k.gaji_pokok_lama as GajiPokokLama,k.gaji_pokok as Gajibaru,k.jenis_gapok as DalamGolongan,k.akhir_tgl as Yad,k.staus as Status,CONCAT('KGB',k.aiu,'.',DATE_FORMAT(k.tgl_entry,'%d%m%Y')) as NoPengajuan FROM si_gaji_berkala k LEFT JOIN si_pegawai p ON p.aiu=k.id_peg WHERE k.aiu=" & Id, "kgb") AndAlso DtTable.Rows.Count > 0 Then
+                Dim Baris As DataRow = Data.Berkala.NewRow()
+                For Each Kolom As DataColumn In DtTable.Columns
+                    Baris(Kolom.ColumnName) = DtTable.Rows(0)(Kolom.ColumnName).ToString
+                Next
+                Baris("Hurup") = Trim(Terbilang(Val(Baris("GajiPokokLama")))) & " Rupiah"
+                Baris("Huruf") = Trim(Terbilang(Val(Baris("Gajibaru")))) & " Rupiah"
+                Baris("GajiPokokLama") = ValueMoney(Baris("GajiPokokLama"))
+                Baris("Gajibaru") = ValueMoney(Baris("Gajibaru"))
+                Baris("Yad") = ReplaceTanggalView(Baris("Yad"))
+                Data.Berkala.Rows.Add(Baris)
+            End If
+        Else
+            Laporan = New CrKP4
+            If SqlDaAdapter("SELECT p.nip,p.nama_lengakap,CONCAT(IFNULL(p.kota_lahir,''),'/ ',IFNULL(DATE_FORMAT(p.tgl_lahir,'%d %b %Y'),'')) as ttl,p.agama,k.status_peg,k.jabatan_struktural,k.fungsional,k.pangkat_gol,k.unit_kerja,p.jekel,k.masa_kerja_awal_tahun as a1,k.masa_kerja_awal_bulan as b1,k.masa_kerja_tambahan_tahun as a2,k.masa_kerja_tambahan_bulan as b2,k.gapok,p.alamat,k.pekerjaan_lain,k.penghasilan,k.pensiun,(SELECT count(*) FROM si_kp4_detail d WHERE d.id_relasi=k.aiu AND d.status_kel LIKE 'Anak%') as anak FROM si_kp4 k LEFT JOIN si_pegawai p ON p.aiu=k.id_peg WHERE k.aiu=" & Id, "kp4") AndAlso DtTable.Rows.Count > 0 Then
+                Dim r As DataRow = DtTable.Rows(0)
+                Data.KP4.Rows.Add(r("nip"), r("nama_lengakap"), r("ttl"), r("agama"), r("status_peg"), r("jabatan_struktural"), r("fungsional"), r("pangkat_gol"), r("unit_kerja"), r("jekel"), r("a1"), r("b1"), r("a2"), r("b2"), Val(r("a1").ToString) + Val(r("a2").ToString), Val(r("b1").ToString) + Val(r("b2").ToString), ValueMoney(r("gapok").ToString), r("alamat"), r("pekerjaan_lain"), ValueMoney(r("penghasilan").ToString), ValueMoney(r("pensiun").ToString), r("anak"))
+            End If
+            If SqlDaAdapter("SELECT nama_keluarga,tgl_lahir,tgl_menikah,pekeraan,status_kel FROM si_kp4_detail WHERE id_relasi=" & Id & " ORDER BY aiu", "kp4d") Then
+                For i = 0 To DtTable.Rows.Count - 1
+                    Data.KP4Detail.Rows.Add(New Object() {i + 1}.Concat(DtTable.Rows(i).ItemArray).ToArray())
+                Next
+            End If
         End If
-        If SqlDaAdapter("SELECT nama_keluarga,tgl_lahir,tgl_menikah,pekeraan,status_kel FROM si_kp4_detail WHERE id_relasi=" & Id & " ORDER BY aiu", "kp4d") Then
-            For i = 0 To DtTable.Rows.Count - 1
-                Data.KP4Detail.Rows.Add(New Object() {i + 1}.Concat(DtTable.Rows(i).ItemArray).ToArray())
-            Next
-        End If
-        Dim Laporan As New CrKP4
         Laporan.SetDataSource(Data)
         FrmReportViewer.CrystalReportViewer1.ReportSource = Laporan
         FrmReportViewer.ShowDialog()

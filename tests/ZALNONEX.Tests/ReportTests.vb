@@ -154,4 +154,28 @@ Public Class ReportTests
         Assert.Equal({"1", "Istri Lap", "", "", "", "ISTRI"}, sel(4))
         Assert.Equal({"2", "Anak Lap", "", "", "", "Anak Kandung"}, sel(5))
     End Sub
+
+    <Fact>
+    Public Sub J6_PrintOutKGBMenampilkanSuratKeputusanPengajuanItu()
+        Dim teks As String = ""
+        Ui.Run(Sub()
+                   Sql("delete from si_pegawai where nama_lengakap='Lap KGB'")
+                   Sql("insert into si_pegawai (jenis,nip,nama_lengakap,st_peg,golongan_aktif) values ('STRUKTURAL','1981','Lap KGB','True','III.a')")
+                   Sql("delete from si_gaji_berkala where unit_kerja='Unit Lap KGB'")
+                   Sql("insert into si_gaji_berkala (id_peg,gaji_pokok_lama,gaji_pokok,jenis_gapok,no,prihal,unit_kerja,akhir_tgl,tgl_entry,last_update,staus) select aiu,2511000,2612000,'III.a.4','SK-9','Gaji berkala','Unit Lap KGB','2028-04-01',now(),now(),'PROSES' from si_pegawai where nama_lengakap='Lap KGB'")
+                   Dim home = Beranda("KEUANGAN")
+                   ListTests.BukaDaftar(Sub() home.GajiBerkalaToolStripMenuItem.PerformClick(),
+                                        Sub(m)
+                                            ListTests.Pilih(m, 2, "Lap KGB")
+                                            SaatForm("FrmReportViewer", Sub(v)
+                                                                            teks = Cari(Of TextBox)(v).First().Text
+                                                                            v.Close()
+                                                                        End Sub)
+                                            m.PrintOutToolStripMenuItem.PerformClick()
+                                        End Sub)
+               End Sub)
+        For Each isi In {"SK-9", "Lap KGB", "1981", "III.a", "Unit Lap KGB", "2,511,000", "Dua Juta Lima Ratus Sebelas Ribu Rupiah", "2,612,000", "Dua Juta Enam Ratus Dua Belas Ribu Rupiah", "III.a.4", "01 April 2028", "PROSES"}
+            Assert.Contains(isi, teks)
+        Next
+    End Sub
 End Class
