@@ -434,6 +434,7 @@ Public Class StaffTests
                    Dim home = Beranda("SUPER USER")
                    Sql("update si_pegawai set id_opt=" & ID_User & " where aiu=" & aiu)
                    Daftar(home.PictureBox7, Sub(md)
+                                                ListTests.CariDi(md, 0, "dosen tiga")
                                                 Pilih(md.DgPenjualan, "Dosen Tiga")
                                                 SaatForm("FrmPegawai_update", Sub(u) Simpan(DirectCast(u, FrmPegawai_update).Button1))
                                                 md.RincianToolStripMenuItem.PerformClick()
