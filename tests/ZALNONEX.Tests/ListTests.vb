@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports ZALNONEX
 
 ''' <summary>
@@ -6,36 +5,8 @@ Imports ZALNONEX
 ''' </summary>
 Public Class ListTests
 
-    ''' <summary>
-    ''' Registers kerja for the list window, then opens it; the window closes after kerja.
-    ''' </summary>
-    Friend Shared Sub BukaDaftar(ByVal buka As Action, ByVal kerja As Action(Of FrmMasterData))
-        SaatForm("FrmMasterData", Sub(f)
-                                      kerja(DirectCast(f, FrmMasterData))
-                                      f.Close()
-                                  End Sub)
-        buka()
-    End Sub
-
-    Friend Shared Function Kolom(ByVal m As FrmMasterData, ByVal i As Integer) As List(Of String)
+    Private Shared Function Kolom(ByVal m As FrmMasterData, ByVal i As Integer) As List(Of String)
         Return m.DgPenjualan.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(i).Value)).ToList()
-    End Function
-
-    Friend Shared Sub Pilih(ByVal m As FrmMasterData, ByVal i As Integer, ByVal teks As String)
-        Dim r = m.DgPenjualan.Rows.Cast(Of DataGridViewRow).First(Function(x) CStr(x.Cells(i).Value) = teks)
-        m.DgPenjualan.CurrentCell = r.Cells(1)
-        r.Selected = True
-    End Sub
-
-    Friend Shared Sub CariDi(ByVal m As FrmMasterData, ByVal filter As Integer, ByVal teks As String)
-        m.CbFilter.SelectedIndex = filter
-        m.TxtCari.Text = teks
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(m.TxtCari, New Object() {New KeyEventArgs(Keys.Enter)})
-    End Sub
-
-    Private Shared Function Nilai(ByVal query As String) As String
-        SqlDaAdapter(query, "t")
-        Return If(DtTable.Rows.Count = 0, Nothing, DtTable.Rows(0)(0).ToString)
     End Function
 
     Private Shared Function PegawaiBaru(ByVal nama As String) As String
@@ -67,7 +38,7 @@ Public Class ListTests
                                                            End Sub)
                                   KlikKontrol(m.BtnTambah)
                                   ditambah = Kolom(m, 1)
-                                  Pilih(m, 1, "Pengguna Uji")
+                                  Pilih(m.DgPenjualan, "Pengguna Uji", 1)
                                   SaatForm("FrmPenngguna", Sub(f)
                                                                DirectCast(f, FrmPenngguna).TxtNama.Text = "Pengguna Uji Ubah"
                                                                JawabPesan("Yes")
@@ -77,7 +48,7 @@ Public Class ListTests
                                   KlikKontrol(m.BtnUbah)
                                   diubah = Kolom(m, 1)
                                   sandi = Nilai("select concat(username,' ',password) from si_pengguna where nama='Pengguna Uji Ubah'")
-                                  Pilih(m, 1, "Pengguna Uji Ubah")
+                                  Pilih(m.DgPenjualan, "Pengguna Uji Ubah", 1)
                                   JawabPesan("Yes")
                                   JawabPesan("OK")
                                   KlikKontrol(m.BtnHapus)
@@ -243,7 +214,7 @@ Public Class ListTests
                    Dim home = Beranda("KEUANGAN")
                    BukaDaftar(Sub() home.GajiBerkalaToolStripMenuItem.PerformClick(),
                               Sub(m)
-                                  Pilih(m, 6, "Prihal PROSES")
+                                  Pilih(m.DgPenjualan, "Prihal PROSES", 6)
                                   SaatForm("FrmKoreksiGajiBerkala", Sub(f)
                                                                         Dim k = DirectCast(f, FrmKoreksiGajiBerkala)
                                                                         k.ComboBox1.Text = "DISETUJUI"
@@ -270,7 +241,7 @@ Public Class ListTests
                    Dim home = Beranda("SUPER USER")
                    BukaDaftar(Sub() home.GajiBerkalaToolStripMenuItem.PerformClick(),
                               Sub(m)
-                                  Pilih(m, 6, "Prihal DISETUJUI")
+                                  Pilih(m.DgPenjualan, "Prihal DISETUJUI", 6)
                                   JawabPesan("Yes")
                                   JawabPesan("OK")
                                   KlikKontrol(m.BtnHapus)
@@ -294,7 +265,7 @@ Public Class ListTests
                               Sub(m)
                                   CariDi(m, 2, "unit kp4")
                                   analis = m.DgPenjualan.Rows.Count
-                                  Pilih(m, 2, "Pegawai KP4")
+                                  Pilih(m.DgPenjualan, "Pegawai KP4", 2)
                                   SaatForm("FrmKoreksiKP4", Sub(f)
                                                                 Dim k = DirectCast(f, FrmKoreksiKP4)
                                                                 k.ComboBox1.Text = "PROSES"
@@ -320,7 +291,7 @@ Public Class ListTests
                               Sub(m)
                                   CariDi(m, 2, "unit kp4")
                                   sebelum = m.DgPenjualan.Rows.Count
-                                  Pilih(m, 2, "Pegawai KP4")
+                                  Pilih(m.DgPenjualan, "Pegawai KP4", 2)
                                   JawabPesan("Yes")
                                   JawabPesan("OK")
                                   KlikKontrol(m.BtnHapus)
@@ -351,7 +322,7 @@ Public Class ListTests
                               Sub(m)
                                   CariDi(m, 0, "pegawai koreksi dua")
                                   dilihat = m.DgPenjualan.Rows.Count
-                                  Pilih(m, 1, "Pegawai Koreksi Dua Baru")
+                                  Pilih(m.DgPenjualan, "Pegawai Koreksi Dua Baru", 1)
                                   SaatForm("FrmPegawai_update", Sub(f)
                                                                     JawabPesan("Yes")
                                                                     JawabPesan("OK")
@@ -359,7 +330,7 @@ Public Class ListTests
                                                                 End Sub)
                                   m.RincianToolStripMenuItem.PerformClick()
                                   CariDi(m, 0, "pegawai koreksi")
-                                  Pilih(m, 1, "Pegawai Koreksi Baru")
+                                  Pilih(m.DgPenjualan, "Pegawai Koreksi Baru", 1)
                                   JawabPesan("Yes")
                                   JawabPesan("OK")
                                   KlikKontrol(m.BtnHapus)
@@ -387,7 +358,7 @@ Public Class ListTests
                               Sub(m)
                                   CariDi(m, 1, "satpam uji")
                                   dicari = m.DgPenjualan.Rows.Count
-                                  Pilih(m, 1, "Honorer Dua")
+                                  Pilih(m.DgPenjualan, "Honorer Dua", 1)
                                   JawabPesan("Yes")
                                   JawabPesan("OK")
                                   KlikKontrol(m.BtnHapus)
@@ -414,11 +385,11 @@ Public Class ListTests
                               Sub(m)
                                   CariDi(m, 0, "dosen")
                                   dicari = Kolom(m, 6).Where(Function(x) x = "Prodi Uji").Count()
-                                  Pilih(m, 1, "Dosen Sensus")
+                                  Pilih(m.DgPenjualan, "Dosen Sensus", 1)
                                   JawabPesan("Yes")
                                   JawabPesan("OK")
                                   m.ValidasiToolStripMenuItem.PerformClick()
-                                  Pilih(m, 1, "Dosen Hapus")
+                                  Pilih(m.DgPenjualan, "Dosen Hapus", 1)
                                   JawabPesan("Yes")
                                   JawabPesan("OK")
                                   KlikKontrol(m.BtnHapus)

@@ -9,12 +9,6 @@ Public Class PengaturanTests
         Return g.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", kolom.Select(Function(i) CStr(r.Cells(i).Value)))).ToList()
     End Function
 
-    Private Shared Sub Pilih(ByVal g As DataGridView, ByVal teks As String)
-        Dim r = g.Rows.Cast(Of DataGridViewRow).First(Function(x) CStr(x.Cells(1).Value) = teks)
-        g.CurrentCell = r.Cells(1)
-        r.Selected = True
-    End Sub
-
     Private Shared Sub GajiPokok(ByVal golongan As String, ByVal nominal As String)
         SaatForm("FrmGajiPokok", Sub(f)
                                      Dim p = DirectCast(f, FrmGajiPokok)
@@ -93,13 +87,13 @@ Public Class PengaturanTests
         Ui.Run(Sub()
                    Sql("delete from si_pendukung where `values` like 'Uji Agama%'")
                    Dim home = Beranda("SUPER USER")
-                   ListTests.BukaDaftar(Sub() home.ComboBoxToolStripMenuItem.PerformClick(),
+                   BukaDaftar(Sub() home.ComboBoxToolStripMenuItem.PerformClick(),
                                         Sub(m)
                                             simpan("AGAMA", "Uji Agama")
                                             KlikKontrol(m.BtnTambah)
                                             ditambah = Baris(m.DgPenjualan, 1, 2)
                                         End Sub)
-                   ListTests.BukaDaftar(Sub() KlikKontrol(home.PictureBox1),
+                   BukaDaftar(Sub() KlikKontrol(home.PictureBox1),
                                         Sub(m)
                                             SaatForm("FrmPegawai", Sub(f)
                                                                        tawaran = DirectCast(f, FrmPegawai).CbAgama.Items.Cast(Of Object).Select(Function(x) x.ToString).ToList()
@@ -107,10 +101,10 @@ Public Class PengaturanTests
                                                                    End Sub)
                                             KlikKontrol(m.BtnTambah)
                                         End Sub)
-                   ListTests.BukaDaftar(Sub() home.ComboBoxToolStripMenuItem.PerformClick(),
+                   BukaDaftar(Sub() home.ComboBoxToolStripMenuItem.PerformClick(),
                                         Sub(m)
-                                            ListTests.CariDi(m, 0, "uji agama")
-                                            ListTests.Pilih(m, 2, "Uji Agama")
+                                            CariDi(m, 0, "uji agama")
+                                            Pilih(m.DgPenjualan, "Uji Agama", 2)
                                             simpan(Nothing, "Uji Agama Ubah")
                                             KlikKontrol(m.BtnUbah)
                                             diubah = Baris(m.DgPenjualan, 1, 2)

@@ -137,9 +137,9 @@ Public Class ReportTests
                    Sql("insert into si_kp4 (id_peg,unit_kerja,gapok,masa_kerja_awal_tahun,masa_kerja_awal_bulan,masa_kerja_tambahan_tahun,masa_kerja_tambahan_bulan,status,tgl_entry,last_update) select aiu,'Unit Lap',2500000,'10','08','2','06','PROSES',now(),now() from si_pegawai where nama_lengakap='Lap KP4'")
                    Sql("insert into si_kp4_detail (id_relasi,nama_keluarga,status_kel) select aiu,'Istri Lap','ISTRI' from si_kp4 where unit_kerja='Unit Lap' union all select aiu,'Anak Lap','Anak Kandung' from si_kp4 where unit_kerja='Unit Lap'")
                    Dim home = Beranda("KEUANGAN")
-                   ListTests.BukaDaftar(Sub() home.KP4ToolStripMenuItem.PerformClick(),
+                   BukaDaftar(Sub() home.KP4ToolStripMenuItem.PerformClick(),
                                         Sub(m)
-                                            ListTests.Pilih(m, 2, "Lap KP4")
+                                            Pilih(m.DgPenjualan, "Lap KP4", 2)
                                             SaatForm("FrmReportViewer", Sub(v)
                                                                             baris = Cari(Of TextBox)(v).First().Lines
                                                                             v.Close()
@@ -164,9 +164,9 @@ Public Class ReportTests
                    Sql("delete from si_gaji_berkala where unit_kerja='Unit Lap KGB'")
                    Sql("insert into si_gaji_berkala (id_peg,gaji_pokok_lama,gaji_pokok,jenis_gapok,no,prihal,unit_kerja,akhir_tgl,tgl_entry,last_update,staus) select aiu,2511000,2612000,'III.a.4','SK-9','Gaji berkala','Unit Lap KGB','2028-04-01',now(),now(),'PROSES' from si_pegawai where nama_lengakap='Lap KGB'")
                    Dim home = Beranda("KEUANGAN")
-                   ListTests.BukaDaftar(Sub() home.GajiBerkalaToolStripMenuItem.PerformClick(),
+                   BukaDaftar(Sub() home.GajiBerkalaToolStripMenuItem.PerformClick(),
                                         Sub(m)
-                                            ListTests.Pilih(m, 2, "Lap KGB")
+                                            Pilih(m.DgPenjualan, "Lap KGB", 2)
                                             SaatForm("FrmReportViewer", Sub(v)
                                                                             teks = Cari(Of TextBox)(v).First().Text
                                                                             v.Close()

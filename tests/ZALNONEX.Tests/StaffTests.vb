@@ -14,34 +14,9 @@ Public Class StaffTests
         Return path
     End Function
 
-    ''' <summary>
-    ''' Opens a list from a tile of the main window; aksi runs on it, then it closes.
-    ''' </summary>
-    Private Shared Sub Daftar(ByVal tile As Control, ByVal aksi As Action(Of FrmMasterData))
-        SaatForm("FrmMasterData", Sub(f)
-                                      aksi(f)
-                                      f.Close()
-                                  End Sub)
-        KlikKontrol(tile)
-    End Sub
-
-    ''' <summary>
-    ''' Picks the grid row whose column kolom shows teks, as a click on it does.
-    ''' </summary>
-    Private Shared Function Pilih(ByVal g As DataGridView, ByVal teks As String, Optional ByVal kolom As Integer = 1) As DataGridViewRow
-        Dim r = g.Rows.Cast(Of DataGridViewRow).First(Function(x) CStr(x.Cells(kolom).Value) = teks)
-        g.CurrentCell = r.Cells(kolom)
-        r.Selected = True
-        Return r
-    End Function
-
     Private Shared Function K(Of T As Control)(ByVal f As Control, ByVal nama As String) As T
         Return DirectCast(f.Controls.Find(nama, True)(0), T)
     End Function
-
-    Private Shared Sub Tekan(ByVal c As Control, ByVal k As Keys)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {New KeyEventArgs(k)})
-    End Sub
 
     ''' <summary>
     ''' Double-clicks the list's row of this staff member, which opens the detail.
@@ -51,17 +26,12 @@ Public Class StaffTests
         GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(md.DgPenjualan, New Object() {New DataGridViewCellEventArgs(1, r.Index)})
     End Sub
 
-    Private Shared Function Nilai(ByVal query As String) As String
-        If Not SqlDaAdapter(query, "t") OrElse DtTable.Rows.Count = 0 Then Return Nothing
-        Return DtTable.Rows(0)(0).ToString
-    End Function
-
     ''' <summary>
     ''' Adds a staff member from the list behind tile through the kind's form (FrmPegawai or
     ''' FrmPegwaiYaysan), with a photo when foto is given.
     ''' </summary>
     Private Shared Sub Tambah(ByVal tile As Control, ByVal form As String, ByVal nama As String, ByVal nip As String, ByVal foto As String)
-        Daftar(tile, Sub(md)
+        BukaDaftar(Sub() KlikKontrol(tile), Sub(md)
                          SaatForm(form, Sub(f)
                                             K(Of TextBox)(f, "TxtNamaLengkap").Text = nama
                                             K(Of TextBox)(f, "TXTNIPP").Text = nip
@@ -97,7 +67,7 @@ Public Class StaffTests
                    Assert.StartsWith("PEG.YAYASAN.", img)
                    Assert.Equal(IO.File.ReadAllBytes(foto), New Net.WebClient().DownloadData(Domain & "file_apps/" & img))
 
-                   Daftar(home.PictureBox1, Sub(md)
+                   BukaDaftar(Sub() KlikKontrol(home.PictureBox1), Sub(md)
                                                 Pilih(md.DgPenjualan, "Staf Uji Struktural")
                                                 SaatForm("FrmPegawai", Sub(x)
                                                                            Dim f = DirectCast(x, FrmPegawai)
@@ -108,12 +78,12 @@ Public Class StaffTests
                                             End Sub)
                    Assert.Equal("Jl. Uji 1", Nilai("select alamat from si_pegawai where nama_lengakap='Staf Uji Struktural'"))
 
-                   Daftar(home.PictureBox2, Sub(md)
+                   BukaDaftar(Sub() KlikKontrol(home.PictureBox2), Sub(md)
                                                 Pilih(md.DgPenjualan, "Staf Uji DPK")
                                                 SaatForm("FrmMutasiDosen", Sub(x)
                                                                                Dim f = DirectCast(x, FrmMutasiDosen)
                                                                                f.TxtKodePTS.Text = "UJI01"
-                                                                               Tekan(f.TxtKodePTS, Keys.Enter)
+                                                                               TekanTombol(f.TxtKodePTS, Keys.Enter)
                                                                                Assert.Equal("Universitas Uji", f.TxtNamaPTS.Text)
                                                                                Simpan(f.Button1)
                                                                            End Sub)
@@ -127,7 +97,7 @@ Public Class StaffTests
                                                                    End Sub)
                                                 md.KP4ToolStripMenuItem.PerformClick()
                                             End Sub)
-                   Daftar(home.PictureBox6, Sub(md) Assert.Equal("KOREKSI", Pilih(md.DgPenjualan, "Staf Uji DPK", 2).Cells(7).Value))
+                   BukaDaftar(Sub() KlikKontrol(home.PictureBox6), Sub(md) Assert.Equal("KOREKSI", Pilih(md.DgPenjualan, "Staf Uji DPK", 2).Cells(7).Value))
                    Assert.Contains("Proses pindah home base DPK telah dilakukan dengan baik !", Pesan)
                End Sub, 180)
     End Sub
@@ -317,7 +287,7 @@ Public Class StaffTests
         Ui.Run(Sub()
                    Dim foto = PegawaiDetail("STRUKTURAL", "Staf Uji Detail")
                    Dim home = Beranda("SUPER USER")
-                   Daftar(home.PictureBox1, Sub(md)
+                   BukaDaftar(Sub() KlikKontrol(home.PictureBox1), Sub(md)
                                                 SaatForm("FrmDetailPegawai", Sub(f)
                                                                                  Riwayat(f, foto)
                                                                                  f.Close()
@@ -332,7 +302,7 @@ Public Class StaffTests
         Ui.Run(Sub()
                    Dim foto = PegawaiDetail("YAYASAN", "Staf Uji Detail Yayasan")
                    Dim home = Beranda("SUPER USER")
-                   Daftar(home.PictureBox3, Sub(md)
+                   BukaDaftar(Sub() KlikKontrol(home.PictureBox3), Sub(md)
                                                 SaatForm("FrmDetailPegawaiYaysan", Sub(f)
                                                                                        Riwayat(f, foto)
                                                                                        Tab(f, "TxtBidangIlmuSerdos", "Hukum", "TxtNoSertifikatSerdos", "BtnSerdos", "DgSerdos", 3, 1)
@@ -349,7 +319,7 @@ Public Class StaffTests
         Ui.Run(Sub()
                    Sql("delete from si_pegawai where nama_lengakap='Staf Uji Tolak'")
                    Dim home = Beranda("SUPER USER")
-                   Daftar(home.PictureBox1, Sub(md)
+                   BukaDaftar(Sub() KlikKontrol(home.PictureBox1), Sub(md)
                                                 SaatForm("FrmPegawai", Sub(x)
                                                                            Dim f = DirectCast(x, FrmPegawai)
                                                                            JawabPesan("OK")
@@ -376,10 +346,10 @@ Public Class StaffTests
                    Sql("insert into si_pegawai (jenis,nama_lengakap,unit_kerja) values ('STRUKTURAL','Staf Uji Kembar',0),('DPK','Staf Uji Kembar',(select aiu from si_perguruan_tinggi where kode_pts='UJI02'))")
                    Dim home = Beranda("SUPER USER")
                    For Each uji In {New Object() {home.PictureBox1, 0, "kembar", "Unit-Pusat"}, New Object() {home.PictureBox2, 2, "dua", "Universitas Dua"}}
-                       Daftar(uji(0), Sub(md)
+                       BukaDaftar(Sub() KlikKontrol(uji(0)), Sub(md)
                                            md.CbFilter.SelectedIndex = uji(1)
                                            md.TxtCari.Text = uji(2)
-                                           Tekan(md.TxtCari, Keys.Enter)
+                                           TekanTombol(md.TxtCari, Keys.Enter)
                                            Dim r = md.DgPenjualan.Rows.Cast(Of DataGridViewRow).Where(Function(x) CStr(x.Cells(1).Value) = "Staf Uji Kembar").ToList()
                                            Assert.Equal(uji(3), Assert.Single(r).Cells(6).Value)
                                        End Sub)
@@ -394,7 +364,7 @@ Public Class StaffTests
                    Sql("insert into si_pegawai (jenis,nama_lengakap,st_peg,ket_nonaktif) values ('DPK','Staf Uji Nonaktif','False','Pensiun')")
                    Dim home = Beranda("SUPER USER")
                    Dim dibuka = False
-                   Daftar(home.PictureBox2, Sub(md)
+                   BukaDaftar(Sub() KlikKontrol(home.PictureBox2), Sub(md)
                                                 Pilih(md.DgPenjualan, "Staf Uji Nonaktif")
                                                 SaatForm("FrmKP4", Sub(f)
                                                                        dibuka = True
@@ -433,8 +403,8 @@ Public Class StaffTests
                    Assert.Equal("Jl. Lama", Nilai("select alamat from si_pegawai where aiu=" & aiu))
                    Dim home = Beranda("SUPER USER")
                    Sql("update si_pegawai set id_opt=" & ID_User & " where aiu=" & aiu)
-                   Daftar(home.PictureBox7, Sub(md)
-                                                ListTests.CariDi(md, 0, "dosen tiga")
+                   BukaDaftar(Sub() KlikKontrol(home.PictureBox7), Sub(md)
+                                                CariDi(md, 0, "dosen tiga")
                                                 Pilih(md.DgPenjualan, "Dosen Tiga")
                                                 SaatForm("FrmPegawai_update", Sub(u) Simpan(DirectCast(u, FrmPegawai_update).Button1))
                                                 md.RincianToolStripMenuItem.PerformClick()

@@ -54,11 +54,18 @@ Public Module Ui
     End Sub
 
     ''' <summary>
+    ''' The program's My.Forms of the calling thread.
+    ''' </summary>
+    Private Function MyForms() As Object
+        Dim proyek = GetType(ZALNONEX.FrmLogin).Assembly.GetType("ZALNONEX.My.MyProject")
+        Return proyek.GetProperty("Forms", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+    End Function
+
+    ''' <summary>
     ''' Disposes the program's default form instances (My.Forms) of the UI thread.
     ''' </summary>
     Private Sub BuangForm()
-        Dim proyek = GetType(ZALNONEX.FrmLogin).Assembly.GetType("ZALNONEX.My.MyProject")
-        Dim forms = proyek.GetProperty("Forms", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        Dim forms = MyForms()
         For Each fi In forms.GetType().GetFields(Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             Dim f = TryCast(fi.GetValue(forms), Form)
             If f Is Nothing Then Continue For
@@ -177,8 +184,7 @@ Public Module Ui
     ''' The program's default instance of a form (My.Forms) on the UI thread.
     ''' </summary>
     Public Function Bawaan(Of T As Form)() As T
-        Dim proyek = GetType(ZALNONEX.FrmLogin).Assembly.GetType("ZALNONEX.My.MyProject")
-        Dim forms = proyek.GetProperty("Forms", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        Dim forms = MyForms()
         Return forms.GetType().GetProperty(GetType(T).Name).GetValue(forms)
     End Function
 
@@ -201,6 +207,51 @@ Public Module Ui
         Dim home = Bawaan(Of ZALNONEX.FrmHome)()
         home.Show()
         Return home
+    End Function
+
+    ''' <summary>
+    ''' Registers kerja for the list window, then opens it; the window closes after kerja.
+    ''' </summary>
+    Public Sub BukaDaftar(ByVal buka As Action, ByVal kerja As Action(Of ZALNONEX.FrmMasterData))
+        SaatForm("FrmMasterData", Sub(f)
+                                      kerja(DirectCast(f, ZALNONEX.FrmMasterData))
+                                      f.Close()
+                                  End Sub)
+        buka()
+    End Sub
+
+    ''' <summary>
+    ''' Picks the grid row whose column kolom shows teks, as a click on it does.
+    ''' </summary>
+    Public Function Pilih(ByVal g As DataGridView, ByVal teks As String, Optional ByVal kolom As Integer = 1) As DataGridViewRow
+        Dim r = g.Rows.Cast(Of DataGridViewRow).First(Function(x) CStr(x.Cells(kolom).Value) = teks)
+        g.CurrentCell = r.Cells(kolom)
+        r.Selected = True
+        Return r
+    End Function
+
+    ''' <summary>
+    ''' A key pressed in a control (its KeyDown handlers run).
+    ''' </summary>
+    Public Sub TekanTombol(ByVal c As Control, ByVal k As Keys)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {New KeyEventArgs(k)})
+    End Sub
+
+    ''' <summary>
+    ''' Searches a list as a user does: the filter, the text, then Enter.
+    ''' </summary>
+    Public Sub CariDi(ByVal m As ZALNONEX.FrmMasterData, ByVal filter As Integer, ByVal teks As String)
+        m.CbFilter.SelectedIndex = filter
+        m.TxtCari.Text = teks
+        TekanTombol(m.TxtCari, Keys.Enter)
+    End Sub
+
+    ''' <summary>
+    ''' The first cell of a query's first row, Nothing when there is none.
+    ''' </summary>
+    Public Function Nilai(ByVal query As String) As String
+        If Not SqlDaAdapter(query, "t") OrElse DtTable.Rows.Count = 0 Then Return Nothing
+        Return DtTable.Rows(0)(0).ToString
     End Function
 
     Public Sub Sql(ByVal Query As String)
