@@ -3,8 +3,8 @@ Partial Public Class FrmDetailPegawaiMaster
 
     '++++++++++++++++++++++++++++ SUAMI / ISTRI DAN ANAK++++++++++++++++++++++++++++++++++++++++++++++++++++
     Private Sub ProgresIstri_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles ProgresSuami_Istri.DoWork
-        ' Mono's X11 driver hangs when a worker thread touches controls: run on the form's.
-        If InvokeRequired Then Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf ProgresIstri_DoWork), sender, e) : Exit Sub
+        ' Mono's X11 driver hangs when a worker thread touches controls: run on the form's, once its window is made (Mono makes it anew at each ShowDialog).
+        If InvokeRequired OrElse Not IsHandleCreated Then Threading.SpinWait.SpinUntil(Function() IsHandleCreated) : Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf ProgresIstri_DoWork), sender, e) : Exit Sub
         STLoad = 1
         GroupBox2.Cursor = Cursors.WaitCursor
         DgSUAMI_ISTRI.Rows.Clear()

@@ -2,8 +2,8 @@ Partial Public Class FrmDetailPegawaiMaster
     Inherits System.Windows.Forms.Form
 
     Private Sub ProgresPendidikanPegawai_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles ProgresPendidikanPegawai.DoWork
-        ' Mono's X11 driver hangs when a worker thread touches controls: run on the form's.
-        If InvokeRequired Then Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf ProgresPendidikanPegawai_DoWork), sender, e) : Exit Sub
+        ' Mono's X11 driver hangs when a worker thread touches controls: run on the form's, once its window is made (Mono makes it anew at each ShowDialog).
+        If InvokeRequired OrElse Not IsHandleCreated Then Threading.SpinWait.SpinUntil(Function() IsHandleCreated) : Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf ProgresPendidikanPegawai_DoWork), sender, e) : Exit Sub
         Me.Cursor = Windows.Forms.Cursors.WaitCursor
         Pen_DgData.Cursor = Cursors.WaitCursor
         Pen_DgData.Rows.Clear()
@@ -266,7 +266,7 @@ Partial Public Class FrmDetailPegawaiMaster
         End If
     End Sub
     Private Sub ProgressGolonganPegawai_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs) Handles ProgressGolonganPegawai.DoWork
-        If InvokeRequired Then Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf ProgressGolonganPegawai_DoWork), sender, e) : Exit Sub
+        If InvokeRequired OrElse Not IsHandleCreated Then Threading.SpinWait.SpinUntil(Function() IsHandleCreated) : Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf ProgressGolonganPegawai_DoWork), sender, e) : Exit Sub
         Gol_DgData.Cursor = Cursors.WaitCursor
         Gol_DgData.Rows.Clear()
 

@@ -71,8 +71,8 @@ Partial Public Class FrmDetailPegawaiMaster
     End Sub
 
     Private Sub ProgressJabatan_DoWork(sender As Object, e As DoWorkEventArgs) Handles ProgressJabatan.DoWork
-        ' Mono's X11 driver hangs when a worker thread touches controls: run on the form's.
-        If InvokeRequired Then Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf ProgressJabatan_DoWork), sender, e) : Exit Sub
+        ' Mono's X11 driver hangs when a worker thread touches controls: run on the form's, once its window is made (Mono makes it anew at each ShowDialog).
+        If InvokeRequired OrElse Not IsHandleCreated Then Threading.SpinWait.SpinUntil(Function() IsHandleCreated) : Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf ProgressJabatan_DoWork), sender, e) : Exit Sub
         Jab_DgData.Cursor = Cursors.WaitCursor
         Jab_DgData.Rows.Clear()
         If SS_001_Database.SqlDaAdapter("SELECT no_urut,(SELECT si_berkas_pegawai.nama_file from si_berkas_pegawai WHERE si_berkas_pegawai.id_pendukung=CONCAT('JB',si_jabatan_pegawai.aiu) LIMIT 1) as berkas, (SELECT si_pengguna.nama from si_pengguna WHERE si_pengguna.aiu=si_jabatan_pegawai.id_opt) as opt,aiu,jabatan,	tmt_jabatan,kum,tgl_sk,no_sk,	nama_penandatangan,	id_kepemilikan,id_opt,last_update FROM si_jabatan_pegawai WHERE 	id_kepemilikan='" & IDPEG & "' order by no_urut asc", "jab") = True Then
@@ -252,7 +252,7 @@ Partial Public Class FrmDetailPegawaiMaster
         End If
     End Sub
     Private Sub ProgressDiklat_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles ProgressDiklat.DoWork
-        If InvokeRequired Then Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf ProgressDiklat_DoWork), sender, e) : Exit Sub
+        If InvokeRequired OrElse Not IsHandleCreated Then Threading.SpinWait.SpinUntil(Function() IsHandleCreated) : Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf ProgressDiklat_DoWork), sender, e) : Exit Sub
         Dik_DgData.Cursor = Cursors.WaitCursor
         Dik_DgData.Rows.Clear()
         If SS_001_Database.SqlDaAdapter("SELECT (SELECT si_berkas_pegawai.nama_file from si_berkas_pegawai WHERE si_berkas_pegawai.id_pendukung=CONCAT('DIK',si_diklat_pegawai.aiu) LIMIT 1) as berkas, (SELECT si_pengguna.nama from si_pengguna WHERE si_pengguna.aiu=si_diklat_pegawai.id_opt) as opt,nama_diklat,	tgl_diklat,	no_sertifikat,	lama_diklat,	penyelanggara,	keterangan,	id_kepemilikan,id_opt,	last_udpate,aiu from si_diklat_pegawai WHERE 		id_kepemilikan='" & IDPEG & "' order by aiu asc", "dik") = True Then

@@ -63,8 +63,8 @@ Partial Public Class FrmDetailPegawaiMaster
     End Sub
 
     Private Sub ProgresTubel_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles ProgresTubel.DoWork
-        ' Mono's X11 driver hangs when a worker thread touches controls: run on the form's.
-        If InvokeRequired Then Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf ProgresTubel_DoWork), sender, e) : Exit Sub
+        ' Mono's X11 driver hangs when a worker thread touches controls: run on the form's, once its window is made (Mono makes it anew at each ShowDialog).
+        If InvokeRequired OrElse Not IsHandleCreated Then Threading.SpinWait.SpinUntil(Function() IsHandleCreated) : Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf ProgresTubel_DoWork), sender, e) : Exit Sub
         Tubel_DgData.Cursor = Cursors.WaitCursor
         Tubel_DgData.Rows.Clear()
         If SqlDaAdapter("SELECT aiu,jenis_data,no_sk,no_sk_penggunaan,	no_sk_pemberhentian,tgl_awal,tgl_akhir,keterangan,id_kepemilikan,	id_opt,	last_update,(SELECT si_berkas_pegawai.nama_file from si_berkas_pegawai WHERE si_berkas_pegawai.id_pendukung=CONCAT('TB',si_tubel.aiu) LIMIT 1) as berkas, (SELECT si_pengguna.nama from si_pengguna WHERE si_pengguna.aiu=si_tubel.id_opt) as opt  from si_tubel WHERE 	id_kepemilikan='" & IDPEG & "' and jenis_data='Tubel' order by aiu asc", "tubel") Then

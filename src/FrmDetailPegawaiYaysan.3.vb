@@ -73,9 +73,16 @@ Partial Public Class FrmDetailPegawaiYaysan
         End If
     End Sub
 
+    ''' <summary>
+    ''' A right click on a record opens that row's own menu (KlikKananBaris).
+    ''' </summary>
+    Private Sub Grid_CellMouseDown(ByVal sender As Object, ByVal e As DataGridViewCellMouseEventArgs) Handles Pen_DgData.CellMouseDown, Gol_DgData.CellMouseDown, Jab_DgData.CellMouseDown, Dik_DgData.CellMouseDown, Tubel_DgData.CellMouseDown, DgBerkasPegawai.CellMouseDown, DgSerdos.CellMouseDown, DgaryaIlmiah.CellMouseDown
+        KlikKananBaris(sender, e)
+    End Sub
+
     Private Sub ProgresLogo_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles ProgresLogo.DoWork
-        ' Mono's X11 driver hangs when a worker thread touches controls: run on the form's.
-        If InvokeRequired Then Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf ProgresLogo_DoWork), sender, e) : Exit Sub
+        ' Mono's X11 driver hangs when a worker thread touches controls: run on the form's, once its window is made (Mono makes it anew at each ShowDialog).
+        If InvokeRequired OrElse Not IsHandleCreated Then Threading.SpinWait.SpinUntil(Function() IsHandleCreated) : Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf ProgresLogo_DoWork), sender, e) : Exit Sub
         Img.Cursor = Cursors.WaitCursor
 
         If Nama_File_Gambar = "" Then
@@ -101,7 +108,7 @@ Partial Public Class FrmDetailPegawaiYaysan
 
 
     Private Sub ProgresIstri_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles ProgresSuami_Istri.DoWork
-        If InvokeRequired Then Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf ProgresIstri_DoWork), sender, e) : Exit Sub
+        If InvokeRequired OrElse Not IsHandleCreated Then Threading.SpinWait.SpinUntil(Function() IsHandleCreated) : Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf ProgresIstri_DoWork), sender, e) : Exit Sub
 
         STLoad = 1
         GroupBox2.Cursor = Cursors.WaitCursor

@@ -63,8 +63,8 @@ Partial Public Class FrmDetailPegawaiYaysan
         DataPendidikan()
     End Sub
     Private Sub ProgresPendidikanPegawai_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles ProgresPendidikanPegawai.DoWork
-        ' Mono's X11 driver hangs when a worker thread touches controls: run on the form's.
-        If InvokeRequired Then Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf ProgresPendidikanPegawai_DoWork), sender, e) : Exit Sub
+        ' Mono's X11 driver hangs when a worker thread touches controls: run on the form's, once its window is made (Mono makes it anew at each ShowDialog).
+        If InvokeRequired OrElse Not IsHandleCreated Then Threading.SpinWait.SpinUntil(Function() IsHandleCreated) : Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf ProgresPendidikanPegawai_DoWork), sender, e) : Exit Sub
         Cursor = Cursors.WaitCursor
         Pen_DgData.Cursor = Cursors.WaitCursor
         Pen_DgData.Rows.Clear()

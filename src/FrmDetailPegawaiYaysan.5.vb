@@ -5,8 +5,8 @@ Partial Public Class FrmDetailPegawaiYaysan
     '========================GOLONGAN PEGAWAI=============================================== 
     '=======================================================================================
     Private Sub ProgressGolonganPegawai_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs) Handles ProgressGolonganPegawai.DoWork
-        ' Mono's X11 driver hangs when a worker thread touches controls: run on the form's.
-        If InvokeRequired Then Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf ProgressGolonganPegawai_DoWork), sender, e) : Exit Sub
+        ' Mono's X11 driver hangs when a worker thread touches controls: run on the form's, once its window is made (Mono makes it anew at each ShowDialog).
+        If InvokeRequired OrElse Not IsHandleCreated Then Threading.SpinWait.SpinUntil(Function() IsHandleCreated) : Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf ProgressGolonganPegawai_DoWork), sender, e) : Exit Sub
         Gol_DgData.Cursor = Cursors.WaitCursor
         Gol_DgData.Rows.Clear()
         If SqlDaAdapter("SELECT no_urut,(SELECT si_berkas_pegawai.nama_file from si_berkas_pegawai WHERE si_berkas_pegawai.id_pendukung=CONCAT('GL',si_golongan_pegawai.aiu) LIMIT 1) as berkas, (SELECT si_pengguna.nama from si_pengguna WHERE si_pengguna.aiu=si_golongan_pegawai.id_opt) as opt,aiu,golongan,tgl_sk , 	no_sk, 	masa_kerja_tahun , 	masa_kerja_bulan, 	tmt_golongan , 	tmt_bkn ,no_bkn, 	nama_penandatangan,id_kepemilikan,cpns , 	id_opt ,last_update FROM `si_golongan_pegawai` WHERE id_kepemilikan='" & IDPEG & "' order by no_urut asc", "gol") = True Then
@@ -174,7 +174,7 @@ Partial Public Class FrmDetailPegawaiYaysan
         ProgressJabatan.RunWorkerAsync()
     End Sub
     Private Sub ProgressJabatan_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs) Handles ProgressJabatan.DoWork
-        If InvokeRequired Then Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf ProgressJabatan_DoWork), sender, e) : Exit Sub
+        If InvokeRequired OrElse Not IsHandleCreated Then Threading.SpinWait.SpinUntil(Function() IsHandleCreated) : Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf ProgressJabatan_DoWork), sender, e) : Exit Sub
         Jab_DgData.Cursor = Cursors.WaitCursor
         Jab_DgData.Rows.Clear()
         If SqlDaAdapter("SELECT no_urut,(SELECT si_berkas_pegawai.nama_file from si_berkas_pegawai WHERE si_berkas_pegawai.id_pendukung=CONCAT('JB',si_jabatan_pegawai.aiu) LIMIT 1) as berkas, (SELECT si_pengguna.nama from si_pengguna WHERE si_pengguna.aiu=si_jabatan_pegawai.id_opt) as opt,aiu,jabatan,	tmt_jabatan,kum,tgl_sk,no_sk,	nama_penandatangan,	id_kepemilikan,id_opt,last_update FROM si_jabatan_pegawai WHERE 	id_kepemilikan='" & IDPEG & "' order by no_urut asc", "jab") = True Then

@@ -7,8 +7,8 @@ Partial Public Class FrmDetailPegawaiYaysan
     Inherits System.Windows.Forms.Form
 
     Private Sub ProgressDiklat_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles ProgressDiklat.DoWork
-        ' Mono's X11 driver hangs when a worker thread touches controls: run on the form's.
-        If InvokeRequired Then Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf ProgressDiklat_DoWork), sender, e) : Exit Sub
+        ' Mono's X11 driver hangs when a worker thread touches controls: run on the form's, once its window is made (Mono makes it anew at each ShowDialog).
+        If InvokeRequired OrElse Not IsHandleCreated Then Threading.SpinWait.SpinUntil(Function() IsHandleCreated) : Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf ProgressDiklat_DoWork), sender, e) : Exit Sub
 
         Dik_DgData.Cursor = Cursors.WaitCursor
         Dik_DgData.Rows.Clear()
@@ -186,7 +186,7 @@ Partial Public Class FrmDetailPegawaiYaysan
     End Sub
 
     Private Sub ProgresTubel_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles ProgresTubel.DoWork
-        If InvokeRequired Then Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf ProgresTubel_DoWork), sender, e) : Exit Sub
+        If InvokeRequired OrElse Not IsHandleCreated Then Threading.SpinWait.SpinUntil(Function() IsHandleCreated) : Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf ProgresTubel_DoWork), sender, e) : Exit Sub
         On Error Resume Next
         Tubel_DgData.Cursor = Cursors.WaitCursor
         Tubel_DgData.Rows.Clear()

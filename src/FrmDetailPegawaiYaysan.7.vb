@@ -44,8 +44,8 @@ Partial Public Class FrmDetailPegawaiYaysan
         End If
     End Sub
     Private Sub Serdos_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles Serdos.DoWork
-        ' Mono's X11 driver hangs when a worker thread touches controls: run on the form's.
-        If InvokeRequired Then Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf Serdos_DoWork), sender, e) : Exit Sub
+        ' Mono's X11 driver hangs when a worker thread touches controls: run on the form's, once its window is made (Mono makes it anew at each ShowDialog).
+        If InvokeRequired OrElse Not IsHandleCreated Then Threading.SpinWait.SpinUntil(Function() IsHandleCreated) : Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf Serdos_DoWork), sender, e) : Exit Sub
 
         If SqlDaAdapter("SELECT * FROM `si_serdos` WHERE `id_kepemilikan`='" & IDPEG & "' ORDER by aiu ASC", "NULL") = True Then
             DgSerdos.Rows.Clear()
@@ -204,7 +204,7 @@ Partial Public Class FrmDetailPegawaiYaysan
         End If
     End Sub
     Private Sub KaryaIlmiah_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles KaryaIlmiah.DoWork
-        If InvokeRequired Then Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf KaryaIlmiah_DoWork), sender, e) : Exit Sub
+        If InvokeRequired OrElse Not IsHandleCreated Then Threading.SpinWait.SpinUntil(Function() IsHandleCreated) : Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf KaryaIlmiah_DoWork), sender, e) : Exit Sub
 
         If SqlDaAdapter("SELECT * FROM tb_karya_ilmiah WHERE id_kepemilikan='" & IDPEG & "' ORDER by aiu ASC", "NULL") = True Then
             DgaryaIlmiah.Rows.Clear()

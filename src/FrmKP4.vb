@@ -94,6 +94,7 @@ Public Class FrmKP4
         txt_masker_bulan_kp4.Text = "00"
         txt_maskertam_thn_kp4.Text = "00"
         txt_maskertam_bln_kp4.Text = "00"
+        DgSUAMI_ISTRI.Rows.Clear()
     End Sub
     Private Sub btn_simpan_Click(sender As Object, e As EventArgs) Handles btn_simpan.Click
         If Konfirmasi("simpan") = True Then
@@ -123,6 +124,7 @@ Public Class FrmKP4
     Private Sub txt_hasil_kp4_TextChanged(sender As Object, e As EventArgs) Handles txt_pensiun_kp4.TextChanged, txt_hasil_kp4.TextChanged
         sender.text = ValueMoney(sender.text)
         SendKeys.Send("{END}")
+        sender.SelectionStart = Len(sender.text)
     End Sub
     Private Sub txt_maskersel_thn_kp4_TextChanged(sender As Object, e As EventArgs) Handles txt_maskersel_thn_kp4.TextChanged, txt_maskersel_bln_kp4.TextChanged
         If Len(sender.text) = 1 Then
@@ -178,5 +180,6 @@ Public Class FrmKP4
     Private Sub txt_gapok_kp4_TextChanged(sender As Object, e As EventArgs) Handles txt_gapok_kp4.TextChanged
         sender.text = ValueMoney(sender.text)
         SendKeys.Send("{END}")
+        sender.SelectionStart = Len(sender.text)
     End Sub
 End Class

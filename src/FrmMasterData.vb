@@ -95,9 +95,13 @@ Public Class FrmMasterData
     ''' Loads every row of the current query into the grid, exports it, then shows the page again.
     ''' </summary>
     Private Sub BtnExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnExport.Click
+        ' Every row is loaded and numbered from 1; the page shown before comes back afterwards.
+        Dim Awal As Integer = Start
+        Start = 0
         StExport = True
         AddrowPage()
         Export_Excel(DgPenjualan, Me.Text)
+        Start = Awal
         AddrowPage()
     End Sub
 

@@ -123,7 +123,7 @@ Public Class FrmPenngguna
                     MsgBox("Berhasil mengubah data pengguna !", MsgBoxStyle.Information, "Pesan")
                     If CmbHakAkses.Enabled = False Then
                         On Error Resume Next
-                        System.Diagnostics.Process.Start(Application.StartupPath & "\" & My.Application.Info.AssemblyName & ".exe")
+                        System.Diagnostics.Process.Start(Application.StartupPath & IO.Path.DirectorySeparatorChar & My.Application.Info.AssemblyName & ".exe")
                         End
                     Else
                         Me.Close()

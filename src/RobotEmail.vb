@@ -10,7 +10,10 @@ Public Class RobotEmail
 
     Private Sub RobotEmail_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = "Mailing List  | " & My.Application.Info.Title
-        IsMdiContainer = True : MailList.MdiParent = Me : MailList.Show()
+        Timer2.Enabled = True
+        ' MailList fills the window as a child control, not as an MDI child: Mono writes a maximized MDI
+        ' child's title into the parent's Text, which Timer2 would then turn round with it.
+        MailList.TopLevel = False : MailList.Dock = DockStyle.Fill : Controls.Add(MailList) : MailList.Show()
     End Sub
 
     ''' <summary>

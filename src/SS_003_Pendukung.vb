@@ -340,6 +340,18 @@ Module SS_003_Pendukung
     End Sub
 
     ''' <summary>
+    ''' Mono's DataGridView never opens a row's own ContextMenuStrip: a right click on a record
+    ''' picks its row and opens that row's menu.
+    ''' </summary>
+    Sub KlikKananBaris(ByVal sender As Object, ByVal e As DataGridViewCellMouseEventArgs)
+        Dim Grid As DataGridView = sender
+        If e.Button <> MouseButtons.Right OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse Grid.Rows(e.RowIndex).ContextMenuStrip Is Nothing Then Exit Sub
+        Grid.CurrentCell = Grid.Rows(e.RowIndex).Cells(e.ColumnIndex)
+        Grid.Rows(e.RowIndex).Selected = True
+        Grid.Rows(e.RowIndex).ContextMenuStrip.Show(Cursor.Position)
+    End Sub
+
+    ''' <summary>
     ''' On Error Resume Next covers CurrentRow being Nothing when the grid has no rows.
     ''' </summary>
     Sub DGSelect(ByVal DataG As DataGridView)

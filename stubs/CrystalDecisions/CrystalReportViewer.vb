@@ -66,13 +66,19 @@ Namespace CrystalDecisions.Windows.Forms
         End Sub
 
         Private Sub PrintPage(sender As Object, e As PrintPageEventArgs)
-            ' A line wider than the margins is printed smaller, so that no column is cut off (Mono draws text up to a fifth wider than it measures it).
+            ' The margins are in hundredths of an inch, but Mono's printing draws a unit to the point
+            ' (1/72 inch): they are taken into the drawing's own units.
+            Dim k = If(Type.GetType("Mono.Runtime") Is Nothing, 1.0F, 0.72F)
+            Dim area As New RectangleF(e.MarginBounds.Left * k, e.MarginBounds.Top * k, e.MarginBounds.Width * k, e.MarginBounds.Height * k)
+            ' A line wider than the margins is printed to a smaller scale, so that no column is cut off
+            ' (a smaller font would not do: Mono draws small fonts wider than it measures them).
             Dim widest = Lines.Select(Function(l) e.Graphics.MeasureString(l, Box.Font).Width).DefaultIfEmpty(0).Max()
-            Dim font = If(widest > e.MarginBounds.Width * 0.8, New Font(Box.Font.FontFamily, Box.Font.Size * e.MarginBounds.Width * 0.8 / widest), Box.Font)
-            Dim y As Single = e.MarginBounds.Top
-            Dim height = font.GetHeight(e.Graphics)
-            While NextLine < Lines.Length AndAlso y + height <= e.MarginBounds.Bottom
-                e.Graphics.DrawString(Lines(NextLine), font, Brushes.Black, e.MarginBounds.Left, y)
+            Dim scale = If(widest > area.Width, area.Width / widest, 1.0F)
+            e.Graphics.ScaleTransform(scale, scale)
+            Dim y As Single = area.Top / scale
+            Dim height = Box.Font.GetHeight(e.Graphics)
+            While NextLine < Lines.Length AndAlso y + height <= area.Bottom / scale
+                e.Graphics.DrawString(Lines(NextLine), Box.Font, Brushes.Black, area.Left / scale, y)
                 y += height
                 NextLine += 1
             End While

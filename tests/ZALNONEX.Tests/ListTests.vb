@@ -99,6 +99,31 @@ Public Class ListTests
     End Sub
 
     ''' <summary>
+    ''' 25 users named "Cari Uji n", the first three PENELITI.
+    ''' </summary>
+    Private Shared Sub CariUji()
+        Sql("delete from si_pengguna where nama like 'Cari Uji%'")
+        For i = 1 To 25
+            Sql("insert into si_pengguna (nama,hak_akses,username,password,status,tanggal_lahir) values ('Cari Uji " & i & "','" & If(i <= 3, "PENELITI", "ADMIN") & "','x','x','ACTIVE','1990-01-01')")
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Saving one's own account (Akun Saya) ends the program and starts it again; it runs in a child
+    ''' process, and the copy it starts (this test program) must show its login window.
+    ''' </summary>
+    <Fact>
+    Public Sub J5_AkunSayaDisimpanLaluProgramDimulaiLagi()
+        Dim folder = AppDomain.CurrentDomain.BaseDirectory, tanda = IO.Path.Combine(folder, "FrmLogin.txt")
+        IO.File.Delete(tanda)
+        Using p = Process.Start(New ProcessStartInfo("mono", String.Format("""{0}"" akun", IO.Path.Combine(folder, "ZALNONEX.Tests.exe"))) With {.UseShellExecute = False, .WorkingDirectory = folder})
+            Assert.True(p.WaitForExit(60000))
+        End Using
+        Ui.Run(Sub() Tunggu(Function() IO.File.Exists(tanda), 60))
+        Assert.Equal("FrmLogin", IO.File.ReadAllText(tanda))
+    End Sub
+
+    ''' <summary>
     ''' J5 search by name and by role, and J11 paging: the count follows the search, so 25 matches
     ''' make two pages of 20 and 5.
     ''' </summary>
@@ -106,10 +131,7 @@ Public Class ListTests
     Public Sub J5_J11_CariNamaDanHakAksesDenganHalaman()
         Dim halaman1, halaman2, peran As Integer, lebih As Integer, label As String = ""
         Ui.Run(Sub()
-                   Sql("delete from si_pengguna where nama like 'Cari Uji%'")
-                   For i = 1 To 25
-                       Sql("insert into si_pengguna (nama,hak_akses,username,password,status,tanggal_lahir) values ('Cari Uji " & i & "','" & If(i <= 3, "PENELITI", "ADMIN") & "','x','x','ACTIVE','1990-01-01')")
-                   Next
+                   CariUji()
                    Dim home = Beranda("SUPER USER")
                    BukaDaftar(Sub() home.BtnPengguna.PerformClick(),
                               Sub(m)
@@ -134,13 +156,18 @@ Public Class ListTests
     <Fact>
     Public Sub J11_ExportMenulisSemuaBarisKeExcel()
         Dim berkas = IO.Path.Combine(IO.Path.GetTempPath(), "pengguna-" & Guid.NewGuid().ToString("N") & ".xlsx")
+        Dim sesudah As String = ""
         Ui.Run(Sub()
+                   CariUji()
                    Dim home = Beranda("SUPER USER")
                    BukaDaftar(Sub() home.BtnPengguna.PerformClick(),
                               Sub(m)
+                                  CariDi(m, 0, "cari uji")
+                                  m.BtnBerikutnya.PerformClick()
                                   JawabFile(berkas)
                                   JawabPesan("OK")
                                   KlikKontrol(m.BtnExport)
+                                  sesudah = String.Join(",", Kolom(m, 0))
                               End Sub)
                End Sub)
         Dim isi As String
@@ -149,8 +176,10 @@ Public Class ListTests
         End Using
         IO.File.Delete(berkas)
         Assert.Contains("Nama Lengkap", isi)
-        Assert.Contains("Administrator", isi)
-        Assert.Contains("Uji SUPER USER", isi)
+        ' Every row of the search, numbered from 1 although page 2 was shown; that page comes back.
+        Dim nomor = Text.RegularExpressions.Regex.Matches(isi, "r=""A\d+""[^>]*>.*?<(?:\w+:)?t(?: [^>]*)?>([^<]*)<").Cast(Of Text.RegularExpressions.Match).Skip(1).Select(Function(x) x.Groups(1).Value)
+        Assert.Equal(Enumerable.Range(1, 25).Select(Function(i) i.ToString()), nomor)
+        Assert.Equal("21,22,23,24,25", sesudah)
     End Sub
 
     ''' <summary>

@@ -109,22 +109,33 @@ Public Class ReportTests
     <Fact>
     Public Sub J15_CetakMengirimBarisLaporanKePrinter()
         Dim folder = IO.Path.Combine(IO.File.ReadLines("/etc/passwd").First(Function(l) l.StartsWith(Environment.UserName & ":")).Split(":"c)(5), "PDF")
-        Dim mulai = DateTime.Now.AddSeconds(-1), teks = ""
-        Laporan(Function(h) h.LaporanKGBToolStripMenuItem, Sub(v)
-                                                               Saat(Function(f) f.GetType().Name = "DialogForm", Sub(f) Klik(f, "OK"))
-                                                               Tekan(Cari(Of TextBox)(v).First(), Keys.Control Or Keys.P)
-                                                           End Sub)
+        Dim mulai = DateTime.Now.AddSeconds(-1), teks = "", kotak = ""
+        Laporan(Function(h) h.LaporanPangkatToolStripMenuItem, Sub(v)
+                                                                   Saat(Function(f) f.GetType().Name = "DialogForm", Sub(f) Klik(f, "OK"))
+                                                                   Tekan(Cari(Of TextBox)(v).First(), Keys.Control Or Keys.P)
+                                                               End Sub)
+        Dim pdftotext = Function(cara As String, pdf As String)
+                            Using p = Process.Start(New ProcessStartInfo("pdftotext", cara & " """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                                Return p.StandardOutput.ReadToEnd()
+                            End Using
+                        End Function
         For i = 1 To 120
             For Each pdf In If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder, "*.pdf"), {}).Where(Function(x) IO.File.GetLastWriteTime(x) >= mulai)
-                Using p = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-                    teks &= p.StandardOutput.ReadToEnd()
-                End Using
+                teks &= pdftotext("-layout", pdf)
+                kotak &= pdftotext("-bbox", pdf)
             Next
             If teks.Contains("Lap Aktif") Then Exit For
             Threading.Thread.Sleep(500)
         Next
-        Assert.Matches("LAPORAN KENAIKAN GAJI BERKALA TAHUN 2041 +\| TMT KGB +\| Uji SUPER USER +\| SIMPEG KEU IXVITOR-I +\| \w{3}, \d\d \w{3} \d{4} \d\d:\d\d", teks)
-        Assert.Matches("Lap Aktif +\| 1971 +\| Kantor Pusat +\| 0812 +\| 01 Mar 2041", teks)
+        Assert.Matches("LAPORAN KENAIKAN PANGKAT TAHUN 2041 +\| TMT Pangkat +\| Uji SUPER USER +\| SIMPEG KEU IXVITOR-I +\| \w{3}, \d\d \w{3} \d{4} \d\d:\d\d", teks)
+        Assert.Matches("Lap Aktif +\| 1971 +\| Kantor Pusat +\| 0812 +\| 01 Apr 2041", teks)
+        ' Every word lies between the margins (one inch, 72 points, on each side of the page).
+        Dim angka = Function(x As String) Double.Parse(x, Globalization.CultureInfo.InvariantCulture)
+        Dim lebar = angka(Text.RegularExpressions.Regex.Match(kotak, "<page width=""([\d.]+)""").Groups(1).Value)
+        For Each kata As Text.RegularExpressions.Match In Text.RegularExpressions.Regex.Matches(kotak, "xMin=""([\d.]+)"".*?xMax=""([\d.]+)""")
+            Assert.InRange(angka(kata.Groups(1).Value), 71, lebar - 71)
+            Assert.InRange(angka(kata.Groups(2).Value), 71, lebar - 71)
+        Next
     End Sub
 
     <Fact>

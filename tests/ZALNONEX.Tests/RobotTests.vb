@@ -17,6 +17,8 @@ Public Class RobotTests
                    HapusRegistry()
                    SetValueRegdit("Lavel_Login", "ADMIN")
                    SaatForm("RobotEmail", Sub(f)
+                                              Dim judul = f.Text
+                                              Tunggu(Function() f.Text <> judul AndAlso f.Text.Length = judul.Length AndAlso (judul & judul).Contains(f.Text))
                                               Dim robot = Bawaan(Of MailList)()
                                               Tunggu(Function() robot.RichTextBox1.Text.Contains("Robot Uji C"), 60)
                                               log = robot.RichTextBox1.Text

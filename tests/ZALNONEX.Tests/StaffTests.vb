@@ -70,7 +70,14 @@ Public Class StaffTests
                    BukaDaftar(Sub() KlikKontrol(home.PictureBox1), Sub(md)
                                                 Pilih(md.DgPenjualan, "Staf Uji Struktural")
                                                 SaatForm("FrmPegawai", Sub(x)
+                                                                           Tunggu(Function() DirectCast(x, FrmPegawai).Img.Image IsNot Nothing AndAlso DirectCast(x, FrmPegawai).Img.Image.Size = New Drawing.Bitmap(foto).Size)
+                                                                           x.Close()
+                                                                       End Sub)
+                                                KlikKontrol(md.BtnUbah)
+                                                Pilih(md.DgPenjualan, "Staf Uji Struktural")
+                                                SaatForm("FrmPegawai", Sub(x)
                                                                            Dim f = DirectCast(x, FrmPegawai)
+                                                                           Tunggu(Function() f.Img.Image IsNot Nothing AndAlso f.Img.Image.Size = New Drawing.Bitmap(foto).Size)
                                                                            f.TxtAlamat.Text = "Jl. Uji 1"
                                                                            Simpan(f.Button1)
                                                                        End Sub)
@@ -93,13 +100,33 @@ Public Class StaffTests
                                                                        Dim f = DirectCast(x, FrmKP4)
                                                                        Assert.Equal("Universitas Uji", f.txt_unit_kp4.Text)
                                                                        f.txt_status_peg_kp4.Text = "Dosen DPK"
+                                                                       f.TxtNama.Text = "Istri Uji KP4"
+                                                                       f.btn_add_kp4.PerformClick()
+                                                                       Ketik(f.txt_hasil_kp4, "2750000")
                                                                        Simpan(f.btn_simpan)
+                                                                   End Sub)
+                                                md.KP4ToolStripMenuItem.PerformClick()
+                                                SaatForm("FrmKP4", Sub(x)
+                                                                       Assert.Equal(0, DirectCast(x, FrmKP4).DgSUAMI_ISTRI.Rows.Count)
+                                                                       x.Close()
                                                                    End Sub)
                                                 md.KP4ToolStripMenuItem.PerformClick()
                                             End Sub)
                    BukaDaftar(Sub() KlikKontrol(home.PictureBox6), Sub(md) Assert.Equal("KOREKSI", Pilih(md.DgPenjualan, "Staf Uji DPK", 2).Cells(7).Value))
                    Assert.Contains("Proses pindah home base DPK telah dilakukan dengan baik !", Pesan)
+                   Assert.Equal("2750000 Istri Uji KP4", Nilai("select concat(penghasilan,' ',nama_keluarga) from si_kp4 join si_kp4_detail on id_relasi=si_kp4.aiu where id_peg=(select aiu from si_pegawai where nama_lengakap='Staf Uji DPK')"))
                End Sub, 180)
+    End Sub
+
+    ''' <summary>
+    ''' Types teks into the box a key at a time, as the keyboard does: each character goes in at the
+    ''' caret.
+    ''' </summary>
+    Private Shared Sub Ketik(ByVal t As TextBox, ByVal teks As String)
+        t.SelectAll()
+        For Each c In teks
+            t.SelectedText = c
+        Next
     End Sub
 
     ''' <summary>
@@ -124,9 +151,15 @@ Public Class StaffTests
     End Function
 
     ''' <summary>
-    ''' Clicks an item of the row's own context menu (Ubah Data, Hapus Data, Lihat Berkas).
+    ''' Right-clicks the row, which must pick it and open its own context menu, then clicks the
+    ''' menu's item (Ubah Data, Hapus Data, Lihat Berkas).
     ''' </summary>
     Private Shared Sub MenuBaris(ByVal r As DataGridViewRow, ByVal item As String)
+        r.DataGridView.ClearSelection()
+        GetType(DataGridView).GetMethod("OnCellMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(r.DataGridView, New Object() {New DataGridViewCellMouseEventArgs(1, r.Index, 5, 5, New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0))})
+        Assert.True(r.ContextMenuStrip.Visible)
+        Assert.True(r.Selected)
+        r.ContextMenuStrip.Close()
         r.ContextMenuStrip.Items.Cast(Of ToolStripItem).First(Function(i) i.Text = item).PerformClick()
     End Sub
 
@@ -261,6 +294,17 @@ Public Class StaffTests
     End Sub
 
     ''' <summary>
+    ''' The first opening of a detail window: it shows the photo and its tabs load, then it closes
+    ''' (the test's second opening must show them again).
+    ''' </summary>
+    Private Shared Sub Dibuka(ByVal form As String, ByVal foto As String)
+        SaatForm(form, Sub(f)
+                           Tunggu(Function() Tenang(f) AndAlso K(Of PictureBox)(f, "Img").Image IsNot Nothing AndAlso K(Of PictureBox)(f, "Img").Image.Size = New Drawing.Bitmap(foto).Size)
+                           f.Close()
+                       End Sub)
+    End Sub
+
+    ''' <summary>
     ''' One tab of a detail form: saves a row with isian = nilai (shown in the grid's column kolom) and
     ''' ubahan NO-1, edits ubahan to NO-2 (column kolomUbah) through the row's Ubah Data, then deletes
     ''' the row through its Hapus Data. wajib are other required fields.
@@ -288,6 +332,8 @@ Public Class StaffTests
                    Dim foto = PegawaiDetail("STRUKTURAL", "Staf Uji Detail")
                    Dim home = Beranda("SUPER USER")
                    BukaDaftar(Sub() KlikKontrol(home.PictureBox1), Sub(md)
+                                                Dibuka("FrmDetailPegawai", foto)
+                                                Rinci(md, "Staf Uji Detail")
                                                 SaatForm("FrmDetailPegawai", Sub(f)
                                                                                  Riwayat(f, foto)
                                                                                  f.Close()
@@ -303,6 +349,8 @@ Public Class StaffTests
                    Dim foto = PegawaiDetail("YAYASAN", "Staf Uji Detail Yayasan")
                    Dim home = Beranda("SUPER USER")
                    BukaDaftar(Sub() KlikKontrol(home.PictureBox3), Sub(md)
+                                                Dibuka("FrmDetailPegawaiYaysan", foto)
+                                                Rinci(md, "Staf Uji Detail Yayasan")
                                                 SaatForm("FrmDetailPegawaiYaysan", Sub(f)
                                                                                        Riwayat(f, foto)
                                                                                        Tab(f, "TxtBidangIlmuSerdos", "Hukum", "TxtNoSertifikatSerdos", "BtnSerdos", "DgSerdos", 3, 1)
