@@ -206,7 +206,6 @@ Partial Class FrmMasterData
         Me.DgPenjualan.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
         Me.DgPenjualan.BackgroundColor = System.Drawing.Color.WhiteSmoke
         Me.DgPenjualan.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DgPenjualan.ContextMenuStrip = Me.ContextMenuStrip1
         Me.DgPenjualan.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DgPenjualan.Location = New System.Drawing.Point(0, 40)
         Me.DgPenjualan.MultiSelect = False

@@ -92,10 +92,10 @@ Public Class FrmMasterData
     End Sub
 
     ''' <summary>
-    ''' Loads every row of the current query into the grid, exports it, then shows the page again.
+    ''' Loads every row of the current query into the grid, numbered from 1, exports it, then shows
+    ''' the page that was shown before.
     ''' </summary>
     Private Sub BtnExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnExport.Click
-        ' Every row is loaded and numbered from 1; the page shown before comes back afterwards.
         Dim Awal As Integer = Start
         Start = 0
         StExport = True
@@ -242,13 +242,10 @@ Public Class FrmMasterData
     End Sub
 
     ''' <summary>
-    ''' A right click picks the row under the mouse before the row's context menu opens.
+    ''' A right click on a row picks it and opens the row's own menu (KlikKananBaris).
     ''' </summary>
     Private Sub DgPenjualan_CellMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DgPenjualan.CellMouseDown
-        If e.Button = MouseButtons.Right AndAlso e.RowIndex >= 0 Then
-            DgPenjualan.CurrentCell = DgPenjualan.Rows(e.RowIndex).Cells(e.ColumnIndex)
-            DgPenjualan.Rows(e.RowIndex).Selected = True
-        End If
+        KlikKananBaris(sender, e)
     End Sub
 
     Private Sub FrmMasterData_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
