@@ -241,7 +241,7 @@ Partial Public Class FrmDetailPegawaiYaysan
         If Tubel_DgData.CurrentRow.Cells(7).Value = "" Then
             MsgBox("Berkas belum diupload !", MsgBoxStyle.Information, "Pesan")
         Else
-            FrmViewBerkas.Tampilkan(Tubel_DgData.CurrentRow.Cells(7).Value, Tubel_DgData.CurrentRow.Cells(9).Value)
+            FrmViewBerkas.Tampilkan(Tubel_DgData.CurrentRow.Cells(7).Value, Tubel_DgData.CurrentRow.Cells(12).Value)
 
         End If
 

@@ -30,8 +30,8 @@ Public Class FrmKP4
                         txt_fungsional_kp4.Text = DtTable.Rows(0)("fungsional").ToString
                         txt_gol_kp4.Text = DtTable.Rows(0)("pangkat_gol").ToString
                         txt_unit_kp4.Text = DtTable.Rows(0)("unit_kerja").ToString
-                        txt_masker_tahun_kp4.Text = DtTable.Rows(0)("masa_kerja_tambahan_tahun").ToString
-                        txt_masker_bulan_kp4.Text = DtTable.Rows(0)("masa_kerja_tambahan_bulan").ToString
+                        txt_maskertam_thn_kp4.Text = DtTable.Rows(0)("masa_kerja_tambahan_tahun").ToString
+                        txt_maskertam_bln_kp4.Text = DtTable.Rows(0)("masa_kerja_tambahan_bulan").ToString
                         txt_pekerjaan_lain_kp4.Text = DtTable.Rows(0)("pekerjaan_lain").ToString
                         txt_hasil_kp4.Text = DtTable.Rows(0)("penghasilan").ToString
                         txt_pensiun_kp4.Text = DtTable.Rows(0)("pensiun").ToString

@@ -106,11 +106,16 @@ Public Class StaffTests
                                                                        Simpan(f.btn_simpan)
                                                                    End Sub)
                                                 md.KP4ToolStripMenuItem.PerformClick()
+                                                ' An approved KP4 prefills the next one, each service time in its own boxes.
+                                                Sql("insert into si_kp4 (id_peg,tgl_entry,last_update,status,id_opt,masa_kerja_awal_tahun,masa_kerja_awal_bulan,masa_kerja_tambahan_tahun,masa_kerja_tambahan_bulan) select aiu,'2026-12-01','2026-12-01','DISETUJUI',0,'18','04','02','03' from si_pegawai where nama_lengakap='Staf Uji DPK'")
                                                 SaatForm("FrmKP4", Sub(x)
-                                                                       Assert.Equal(0, DirectCast(x, FrmKP4).DgSUAMI_ISTRI.Rows.Count)
+                                                                       Dim f = DirectCast(x, FrmKP4)
+                                                                       Assert.Equal(0, f.DgSUAMI_ISTRI.Rows.Count)
+                                                                       Assert.Equal("00/00 02/03", f.txt_masker_tahun_kp4.Text & "/" & f.txt_masker_bulan_kp4.Text & " " & f.txt_maskertam_thn_kp4.Text & "/" & f.txt_maskertam_bln_kp4.Text)
                                                                        x.Close()
                                                                    End Sub)
                                                 md.KP4ToolStripMenuItem.PerformClick()
+                                                Sql("delete from si_kp4 where status='DISETUJUI' and masa_kerja_awal_tahun='18'")
                                             End Sub)
                    BukaDaftar(Sub() KlikKontrol(home.PictureBox6), Sub(md) Assert.Equal("KOREKSI", Pilih(md.DgPenjualan, "Staf Uji DPK", 2).Cells(7).Value))
                    Assert.Contains("Proses pindah home base DPK telah dilakukan dengan baik !", Pesan)
@@ -305,6 +310,33 @@ Public Class StaffTests
     End Sub
 
     ''' <summary>
+    ''' The Yayasan Tubel tab's Lihat Berkas: its viewer's title names the row's file and last update
+    ''' (this grid also holds panitia, jenjang and bidang).
+    ''' </summary>
+    Private Shared Sub TubelDilihat(ByVal f As Form)
+        K(Of Control)(f, "jenjang").Text = "S3"
+        K(Of Control)(f, "Tubel_NoSK").Text = "NO-TB"
+        Simpan(K(Of Button)(f, "Tubel_Save"))
+        SaatForm("FrmBerkas_Pegwai", Sub(s)
+                                         JawabFile(IO.Path.Combine(IO.Path.GetTempPath(), "berkas_uji.pdf"))
+                                         KlikKontrol(K(Of PictureBox)(s, "PictureBox1"))
+                                         Simpan(Nothing)
+                                         JawabPesan("OK")
+                                         K(Of Button)(s, "Button1").PerformClick()
+                                     End Sub)
+        MenuBaris(Baris(K(Of DataGridView)(f, "Tubel_DgData"), "NO-TB", 2), "Upload Berkas")
+        Dim g = K(Of DataGridView)(f, "Tubel_DgData"), dilihat As String = ""
+        Tunggu(Function() g.Rows.Cast(Of DataGridViewRow).Any(Function(x) CStr(x.Cells(7).Value) <> "") AndAlso Tenang(f))
+        Dim b = Baris(g, "NO-TB", 2)
+        SaatForm("FrmViewBerkas", Sub(s)
+                                      dilihat = s.Text
+                                      s.Close()
+                                  End Sub)
+        MenuBaris(b, "Lihat Berkas")
+        Assert.Equal(CStr(b.Cells(7).Value) & ", last update : " & CStr(b.Cells(12).Value), dilihat)
+    End Sub
+
+    ''' <summary>
     ''' One tab of a detail form: saves a row with isian = nilai (shown in the grid's column kolom) and
     ''' ubahan NO-1, edits ubahan to NO-2 (column kolomUbah) through the row's Ubah Data, then deletes
     ''' the row through its Hapus Data. wajib are other required fields.
@@ -355,6 +387,7 @@ Public Class StaffTests
                                                                                        Riwayat(f, foto)
                                                                                        Tab(f, "TxtBidangIlmuSerdos", "Hukum", "TxtNoSertifikatSerdos", "BtnSerdos", "DgSerdos", 3, 1)
                                                                                        Tab(f, "TxtNamaJurnal", "Jurnal Uji", "TxtJudulArtikel", "Button5", "DgaryaIlmiah", 3, 4)
+                                                                                       TubelDilihat(f)
                                                                                        f.Close()
                                                                                    End Sub)
                                                 Rinci(md, "Staf Uji Detail Yayasan")
