@@ -39,6 +39,25 @@ Public Class ReportTests
     End Function
 
     ''' <summary>
+    ''' As KEUANGAN, opens the list behind menu, picks nama's request and returns the lines its
+    ''' Print Out shows in the viewer.
+    ''' </summary>
+    Private Shared Function PrintOut(ByVal menu As Func(Of FrmHome, ToolStripMenuItem), ByVal nama As String) As String()
+        Dim baris As String() = Nothing
+        Dim home = Beranda("KEUANGAN")
+        BukaDaftar(Sub() menu(home).PerformClick(),
+                   Sub(m)
+                       Pilih(m.DgPenjualan, nama, 2)
+                       SaatForm("FrmReportViewer", Sub(v)
+                                                       baris = Cari(Of TextBox)(v).First().Lines
+                                                       v.Close()
+                                                   End Sub)
+                       m.PrintOutToolStripMenuItem.PerformClick()
+                   End Sub)
+        Return baris
+    End Function
+
+    ''' <summary>
     ''' A key press as the focused control hands it on (the menu shortcuts are found this way).
     ''' </summary>
     Private Shared Sub Tekan(ByVal c As Control, ByVal tombol As Keys)
@@ -147,16 +166,7 @@ Public Class ReportTests
                    Sql("delete from si_kp4 where unit_kerja='Unit Lap'")
                    Sql("insert into si_kp4 (id_peg,unit_kerja,gapok,masa_kerja_awal_tahun,masa_kerja_awal_bulan,masa_kerja_tambahan_tahun,masa_kerja_tambahan_bulan,status,tgl_entry,last_update) select aiu,'Unit Lap',2500000,'10','08','2','06','PROSES',now(),now() from si_pegawai where nama_lengakap='Lap KP4'")
                    Sql("insert into si_kp4_detail (id_relasi,nama_keluarga,status_kel) select aiu,'Istri Lap','ISTRI' from si_kp4 where unit_kerja='Unit Lap' union all select aiu,'Anak Lap','Anak Kandung' from si_kp4 where unit_kerja='Unit Lap'")
-                   Dim home = Beranda("KEUANGAN")
-                   BukaDaftar(Sub() home.KP4ToolStripMenuItem.PerformClick(),
-                                        Sub(m)
-                                            Pilih(m.DgPenjualan, "Lap KP4", 2)
-                                            SaatForm("FrmReportViewer", Sub(v)
-                                                                            baris = Cari(Of TextBox)(v).First().Lines
-                                                                            v.Close()
-                                                                        End Sub)
-                                            m.PrintOutToolStripMenuItem.PerformClick()
-                                        End Sub)
+                   baris = PrintOut(Function(h) h.KP4ToolStripMenuItem, "Lap KP4")
                End Sub)
         Dim sel = baris.Select(Function(b) b.Split("|"c).Select(Function(c) c.Trim()).ToArray()).ToArray()
         Assert.Equal({"1980", "Lap KP4", "Makassar/ 02 Jan 1980"}, sel(1).Take(3))
@@ -174,16 +184,7 @@ Public Class ReportTests
                    Sql("insert into si_pegawai (jenis,nip,nama_lengakap,st_peg,golongan_aktif) values ('STRUKTURAL','1981','Lap KGB','True','III.a')")
                    Sql("delete from si_gaji_berkala where unit_kerja='Unit Lap KGB'")
                    Sql("insert into si_gaji_berkala (id_peg,gaji_pokok_lama,gaji_pokok,jenis_gapok,no,prihal,unit_kerja,akhir_tgl,tgl_entry,last_update,staus) select aiu,2511000,2612000,'III.a.4','SK-9','Gaji berkala','Unit Lap KGB','2028-04-01',now(),now(),'PROSES' from si_pegawai where nama_lengakap='Lap KGB'")
-                   Dim home = Beranda("KEUANGAN")
-                   BukaDaftar(Sub() home.GajiBerkalaToolStripMenuItem.PerformClick(),
-                                        Sub(m)
-                                            Pilih(m.DgPenjualan, "Lap KGB", 2)
-                                            SaatForm("FrmReportViewer", Sub(v)
-                                                                            teks = Cari(Of TextBox)(v).First().Text
-                                                                            v.Close()
-                                                                        End Sub)
-                                            m.PrintOutToolStripMenuItem.PerformClick()
-                                        End Sub)
+                   teks = String.Join(vbLf, PrintOut(Function(h) h.GajiBerkalaToolStripMenuItem, "Lap KGB"))
                End Sub)
         For Each isi In {"SK-9", "Lap KGB", "1981", "III.a", "Unit Lap KGB", "2,511,000", "Dua Juta Lima Ratus Sebelas Ribu Rupiah", "2,612,000", "Dua Juta Enam Ratus Dua Belas Ribu Rupiah", "III.a.4", "01 April 2028", "PROSES"}
             Assert.Contains(isi, teks)
