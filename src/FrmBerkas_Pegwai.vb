@@ -63,7 +63,7 @@ Public Class FrmBerkas_Pegwai
             Exit Sub
         End If
         If Me.Tag = True Then
-            If Konfirmasi("simpan") = True Then
+            If StAksi = False AndAlso Konfirmasi("simpan") = True Then
                 If ExecuteNonQuery("insert into si_berkas_pegawai (judul_file,nama_file,	tanggal_entry,id_kepemilikan,id_pendukung,id_opt,last_update) values ('" & KarakterInjection(TxtNamaLengkap.Text) & "','" & KarakterInjection(Nama_FileUplaod) & "','" & ReplaceTangganentry(Tanggal_Server) & "','" & KarakterInjection(ID1) & "','" & KarakterInjection(ID2) & "','" & ID_User & "','" & ReplaceTangganentry(Tanggal_Server) & "')") = True Then
                     MsgBox("Berkas pegawai dengan judul  : " & TxtNamaLengkap.Text & ", berhasil ditambahkan!", vbInformation, "Pesan")
                     StAksi = True
@@ -80,9 +80,9 @@ Public Class FrmBerkas_Pegwai
         End If
 
 
-        ' TextBox1.Tag is only set after a PDF is picked, so the upload runs only then; otherwise
-        ' the form closes only if the database write succeeded.
-        If TextBox1.Tag <> "" Then
+        ' TextBox1.Tag is only set after a PDF is picked, so the upload runs only then and only
+        ' after the database write succeeded; otherwise the form closes only if that write succeeded.
+        If StAksi = True AndAlso TextBox1.Tag <> "" Then
             If ProgresUploadLogo.IsBusy Then ProgresUploadLogo.CancelAsync()
             ProgresUploadLogo.WorkerReportsProgress = True
             ProgresUploadLogo.RunWorkerAsync()
