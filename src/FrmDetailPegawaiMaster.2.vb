@@ -96,9 +96,13 @@ Partial Public Class FrmDetailPegawaiMaster
 
                 If ProgresLogo.IsBusy = True Then
                     ProgresLogo.CancelAsync()
+                    Do While ProgresLogo.IsBusy
+                        Application.DoEvents()
+                    Loop
                 End If
 
                 ProgresLogo.WorkerReportsProgress = True
+                Img.Cursor = Cursors.WaitCursor
                 ProgresLogo.RunWorkerAsync()
 
                 Img.Select()
@@ -250,19 +254,27 @@ Partial Public Class FrmDetailPegawaiMaster
     Private Sub ProgresLogo_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles ProgresLogo.DoWork
         ' Mono's X11 driver hangs when a worker thread touches controls: run on the form's, once its window is made (Mono makes it anew at each ShowDialog).
         If InvokeRequired OrElse Not IsHandleCreated Then Threading.SpinWait.SpinUntil(Function() IsHandleCreated) : Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf ProgresLogo_DoWork), sender, e) : Exit Sub
-        Img.Cursor = Cursors.WaitCursor
         If Nama_File_Gambar = "" Then
-            Hapus_Gambar(Img)
+            e.Result = Nothing
         Else
-            ' If the download or the image decode fails, the rest is skipped and Img stays as
-            ' Bersih left it, which is empty.
+            ' If the download or the image decode fails, the rest is skipped and no image is
+            ' handed on, so the photo is cleared when the worker completes.
             On Error Resume Next
             Dim fleXcel As String = Domain & "file_apps/" & Nama_File_Gambar
             Dim webClient As System.Net.WebClient = New System.Net.WebClient
             Dim imageBte As Byte() = webClient.DownloadData(fleXcel)
+            webClient.Dispose()
             Dim ms As IO.MemoryStream = New MemoryStream(imageBte)
-            Img.Image = New Bitmap(ms)
+            e.Result = New Bitmap(ms)
+        End If
+    End Sub
+
+    Private Sub ProgresLogo_Selesai(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles ProgresLogo.RunWorkerCompleted
+        If e.Error Is Nothing AndAlso e.Result IsNot Nothing Then
+            Img.Image = CType(e.Result, Image)
             Img.SizeMode = PictureBoxSizeMode.StretchImage
+        Else
+            Hapus_Gambar(Img)
         End If
         Img.Cursor = Cursors.Default
     End Sub
