@@ -190,7 +190,7 @@ Partial Public Class FrmDetailPegawaiMaster
             Gol_Tanggal_BKN.Value = CDate(DtTable.Rows(0).Item("tmt_bkn").ToString)
             Gol_TMT_Golongan.Value = CDate(DtTable.Rows(0).Item("tmt_golongan").ToString)
         End If
-        Gol_DgData.Cursor = Cursors.Default
+        Gol_Golongan.Cursor = Cursors.Default
         Gol_Save.Tag = False
         Gol_Save.Text = "Ubah"
 
@@ -259,6 +259,7 @@ Partial Public Class FrmDetailPegawaiMaster
             STLoad = 1
 
             If ProgressGolonganPegawai.IsBusy Then ProgressGolonganPegawai.CancelAsync()
+            Do While ProgressGolonganPegawai.IsBusy : Application.DoEvents() : Loop
 
             ProgressGolonganPegawai.WorkerReportsProgress = True
             ProgressGolonganPegawai.RunWorkerAsync()
