@@ -206,7 +206,7 @@ Partial Public Class FrmDetailPegawaiYaysan
             Gol_Tanggal_BKN.Value = CDate(DtTable.Rows(0)("tmt_bkn").ToString)
             Gol_TMT_Golongan.Value = CDate(DtTable.Rows(0)("tmt_golongan").ToString)
         End If
-        Gol_DgData.Cursor = Cursors.Default
+        Gol_Golongan.Cursor = Cursors.Default
         Gol_Save.Tag = False
         Gol_Save.Text = "Ubah"
     End Sub
