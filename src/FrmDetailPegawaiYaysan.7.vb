@@ -84,6 +84,7 @@ Partial Public Class FrmDetailPegawaiYaysan
     '==========karya=iliah====================
     Sub ClearDataIlmia()
         Me.CmbTipeData.Items.Clear()
+        Me.CmbJenisData.SelectedIndex = -1
         Me.CmbJenisData.SelectedIndex = 0
         Me.TxtNamaJurnal.Clear()
         Me.TxtJudulArtikel.Clear()
