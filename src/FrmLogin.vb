@@ -7,10 +7,10 @@ Public Class FrmLogin
 
     Private Sub LoginAdmin()
         LG = 3
-        If SqlDaAdapter("select (SELECT versi_aplikasi FROM `tb_pengaturan` LIMIT 1) as versi, (SELECT `url_aplikasi` FROM `tb_pengaturan` LIMIT 1) as url_app,now() as tgl, aiu,status,password,hak_akses,nama,pesan from si_pengguna where username='" & KarakterInjection(ss.Encrypt(UsernameTextBox.Text)) & "' and password='" & KarakterInjection(ss.Encrypt(PasswordTextBox.Text)) & "' limit 1", "login") = True Then
+        If SqlDaAdapter("select (SELECT versi_aplikasi FROM `tb_pengaturan` LIMIT 1) as versi, (SELECT `url_aplikasi` FROM `tb_pengaturan` LIMIT 1) as url_app,now() as tgl, aiu,status,password,hak_akses,nama,pesan from si_pengguna where username='" & KarakterInjection(ss.Encrypt(CStr(Me.Invoke(New Func(Of String)(Function() UsernameTextBox.Text))))) & "' and password='" & KarakterInjection(ss.Encrypt(CStr(Me.Invoke(New Func(Of String)(Function() PasswordTextBox.Text))))) & "' limit 1", "login") = True Then
             If DtTable.Rows.Count <> 0 Then
                 If UCase(DtTable.Rows(0)("status")) = "NONACTIVE" Then
-                    MsgBox("Sorry,your account is Nonactive, please contact admin !" & vbNewLine & DtTable.Rows(0)("pesan").ToString, MsgBoxStyle.Exclamation, "Nonaktif")
+                    Me.Invoke(New MethodInvoker(Sub() MsgBox("Sorry,your account is Nonactive, please contact admin !" & vbNewLine & DtTable.Rows(0)("pesan").ToString, MsgBoxStyle.Exclamation, "Nonaktif")))
                     LG = 2
                     Exit Sub
                 End If
@@ -21,7 +21,7 @@ Public Class FrmLogin
                     HakAkses = DtTable.Rows(0)("hak_akses").ToString
                     NamaUser = DtTable.Rows(0)("nama").ToString
                     If DtTable.Rows(0)("pesan").ToString <> "" Then
-                        MsgBox(DtTable.Rows(0)("pesan").ToString, MsgBoxStyle.Information, "Pesan")
+                        Me.Invoke(New MethodInvoker(Sub() MsgBox(DtTable.Rows(0)("pesan").ToString, MsgBoxStyle.Information, "Pesan")))
                     End If
                     Tanggal_Server = CDate(DtTable.Rows(0)("tgl").ToString)
                     Login_time = ReplaceTangganentry(Tanggal_Server)
@@ -35,7 +35,7 @@ Public Class FrmLogin
                     LG = 1
                 End If
             Else
-                MsgBox("Username dan password anda salah !", MsgBoxStyle.Critical, "Peringatan")
+                Me.Invoke(New MethodInvoker(Sub() MsgBox("Username dan password anda salah !", MsgBoxStyle.Critical, "Peringatan")))
                 LG = 2
             End If
         Else
@@ -44,10 +44,10 @@ Public Class FrmLogin
     End Sub
     Private Sub LoginDosen()
         LG = 3
-        If SqlDaAdapter("SELECT jenis,(SELECT versi_aplikasi FROM `tb_pengaturan` LIMIT 1) as versi, (SELECT `url_aplikasi` FROM `tb_pengaturan` LIMIT 1) as url_app, 	nama_lengakap as nama,st_peg,password,aiu,ket_nonaktif ,now() as tgl,(SELECT si_pengguna.nama from si_pengguna WHERE si_pengguna.aiu=si_pegawai.id_opt) as opt FROM `si_pegawai` where username='" & KarakterInjection(UsernameTextBox.Text) & "' and password='" & KarakterInjection(PasswordTextBox.Text) & "' limit 1", "login") = True Then
+        If SqlDaAdapter("SELECT jenis,(SELECT versi_aplikasi FROM `tb_pengaturan` LIMIT 1) as versi, (SELECT `url_aplikasi` FROM `tb_pengaturan` LIMIT 1) as url_app, 	nama_lengakap as nama,st_peg,password,aiu,ket_nonaktif ,now() as tgl,(SELECT si_pengguna.nama from si_pengguna WHERE si_pengguna.aiu=si_pegawai.id_opt) as opt FROM `si_pegawai` where username='" & KarakterInjection(CStr(Me.Invoke(New Func(Of String)(Function() UsernameTextBox.Text)))) & "' and password='" & KarakterInjection(CStr(Me.Invoke(New Func(Of String)(Function() PasswordTextBox.Text)))) & "' limit 1", "login") = True Then
             If DtTable.Rows.Count <> 0 Then
                 If UCase(DtTable.Rows(0)("st_peg")) = "FALSE" Then
-                    MsgBox("Sorry,your account is Nonactive, please contact admin !" & vbNewLine & DtTable.Rows(0)("ket_nonaktif").ToString, MsgBoxStyle.Exclamation, "Nonaktif")
+                    Me.Invoke(New MethodInvoker(Sub() MsgBox("Sorry,your account is Nonactive, please contact admin !" & vbNewLine & DtTable.Rows(0)("ket_nonaktif").ToString, MsgBoxStyle.Exclamation, "Nonaktif")))
                     LG = 2
                     Exit Sub
                 End If
@@ -55,7 +55,7 @@ Public Class FrmLogin
                 If UCase(DtTable.Rows(0)("st_peg")) = "TRUE" Then
                     ID_User = DtTable.Rows(0)("aiu").ToString
                     Password = ss.Encrypt(DtTable.Rows(0)("password").ToString)
-                    username = UsernameTextBox.Text
+                    username = CStr(Me.Invoke(New Func(Of String)(Function() UsernameTextBox.Text)))
                     NamaAdmin = DtTable.Rows(0)("opt").ToString
                     HakAkses = "DOSEN"
                     NilaiUjiWhare = DtTable.Rows(0)("jenis").ToString
@@ -68,7 +68,7 @@ Public Class FrmLogin
                     LG = 1
                 End If
             Else
-                MsgBox("Username dan password anda salah !", MsgBoxStyle.Critical, "Peringatan")
+                Me.Invoke(New MethodInvoker(Sub() MsgBox("Username dan password anda salah !", MsgBoxStyle.Critical, "Peringatan")))
                 LG = 2
             End If
 
@@ -183,9 +183,11 @@ Public Class FrmLogin
                 SetValueRegdit("Veris Aplikasi", Verisi_App)
                 SetValueRegdit("Url Download", Url_Download)
                 SetValueRegdit("Aplikasi", "SIMPEG KEU IXVITOR-I")
+                Err.Clear()
                 My.Computer.FileSystem.WriteAllText("Update.txt", Regedit, False)
                 MsgBox("Kami akan melakukan pembaharuan pada aplikasi !", MsgBoxStyle.Information, "Pesan")
                 Diagnostics.Process.Start(Application.StartupPath & "\UPDATE.exe")
+                If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Critical, "Peringatan")
                 End
             Else
                 FrmHome.ShowDialog()
@@ -215,6 +217,10 @@ Public Class FrmLogin
 
     Private Sub ProgresDosen_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles ProgresDosen.DoWork
         LoginDosen()
+    End Sub
+
+    Private Sub Progres_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles ProgresAdmin.RunWorkerCompleted, ProgresDosen.RunWorkerCompleted
+        If LG = 3 Then LG = 2
     End Sub
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
