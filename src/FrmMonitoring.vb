@@ -44,7 +44,7 @@ Pass:
         Call DataLoadGrid()
         Call Runtext()
 
-        ' Zero holds while a fetch runs. A failed fetch never sets 1, so polling stops for good.
+        ' Zero holds while a fetch runs. Each fetch, failed or not, sets 1 when it ends.
         If login_check = 0 Then
 
         ElseIf login_check = 20 Then
@@ -74,8 +74,8 @@ Pass:
         DgPenjualan.Rows(6).DefaultCellStyle.ForeColor = FrmHome.Label2.ForeColor
 
         DgPenjualan.Rows(Ind).DefaultCellStyle.ForeColor = Color.Red
-        ' Indexes 5 and 6 both move the green mark to row 0.
-        If Val(Ind + 1) >= 6 Then
+        ' Index 6 moves the green mark to row 0.
+        If Val(Ind + 1) >= 7 Then
             DgPenjualan.Rows(0).DefaultCellStyle.ForeColor = Color.Green
         Else
             DgPenjualan.Rows(Ind + 1).DefaultCellStyle.ForeColor = Color.Green
@@ -129,5 +129,6 @@ Pass:
         Exit Sub
 Kesalahan:
         MsgBox("Gagal Menghubungi Data Center", vbInformation)
+        login_check = 1
     End Sub
 End Class
