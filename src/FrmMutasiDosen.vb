@@ -43,6 +43,9 @@ Public Class FrmMutasiDosen
 
                 If ProgresLogo.IsBusy = True Then
                     ProgresLogo.CancelAsync()
+                    Do While ProgresLogo.IsBusy
+                        Application.DoEvents()
+                    Loop
                 End If
                 ProgresLogo.WorkerReportsProgress = True
                 ProgresLogo.RunWorkerAsync()
