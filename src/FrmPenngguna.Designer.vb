@@ -233,7 +233,7 @@ Partial Class FrmPenngguna
         '
         Me.Txtpassword.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Txtpassword.Location = New System.Drawing.Point(154, 259)
-        Me.Txtpassword.MaxLength = 10
+        Me.Txtpassword.MaxLength = 50
         Me.Txtpassword.Name = "Txtpassword"
         Me.Txtpassword.PasswordChar = Global.Microsoft.VisualBasic.ChrW(9679)
         Me.Txtpassword.Size = New System.Drawing.Size(220, 25)
