@@ -112,6 +112,9 @@ Public Class FrmSelectTahun
         rpteports.SetDataSource(sdss)
         FrmReportViewer.CrystalReportViewer1.ReportSource = rpteports
         FrmReportViewer.ShowDialog()
+        FrmReportViewer.CrystalReportViewer1.ReportSource = Nothing
+        rpteports.Close()
+        rpteports.Dispose()
     End Sub
 
     Private Sub TampilREPORTPangkat(ByVal Tahun As String)
@@ -134,6 +137,9 @@ Public Class FrmSelectTahun
         rpteports.SetDataSource(sdss)
         FrmReportViewer.CrystalReportViewer1.ReportSource = rpteports
         FrmReportViewer.ShowDialog()
+        FrmReportViewer.CrystalReportViewer1.ReportSource = Nothing
+        rpteports.Close()
+        rpteports.Dispose()
     End Sub
 
     Private Sub TampilREPORTBUP(ByVal Tahun As String)
@@ -156,5 +162,8 @@ Public Class FrmSelectTahun
         rpteports.SetDataSource(sdss)
         FrmReportViewer.CrystalReportViewer1.ReportSource = rpteports
         FrmReportViewer.ShowDialog()
+        FrmReportViewer.CrystalReportViewer1.ReportSource = Nothing
+        rpteports.Close()
+        rpteports.Dispose()
     End Sub
 End Class

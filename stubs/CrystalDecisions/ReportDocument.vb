@@ -2,6 +2,7 @@
 Namespace CrystalDecisions.CrystalReports.Engine
 
     Public Class ReportDocument
+        Inherits System.ComponentModel.Component
         Friend Data As DataSet
         Friend ReadOnly TableNames As String()
 
@@ -12,6 +13,11 @@ Namespace CrystalDecisions.CrystalReports.Engine
 
         Public Sub SetDataSource(dataSet As DataSet)
             Data = dataSet
+        End Sub
+
+        ' Lets go of the data; the report shows nothing until SetDataSource is called again.
+        Public Sub Close()
+            Data = Nothing
         End Sub
     End Class
 
