@@ -142,7 +142,7 @@ CREATE TABLE si_suami_istri (
   no_telpon VARCHAR(50) NULL,
   id_opt INT NULL,
   last_upadate DATETIME NULL,
-  ket_cerai CHAR(20) NULL -- CHAR drops the trailing space the insert adds ('Cerai ' reads back as 'Cerai')
+  ket_cerai VARCHAR(20) NULL
 );
 
 CREATE TABLE si_anak_peg (
