@@ -34,8 +34,6 @@ Public Class FrmTambahComboBox
     End Sub
 
     Private Sub PictureBox4_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox4.Click
-        MsgBox(ComboBox1.Items(ComboBox2.SelectedIndex))
-
         If TextBox1.Text.Trim = "" Then
             PesanTidakBolehKosong("Data combo box")
             TextBox1.Select()

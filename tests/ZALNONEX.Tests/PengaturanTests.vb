@@ -77,7 +77,6 @@ Public Class PengaturanTests
                                                            Dim c = DirectCast(f, FrmTambahComboBox)
                                                            If jenis IsNot Nothing Then c.ComboBox2.SelectedIndex = c.ComboBox2.Items.IndexOf(jenis)
                                                            c.TextBox1.Text = teks
-                                                           JawabPesan("OK")
                                                            JawabPesan("Yes")
                                                            JawabPesan("OK")
                                                            KlikKontrol(c.PictureBox4)
