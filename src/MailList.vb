@@ -3,9 +3,11 @@ Public Class MailList
     Dim Pesan_error As String
     Dim StAksi As Boolean
     Function KirimEmail(ByVal Email_To As String, ByVal Pesan As String) As Boolean
+        Dim smtps As System.Net.Mail.SmtpClient = Nothing
+        Dim Mailmes As System.Net.Mail.MailMessage = Nothing
         Try
-            Dim smtps As New System.Net.Mail.SmtpClient
-            Dim Mailmes As New System.Net.Mail.MailMessage
+            smtps = New System.Net.Mail.SmtpClient
+            Mailmes = New System.Net.Mail.MailMessage
             smtps.UseDefaultCredentials = False
             smtps.Credentials = New System.Net.NetworkCredential(Email, Pass)
             smtps.Port = 587
@@ -29,6 +31,9 @@ Public Class MailList
         Catch Exc As Exception
             Pesan_error = Exc.Message.ToString & vbCrLf & Email_To & vbCrLf & Pesan & vbCrLf & vbCrLf
             Return False
+        Finally
+            If Mailmes IsNot Nothing Then Mailmes.Dispose()
+            If smtps IsNot Nothing Then smtps.Dispose()
         End Try
     End Function
     Sub Loaddata()
