@@ -154,7 +154,7 @@ Module MdlGajiBerkala
             .RowTemplate.Height = 30
         End With
 
-        For I As Integer = 0 To 15
+        For I As Integer = 0 To DgData.Columns.Count - 1
             DgData.Columns(I).ReadOnly = True
             DgData.Columns(I).HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
         Next
