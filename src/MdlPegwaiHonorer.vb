@@ -111,11 +111,11 @@ Module MdlPegwaiHonorer
                 My.Application.DoEvents()
                 With DgData.Rows
                     ' Values must follow the column order in DataGridHonor. A null or unparsable
-                    ' tgl_lahir or last_update makes CDate throw, which ends the loop; rows added
-                    ' before it stay.
+                    ' tgl_lahir or last_update is shown as an empty date instead of being
+                    ' converted.
                     .Add((a + 1), DtTable.Rows(a)("nama_lengakap").ToString, DtTable.Rows(a)("jabatan_honorer").ToString, DtTable.Rows(a)("jenis_kelamin").ToString, DtTable.Rows(a)("status_soial").ToString, DtTable.Rows(a)("no_ktp").ToString, _
-                        DtTable.Rows(a)("agama").ToString, DtTable.Rows(a)("email").ToString, ReplaceTanggalReport(CDate(DtTable.Rows(a)("tgl_lahir").ToString)) & " - " & DtTable.Rows(a)("kota_lahir").ToString, DtTable.Rows(a)("alamat").ToString _
-                        , DtTable.Rows(a)("pendidikan_terakhir").ToString, DtTable.Rows(a)("no_telpon").ToString, DtTable.Rows(a)("img").ToString, DtTable.Rows(a)("opt").ToString, ReplaceTanggalViewFULL(CDate(DtTable.Rows(a)("last_update").ToString)))
+                        DtTable.Rows(a)("agama").ToString, DtTable.Rows(a)("email").ToString, If(IsDate(DtTable.Rows(a)("tgl_lahir").ToString), ReplaceTanggalReport(CDate(DtTable.Rows(a)("tgl_lahir").ToString)), "") & " - " & DtTable.Rows(a)("kota_lahir").ToString, DtTable.Rows(a)("alamat").ToString _
+                        , DtTable.Rows(a)("pendidikan_terakhir").ToString, DtTable.Rows(a)("no_telpon").ToString, DtTable.Rows(a)("img").ToString, DtTable.Rows(a)("opt").ToString, If(IsDate(DtTable.Rows(a)("last_update").ToString), ReplaceTanggalViewFULL(CDate(DtTable.Rows(a)("last_update").ToString)), ""))
                 End With
 
                 DgData.Rows.Item(index).ContextMenuStrip = FrmMasterData.ContextMenuStrip1
