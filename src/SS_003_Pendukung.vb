@@ -44,11 +44,11 @@ Module SS_003_Pendukung
     End Sub
 
     ''' <summary>
-    ''' Each call seeds a new Random from the system clock, so calls within the same clock tick
-    ''' return the same number. The Double overload below keeps one static instance instead.
+    ''' One static instance is kept between calls, as in the Double overload below, so calls
+    ''' within the same clock tick do not share a seed.
     ''' </summary>
     Function GetRandom(ByVal Min As Integer, ByVal Max As Integer) As Integer
-        Dim Generator As System.Random = New System.Random()
+        Static Generator As System.Random = New System.Random()
         Return Generator.Next(Min, Max)
     End Function
 
@@ -73,7 +73,7 @@ Module SS_003_Pendukung
 
     ''' <summary>
     ''' Nama_File_Gambar is built from Tanggal_Server and Kode, not from the picked file's name.
-    ''' Image.FromFile keeps the chosen file locked while the image is in use.
+    ''' The picture box gets a copy of the chosen image, so the file is not kept locked.
     ''' </summary>
     Sub BUkaGambar(ByVal Pic As PictureBox, ByVal Kode As String)
         Dim openImgDlg As OpenFileDialog
@@ -81,7 +81,9 @@ Module SS_003_Pendukung
         openImgDlg.Filter = "File Gambar(*.jpg;*.Png) '|*.JPG;*.png"
         If openImgDlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
             My.Application.DoEvents()
-            Pic.Image = Image.FromFile(openImgDlg.FileName)
+            Using Gambar As Image = Image.FromFile(openImgDlg.FileName)
+                Pic.Image = New Bitmap(Gambar)
+            End Using
             Nama_File_Gambar = ReplaceNamaFile(Tanggal_Server, Kode)
             Lokasi_File_gambar = openImgDlg.FileName
             Pic.SizeMode = PictureBoxSizeMode.StretchImage
@@ -239,14 +241,17 @@ Module SS_003_Pendukung
     ''' </summary>
     Function ReadBodyTextWeb(ByVal URL As String) As String
         Try
-            Dim myWebClientOne As New Net.WebClient
-            Dim StreamReceive As System.IO.Stream = myWebClientOne.OpenRead(URL)
-            Dim StreamReader As New System.IO.StreamReader(StreamReceive)
-            Dim post = StreamReader.ReadToEnd()
+            Using myWebClientOne As New Net.WebClient
+                Using StreamReceive As System.IO.Stream = myWebClientOne.OpenRead(URL)
+                    Using StreamReader As New System.IO.StreamReader(StreamReceive)
+                        Dim post = StreamReader.ReadToEnd()
 
-            StreamReader.Close()
+                        StreamReader.Close()
 
-            Return post
+                        Return post
+                    End Using
+                End Using
+            End Using
         Catch ex As Exception
             Return ""
         End Try
@@ -397,8 +402,8 @@ Module SS_003_Pendukung
     End Function
 
     ''' <summary>
-    ''' Headers go in row 1 and data from row 2. A cell whose Value is Nothing throws in ToString,
-    ''' and the message box in Catch reports it.
+    ''' Headers go in row 1 and data from row 2. A cell whose Value is Nothing is written as empty
+    ''' text.
     ''' </summary>
     Sub Export_Excel(ByVal dgvCityDetails As DataGridView, ByVal NamaKolom As String)
         Dim Exl As New Microsoft.Office.Interop.Excel.Application
@@ -418,7 +423,7 @@ Module SS_003_Pendukung
                 For j As Integer = 0 To dgvCityDetails.Columns.Count - 1
                     ' The leading apostrophe makes Excel store the cell as text, keeping leading
                     ' zeros and long digit strings intact.
-                    sheet.Cells(startRowIndex, startColumnIndex) = "'" & (dgvCityDetails.Rows(i).Cells(j).Value.ToString)
+                    sheet.Cells(startRowIndex, startColumnIndex) = "'" & Convert.ToString(dgvCityDetails.Rows(i).Cells(j).Value)
                     startColumnIndex += 1
                 Next
                 startColumnIndex = 1 : startRowIndex += 1
@@ -436,10 +441,15 @@ Module SS_003_Pendukung
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
         Finally
             ' Quit runs whether the user saved, cancelled or hit an error, so the Excel process is
-            ' always asked to close.
+            ' always asked to close; the book closes unsaved first, so no save prompt holds it open,
+            ' and the collection lets go of the Excel objects.
+            sheet = Nothing
+            wb.Close(False)
             Exl.Quit()
             wb = Nothing
             Exl = Nothing
+            GC.Collect()
+            GC.WaitForPendingFinalizers()
         End Try
     End Sub
 

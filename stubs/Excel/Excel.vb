@@ -14,7 +14,7 @@ Public Class Workbooks
     Friend ReadOnly Items As New List(Of Workbook)
 
     Public Function Add() As Workbook
-        Dim book As New Workbook
+        Dim book As New Workbook With {.Owner = Me}
         Items.Add(book)
         Return book
     End Function
@@ -22,6 +22,12 @@ End Class
 
 Public Class Workbook
     Private ReadOnly Sheet As New Worksheet With {.Name = "Sheet1"}
+    Friend Owner As Workbooks
+
+    ' Closes the book, unsaved changes dropped: it leaves the application's open books.
+    Public Sub Close(SaveChanges As Boolean)
+        Owner.Items.Remove(Me)
+    End Sub
 
     Public ReadOnly Property ActiveSheet As Object
         Get
