@@ -23,7 +23,7 @@ Module SS_004_Fungtion_Data
     Sub CekCOuntRow()
         If JumROw Mod JumRowDatagrid <> 0 Then
             JumPage = Int(JumROw / JumRowDatagrid) + 1
-            CountENdPage = JumROw Mod JumRowDatagrid <> 0
+            CountENdPage = JumROw Mod JumRowDatagrid
         Else
             CountENdPage = JumRowDatagrid
             JumPage = Int(JumROw / JumRowDatagrid)
