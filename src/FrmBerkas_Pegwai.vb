@@ -84,6 +84,7 @@ Public Class FrmBerkas_Pegwai
         ' after the database write succeeded; otherwise the form closes only if that write succeeded.
         If StAksi = True AndAlso TextBox1.Tag <> "" Then
             If ProgresUploadLogo.IsBusy Then ProgresUploadLogo.CancelAsync()
+            Do While ProgresUploadLogo.IsBusy : Application.DoEvents() : Loop
             ProgresUploadLogo.WorkerReportsProgress = True
             ProgresUploadLogo.RunWorkerAsync()
             Timer1.Enabled = True

@@ -86,6 +86,7 @@ Partial Public Class FrmDetailPegawaiMaster
         If STLoad = 1 Then Exit Sub
         STLoad = 1
         If ProgresSuami_Istri.IsBusy Then ProgresSuami_Istri.CancelAsync()
+        Do While ProgresSuami_Istri.IsBusy : Application.DoEvents() : Loop
         ProgresSuami_Istri.WorkerReportsProgress = True
         ProgresSuami_Istri.RunWorkerAsync()
     End Sub
@@ -346,6 +347,7 @@ Partial Public Class FrmDetailPegawaiMaster
         If STLoad = 1 Then Exit Sub
         STLoad = 1
         If ProgresPendidikanPegawai.IsBusy Then ProgresPendidikanPegawai.CancelAsync()
+        Do While ProgresPendidikanPegawai.IsBusy : Application.DoEvents() : Loop
         ProgresPendidikanPegawai.WorkerReportsProgress = True
         ProgresPendidikanPegawai.RunWorkerAsync()
     End Sub

@@ -65,6 +65,7 @@ Partial Public Class FrmDetailPegawaiMaster
         Else
             STLoad = 1
             If ProgressJabatan.IsBusy Then ProgressJabatan.CancelAsync()
+            Do While ProgressJabatan.IsBusy : Application.DoEvents() : Loop
             ProgressJabatan.WorkerReportsProgress = True
             ProgressJabatan.RunWorkerAsync()
         End If
@@ -246,6 +247,7 @@ Partial Public Class FrmDetailPegawaiMaster
             STLoad = 1
             If ProgressDiklat.IsBusy = True Then
                 ProgressDiklat.CancelAsync()
+                Do While ProgressDiklat.IsBusy : Application.DoEvents() : Loop
             End If
             ProgressDiklat.WorkerReportsProgress = True
             ProgressDiklat.RunWorkerAsync()

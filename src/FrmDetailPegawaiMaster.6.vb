@@ -57,6 +57,7 @@ Partial Public Class FrmDetailPegawaiMaster
 
         If ProgresTubel.IsBusy = True Then
             ProgresTubel.CancelAsync()
+            Do While ProgresTubel.IsBusy : Application.DoEvents() : Loop
         End If
         ProgresTubel.WorkerReportsProgress = True
         ProgresTubel.RunWorkerAsync()

@@ -179,6 +179,7 @@ Partial Public Class FrmDetailPegawaiYaysan
         STLoad = 1
         If ProgresSuami_Istri.IsBusy Then
             ProgresSuami_Istri.CancelAsync()
+            Do While ProgresSuami_Istri.IsBusy : Application.DoEvents() : Loop
         End If
         ProgresSuami_Istri.WorkerReportsProgress = True
         ProgresSuami_Istri.RunWorkerAsync()

@@ -54,6 +54,7 @@ Partial Public Class FrmDetailPegawaiYaysan
         If STLoad = 1 Then Exit Sub
         STLoad = 1
         If ProgresPendidikanPegawai.IsBusy = True Then ProgresPendidikanPegawai.CancelAsync()
+        Do While ProgresPendidikanPegawai.IsBusy : Application.DoEvents() : Loop
         ProgresPendidikanPegawai.WorkerReportsProgress = True
         ProgresPendidikanPegawai.RunWorkerAsync()
     End Sub
@@ -277,6 +278,7 @@ Partial Public Class FrmDetailPegawaiYaysan
         If STLoad = 1 Then Exit Sub
         STLoad = 1
         If ProgressGolonganPegawai.IsBusy = True Then ProgressGolonganPegawai.CancelAsync()
+        Do While ProgressGolonganPegawai.IsBusy : Application.DoEvents() : Loop
         ProgressGolonganPegawai.WorkerReportsProgress = True
         ProgressGolonganPegawai.RunWorkerAsync()
     End Sub

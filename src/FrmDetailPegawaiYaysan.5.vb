@@ -170,6 +170,7 @@ Partial Public Class FrmDetailPegawaiYaysan
         If STLoad = 1 Then Exit Sub
         STLoad = 1
         If ProgressJabatan.IsBusy = True Then ProgressJabatan.CancelAsync()
+        Do While ProgressJabatan.IsBusy : Application.DoEvents() : Loop
         ProgressJabatan.WorkerReportsProgress = True
         ProgressJabatan.RunWorkerAsync()
     End Sub
@@ -324,6 +325,7 @@ Partial Public Class FrmDetailPegawaiYaysan
         If STLoad = 1 Then Exit Sub
         STLoad = 1
         If ProgressDiklat.IsBusy = True Then ProgressDiklat.CancelAsync()
+        Do While ProgressDiklat.IsBusy : Application.DoEvents() : Loop
         ProgressDiklat.WorkerReportsProgress = True
         ProgressDiklat.RunWorkerAsync()
     End Sub

@@ -181,6 +181,7 @@ Partial Public Class FrmDetailPegawaiYaysan
         If STLoad = 1 Then Exit Sub
         STLoad = 1
         If ProgresTubel.IsBusy Then ProgresTubel.CancelAsync()
+        Do While ProgresTubel.IsBusy : Application.DoEvents() : Loop
         ProgresTubel.WorkerReportsProgress = True
         ProgresTubel.RunWorkerAsync()
     End Sub
@@ -349,6 +350,7 @@ Partial Public Class FrmDetailPegawaiYaysan
         If STLoad = 1 Then Exit Sub
         STLoad = 1
         If Serdos.IsBusy Then Serdos.CancelAsync()
+        Do While Serdos.IsBusy : Application.DoEvents() : Loop
         Serdos.WorkerReportsProgress = True
         Serdos.RunWorkerAsync()
     End Sub
@@ -357,6 +359,7 @@ Partial Public Class FrmDetailPegawaiYaysan
         If STLoad = 1 Then Exit Sub
         STLoad = 1
         If KaryaIlmiah.IsBusy Then KaryaIlmiah.CancelAsync()
+        Do While KaryaIlmiah.IsBusy : Application.DoEvents() : Loop
         KaryaIlmiah.WorkerReportsProgress = True
         KaryaIlmiah.RunWorkerAsync()
     End Sub

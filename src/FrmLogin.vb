@@ -136,6 +136,7 @@ Public Class FrmLogin
         If Me.Tag = True Then
             If Me.ProgresDosen.IsBusy Then
                 Me.ProgresDosen.CancelAsync()
+                Do While Me.ProgresDosen.IsBusy : Application.DoEvents() : Loop
             End If
 
             Me.ProgresDosen.WorkerReportsProgress = True
@@ -143,6 +144,7 @@ Public Class FrmLogin
         Else
             If Me.ProgresAdmin.IsBusy Then
                 Me.ProgresAdmin.CancelAsync()
+                Do While Me.ProgresAdmin.IsBusy : Application.DoEvents() : Loop
             End If
 
             Me.ProgresAdmin.WorkerReportsProgress = True

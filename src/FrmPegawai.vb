@@ -71,6 +71,7 @@ Public Class FrmPegawai
 
                 If ProgresLogo.IsBusy Then
                     ProgresLogo.CancelAsync()
+                    Do While ProgresLogo.IsBusy : Application.DoEvents() : Loop
                 End If
                 ProgresLogo.WorkerReportsProgress = True
                 ProgresLogo.RunWorkerAsync()
@@ -192,6 +193,7 @@ Public Class FrmPegawai
                     If MsgBox("Data pegawai " & JenisData & " berhasil ditambahkan, kami akan melanjutkan proses upload foto pegawai ?", vbQuestion + vbYesNo, "Konfirmasi") = MsgBoxResult.Yes Then
                         If ProgresUploadLogo.IsBusy Then
                             ProgresUploadLogo.CancelAsync()
+                            Do While ProgresUploadLogo.IsBusy : Application.DoEvents() : Loop
                         End If
                         ProgresUploadLogo.WorkerReportsProgress = True
                         ProgresUploadLogo.RunWorkerAsync()
@@ -213,6 +215,7 @@ Public Class FrmPegawai
                     If MsgBox("Data pegawai " & JenisData & " berhasil diubah, kami akan melanjutkan proses upload foto pegawai ?", vbQuestion + vbYesNo, "Konfirmasi") = MsgBoxResult.Yes Then
                         If ProgresUploadLogo.IsBusy Then
                             ProgresUploadLogo.CancelAsync()
+                            Do While ProgresUploadLogo.IsBusy : Application.DoEvents() : Loop
                         End If
                         ProgresUploadLogo.WorkerReportsProgress = True
                         ProgresUploadLogo.RunWorkerAsync()

@@ -97,6 +97,7 @@ Public Class FrmPegawai_update
             CkPegawai.Checked = DtTable.Rows(0).Item("st_peg").ToString
             If ProgresLogo.IsBusy = True Then
                 ProgresLogo.CancelAsync()
+                Do While ProgresLogo.IsBusy : Application.DoEvents() : Loop
             End If
             ProgresLogo.WorkerReportsProgress = True
             ProgresLogo.RunWorkerAsync()
@@ -171,6 +172,7 @@ Public Class FrmPegawai_update
             ID_post = ID_User
             If ProgresLogo.IsBusy = True Then
                 ProgresLogo.CancelAsync()
+                Do While ProgresLogo.IsBusy : Application.DoEvents() : Loop
             End If
             ProgresLogo.WorkerReportsProgress = True
             ProgresLogo.RunWorkerAsync()
@@ -301,6 +303,7 @@ Public Class FrmPegawai_update
                     If MsgBox("Perubahan data pegawai " & JenisData & " berhasil diajukan, kami akan melanjutkan proses upload foto pegawai ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Konfirmasi") = MsgBoxResult.Yes Then
                         If ProgresUploadLogo.IsBusy = True Then
                             ProgresUploadLogo.CancelAsync()
+                            Do While ProgresUploadLogo.IsBusy : Application.DoEvents() : Loop
                         End If
                         ProgresUploadLogo.WorkerReportsProgress = True
                         ProgresUploadLogo.RunWorkerAsync()
@@ -326,6 +329,7 @@ Public Class FrmPegawai_update
                     If MsgBox("Data pegawai " & JenisData & " berhasil diubah, kami akan melanjutkan proses upload foto pegawai ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Konfirmasi") = MsgBoxResult.Yes Then
                         If ProgresUploadLogo.IsBusy = True Then
                             ProgresUploadLogo.CancelAsync()
+                            Do While ProgresUploadLogo.IsBusy : Application.DoEvents() : Loop
                         End If
                         ProgresUploadLogo.WorkerReportsProgress = True
                         ProgresUploadLogo.RunWorkerAsync()

@@ -58,6 +58,7 @@ Public Class FrmPegwaiYaysan
                 Me.CkPegawai.Checked = DtTable.Rows(0).Item("st_peg").ToString
 
                 If Me.ProgresLogo.IsBusy = True Then Me.ProgresLogo.CancelAsync()
+                Do While Me.ProgresLogo.IsBusy : Application.DoEvents() : Loop
                 Me.ProgresLogo.WorkerReportsProgress = True
                 Me.ProgresLogo.RunWorkerAsync()
                 ShowDialog()
@@ -202,6 +203,7 @@ Public Class FrmPegwaiYaysan
                     If MsgBox("Data pegawai " + JenisData + " berhasil ditambahkan, kami akan melanjutkan proses upload foto pegawai ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Konfirmasi") = MsgBoxResult.Yes Then
 
                         If Me.ProgresUploadLogo.IsBusy = True Then ProgresUploadLogo.CancelAsync()
+                        Do While Me.ProgresUploadLogo.IsBusy : Application.DoEvents() : Loop
                         Me.ProgresUploadLogo.WorkerReportsProgress = True
                         Me.ProgresUploadLogo.RunWorkerAsync()
                         Timer1.Enabled = True
@@ -224,6 +226,7 @@ Public Class FrmPegwaiYaysan
                 If Lokasi_File_gambar <> "" Then
                     If MsgBox("Data pegawai " + JenisData + " berhasil diubah, kami akan melanjutkan proses upload foto pegawai ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Konfirmasi") = MsgBoxResult.Yes Then
                         If Me.ProgresUploadLogo.IsBusy = True Then ProgresUploadLogo.CancelAsync()
+                        Do While Me.ProgresUploadLogo.IsBusy : Application.DoEvents() : Loop
                         Me.ProgresUploadLogo.WorkerReportsProgress = True
                         Me.ProgresUploadLogo.RunWorkerAsync()
                         Timer1.Enabled = True
