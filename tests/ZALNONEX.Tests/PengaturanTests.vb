@@ -134,6 +134,10 @@ Public Class PengaturanTests
                                                  buat("2")
                                                  Tunggu(Function() angka().SequenceEqual(awal.Select(Function(x) x + 1)))
                                                  akhir = angka()
+                                                 Dim g = DirectCast(f, FrmMonitoring).DgPenjualan
+                                                 ' The row after the red one is marked green: after row 5, row 6.
+                                                 Tunggu(Function() g.Rows(5).DefaultCellStyle.ForeColor = Drawing.Color.Red)
+                                                 Assert.Equal(Drawing.Color.Green, g.Rows(6).DefaultCellStyle.ForeColor)
                                                  f.Close()
                                              End Sub)
                    KlikKontrol(home.PictureBox10)

@@ -225,6 +225,8 @@ Public Class StaffTests
         KlikKontrol(K(Of PictureBox)(f, "BtnTambah"))
         Baris(istri, "Istri Uji", 4)
         SaatForm("FrmSuamiIstri", Sub(s)
+                                      ' Saved as divorced (the form's default), it opens again as divorced.
+                                      Assert.True(K(Of RadioButton)(s, "RadioButton1").Checked)
                                       K(Of TextBox)(s, "TxtNoTelpon").Text = "0812"
                                       Simpan(K(Of Button)(s, "Button1"))
                                   End Sub)
@@ -387,6 +389,8 @@ Public Class StaffTests
                                                                                        Riwayat(f, foto)
                                                                                        Tab(f, "TxtBidangIlmuSerdos", "Hukum", "TxtNoSertifikatSerdos", "BtnSerdos", "DgSerdos", 3, 1)
                                                                                        Tab(f, "TxtNamaJurnal", "Jurnal Uji", "TxtJudulArtikel", "Button5", "DgaryaIlmiah", 3, 4)
+                                                                                       ' After a save clears the form, the first kind's types are offered again for the next entry.
+                                                                                       Assert.NotEmpty(K(Of ComboBox)(f, "CmbTipeData").Items)
                                                                                        TubelDilihat(f)
                                                                                        f.Close()
                                                                                    End Sub)
