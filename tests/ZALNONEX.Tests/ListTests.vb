@@ -1,7 +1,7 @@
 Imports ZALNONEX
 
 ''' <summary>
-''' The lists of FrmMasterData (J5 to J11), each opened from the main window.
+''' The lists of FrmMasterData, each opened from the main window.
 ''' </summary>
 Public Class ListTests
 
@@ -16,7 +16,7 @@ Public Class ListTests
     End Function
 
     <Fact>
-    Public Sub J5_PenggunaDitambahDiubahDihapus()
+    Public Sub PenggunaDitambahDiubahDihapus()
         Dim ditambah, diubah, dihapus As List(Of String), sandi As String = ""
         Ui.Run(Sub()
                    Sql("delete from si_pengguna where nama like 'Pengguna Uji%'")
@@ -63,7 +63,7 @@ Public Class ListTests
     End Sub
 
     <Fact>
-    Public Sub J5_TambahTanpaNamaDitolak()
+    Public Sub TambahTanpaNamaDitolak()
         Dim jumlah As String = ""
         Ui.Run(Sub()
                    Dim home = Beranda("SUPER USER")
@@ -83,7 +83,7 @@ Public Class ListTests
     End Sub
 
     <Fact>
-    Public Sub J5_AkunSendiriTanpaGantiHakAkses()
+    Public Sub AkunSendiriTanpaGantiHakAkses()
         Dim nama As String = "", hak As Boolean = True
         Ui.Run(Sub()
                    Dim home = Beranda("ADMIN")
@@ -113,7 +113,7 @@ Public Class ListTests
     ''' process, and the copy it starts (this test program) must show its login window.
     ''' </summary>
     <Fact>
-    Public Sub J5_AkunSayaDisimpanLaluProgramDimulaiLagi()
+    Public Sub AkunSayaDisimpanLaluProgramDimulaiLagi()
         Dim folder = AppDomain.CurrentDomain.BaseDirectory, tanda = IO.Path.Combine(folder, "FrmLogin.txt")
         IO.File.Delete(tanda)
         Using p = Process.Start(New ProcessStartInfo("mono", String.Format("""{0}"" akun", IO.Path.Combine(folder, "ZALNONEX.Tests.exe"))) With {.UseShellExecute = False, .WorkingDirectory = folder})
@@ -124,11 +124,11 @@ Public Class ListTests
     End Sub
 
     ''' <summary>
-    ''' J5 search by name and by role, and J11 paging: the count follows the search, so 25 matches
-    ''' make two pages of 20 and 5.
+    ''' The users list's search by name and by role, and its paging: the count follows the search,
+    ''' so 25 matches make two pages of 20 and 5.
     ''' </summary>
     <Fact>
-    Public Sub J5_J11_CariNamaDanHakAksesDenganHalaman()
+    Public Sub CariNamaDanHakAksesDenganHalaman()
         Dim halaman1, halaman2, peran As Integer, lebih As Integer, label As String = ""
         Ui.Run(Sub()
                    CariUji()
@@ -154,7 +154,7 @@ Public Class ListTests
     End Sub
 
     <Fact>
-    Public Sub J11_ExportMenulisSemuaBarisKeExcel()
+    Public Sub ExportMenulisSemuaBarisKeExcel()
         Dim berkas = IO.Path.Combine(IO.Path.GetTempPath(), "pengguna-" & Guid.NewGuid().ToString("N") & ".xlsx")
         Dim sesudah As String = ""
         Ui.Run(Sub()
@@ -196,7 +196,7 @@ Public Class ListTests
     End Function
 
     <Fact>
-    Public Sub J6_DaftarKGBMenurutHakAkses()
+    Public Sub DaftarKGBMenurutHakAkses()
         Dim dilihat As New Dictionary(Of String, String)
         Ui.Run(Sub()
                    Beranda("ADMIN")
@@ -216,7 +216,7 @@ Public Class ListTests
     End Sub
 
     <Fact>
-    Public Sub J6_CariKGBPadaTiapFilter()
+    Public Sub CariKGBPadaTiapFilter()
         Dim hasil As New List(Of Integer)
         Ui.Run(Sub()
                    Beranda("ADMIN")
@@ -235,7 +235,7 @@ Public Class ListTests
     End Sub
 
     <Fact>
-    Public Sub J6_KeuanganMenyetujuiKGBDanGajiPegawaiBerubah()
+    Public Sub KeuanganMenyetujuiKGBDanGajiPegawaiBerubah()
         Dim pegawai As String = "", status As String = ""
         Ui.Run(Sub()
                    Beranda("ADMIN")
@@ -262,7 +262,7 @@ Public Class ListTests
     End Sub
 
     <Fact>
-    Public Sub J6_HapusKGB()
+    Public Sub HapusKGB()
         Dim sisa As String = ""
         Ui.Run(Sub()
                    Beranda("ADMIN")
@@ -281,7 +281,7 @@ Public Class ListTests
     End Sub
 
     <Fact>
-    Public Sub J7_KP4DikoreksiAnalisLaluDilihatKeuanganDanDihapus()
+    Public Sub KP4DikoreksiAnalisLaluDilihatKeuanganDanDihapus()
         Dim analis, keuangan, sebelum, sesudah As Integer, status As String = "", detail As String = ""
         Ui.Run(Sub()
                    Dim peg = PegawaiBaru("Pegawai KP4")
@@ -337,7 +337,7 @@ Public Class ListTests
     End Sub
 
     <Fact>
-    Public Sub J8_KoreksiDataDiterapkanLaluDihapus()
+    Public Sub KoreksiDataDiterapkanLaluDihapus()
         Dim dilihat As Integer, nama As String = "", sisa As String = "", kedua As Integer
         Ui.Run(Sub()
                    Dim home = Beranda("SUPER USER")
@@ -375,7 +375,7 @@ Public Class ListTests
     End Sub
 
     <Fact>
-    Public Sub J9_HonorerDicariDanDihapus()
+    Public Sub HonorerDicariDanDihapus()
         Dim dicari As Integer, sisa As String = ""
         Ui.Run(Sub()
                    Sql("delete from si_peg_honorer where jabatan_honorer='Satpam Uji'")
@@ -399,7 +399,7 @@ Public Class ListTests
     End Sub
 
     <Fact>
-    Public Sub J10_PendataanDosenDicariDivalidasiDihapus()
+    Public Sub PendataanDosenDicariDivalidasiDihapus()
         Dim dicari As Integer, dosen As String = "", sisa As String = ""
         Ui.Run(Sub()
                    Sql("delete from tb_pendataan_dosen_yayasan where prodi='Prodi Uji'")

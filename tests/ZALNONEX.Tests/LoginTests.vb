@@ -38,7 +38,7 @@ Public Class LoginTests
     End Function
 
     <Fact>
-    Public Sub J1_LevelDipilihSekaliDanTampilDiLogin()
+    Public Sub LevelDipilihSekaliDanTampilDiLogin()
         Ui.Run(Sub()
                    HapusRegistry()
                    SaatForm("FrmLeveLogin", Sub(f) Klik(f, "Pegawai / Dosen"))
@@ -54,7 +54,7 @@ Public Class LoginTests
     End Sub
 
     <Fact>
-    Public Sub J2_J4_AdminMasukKeBerandaDenganHakSuperUser()
+    Public Sub AdminMasukKeBerandaDenganHakSuperUser()
         Dim akses As String = "", pengguna As Boolean, pengaturan As Boolean, dosen As Boolean = True
         Ui.Run(Sub()
                    Masuk("ADMIN", "admin", "admin", Sub(home)
@@ -71,7 +71,7 @@ Public Class LoginTests
     End Sub
 
     <Fact>
-    Public Sub J2_PasswordSalahDitolak()
+    Public Sub PasswordSalahDitolak()
         Ui.Run(Sub()
                    JawabPesan("OK")
                    Dim login = Masuk("ADMIN", "admin", "salah")
@@ -82,7 +82,7 @@ Public Class LoginTests
     End Sub
 
     <Fact>
-    Public Sub J2_AkunNonaktifDitolakDenganPesannya()
+    Public Sub AkunNonaktifDitolakDenganPesannya()
         Ui.Run(Sub()
                    Sql("delete from si_pengguna where nama='Nonaktif'")
                    Sql("insert into si_pengguna (nama,hak_akses,username,password,status,pesan,tanggal_lahir) values ('Nonaktif','ADMIN','" & SS.Encrypt("non") & "','" & SS.Encrypt("aktif") & "','NONACTIVE','Hubungi bagian umum','1990-01-01')")
@@ -94,7 +94,7 @@ Public Class LoginTests
     End Sub
 
     <Fact>
-    Public Sub J4_AdminBiasaTanpaMenuPengaturan()
+    Public Sub AdminBiasaTanpaMenuPengaturan()
         Dim akses As String = "", pengguna As Boolean = True, pengaturan As Boolean = True, akun As Boolean
         Ui.Run(Sub()
                    Sql("delete from si_pengguna where nama='Operator'")
@@ -112,7 +112,7 @@ Public Class LoginTests
     End Sub
 
     <Fact>
-    Public Sub J3_J4_DosenMasukDenganHakDosen()
+    Public Sub DosenMasukDenganHakDosen()
         Dim akses As String = "", dosen As Boolean, data As Boolean = True, tile As Boolean = True, keluar As Boolean
         Ui.Run(Sub()
                    Sql("delete from si_pegawai where username='dosen1'")
@@ -133,7 +133,7 @@ Public Class LoginTests
     End Sub
 
     <Fact>
-    Public Sub J3_DosenNonaktifDitolak()
+    Public Sub DosenNonaktifDitolak()
         Ui.Run(Sub()
                    Sql("delete from si_pegawai where username='dosen2'")
                    Sql("insert into si_pegawai (jenis,nama_lengakap,username,password,st_peg,ket_nonaktif) values ('DPK','Dosen Dua','dosen2','rahasia','False','Cuti')")
@@ -161,7 +161,7 @@ Public Class LoginTests
     End Sub
 
     <Fact>
-    Public Sub J2_VersiServerBerbedaMenjalankanPembaharuan()
+    Public Sub VersiServerBerbedaMenjalankanPembaharuan()
         Dim folder = AppDomain.CurrentDomain.BaseDirectory
         IO.File.Delete(IO.Path.Combine(folder, "UPDATE.log"))
         Ui.Run(Sub() Sql("update tb_pengaturan set versi_aplikasi='SIMPEG KEU 2.0', url_aplikasi='http://127.0.0.1/baru.zip'"))

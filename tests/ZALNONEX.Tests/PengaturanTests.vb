@@ -1,7 +1,7 @@
 Imports ZALNONEX
 
 ''' <summary>
-''' Basic pay (J16), combo box values (J17) and monitoring (J18), each opened from the main window.
+''' Basic pay, combo box values and monitoring, each opened from the main window.
 ''' </summary>
 Public Class PengaturanTests
 
@@ -20,7 +20,7 @@ Public Class PengaturanTests
     End Sub
 
     <Fact>
-    Public Sub J16_GajiPokokDitambahDiubahDihapus()
+    Public Sub GajiPokokDitambahDiubahDihapus()
         Dim ditambah, diubah, dihapus As List(Of String)
         Ui.Run(Sub()
                    Sql("delete from si_gaji_pkok where golongan like 'Uji%'")
@@ -50,7 +50,7 @@ Public Class PengaturanTests
     End Sub
 
     <Fact>
-    Public Sub J16_GajiPokokTanpaNominalDitolak()
+    Public Sub GajiPokokTanpaNominalDitolak()
         Dim sebelum, sesudah As Integer
         Ui.Run(Sub()
                    Dim home = Beranda("SUPER USER")
@@ -70,7 +70,7 @@ Public Class PengaturanTests
     End Sub
 
     <Fact>
-    Public Sub J17_NilaiComboDitambahDitawarkanLaluDiubah()
+    Public Sub NilaiComboDitambahDitawarkanLaluDiubah()
         Dim ditambah, diubah, tawaran As List(Of String)
         Dim simpan = Sub(jenis As String, teks As String)
                          SaatForm("FrmTambahComboBox", Sub(f)
@@ -115,7 +115,7 @@ Public Class PengaturanTests
     End Sub
 
     <Fact>
-    Public Sub J18_MonitoringMengikutiBarisYangDibuat()
+    Public Sub MonitoringMengikutiBarisYangDibuat()
         Dim awal, akhir As List(Of Integer)
         Dim buat = Sub(n As String)
                        Dim yad = "'" & Tanggal_Server.Year & "-06-01'"

@@ -78,22 +78,22 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub J15_LaporanKGBHanyaPegawaiJatuhTempoTahunItu()
+    Public Sub LaporanKGBHanyaPegawaiJatuhTempoTahunItu()
         Periksa(Function(h) h.LaporanKGBToolStripMenuItem, "LAPORAN KENAIKAN GAJI BERKALA", "TMT KGB", "01 Mar 2041")
     End Sub
 
     <Fact>
-    Public Sub J15_LaporanPangkatHanyaPegawaiJatuhTempoTahunItu()
+    Public Sub LaporanPangkatHanyaPegawaiJatuhTempoTahunItu()
         Periksa(Function(h) h.LaporanPangkatToolStripMenuItem, "LAPORAN KENAIKAN PANGKAT", "TMT Pangkat", "01 Apr 2041")
     End Sub
 
     <Fact>
-    Public Sub J15_LaporanBUPHanyaPegawaiJatuhTempoTahunItu()
+    Public Sub LaporanBUPHanyaPegawaiJatuhTempoTahunItu()
         Periksa(Function(h) h.LaporanBUPToolStripMenuItem, "LAPORAN BATAS USIA PENSIUN (BUP)", "Tgl BUP", "01 May 2041")
     End Sub
 
     <Fact>
-    Public Sub J15_TanpaTahunDitolakTanpaLaporan()
+    Public Sub TanpaTahunDitolakTanpaLaporan()
         Dim viewer As Boolean
         Ui.Run(Sub()
                    Dim home = Beranda("SUPER USER")
@@ -110,7 +110,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub J15_EksporMenulisBarisLaporanKeFileTerpilih()
+    Public Sub EksporMenulisBarisLaporanKeFileTerpilih()
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "laporan-" & Guid.NewGuid().ToString("N") & ".csv")
         Laporan(Function(h) h.LaporanKGBToolStripMenuItem, Sub(v)
                                                                JawabFile(file)
@@ -126,7 +126,7 @@ Public Class ReportTests
     ''' The PDF printer (cups-pdf, set up by .ci/run) writes each job to ~/PDF of the job's user.
     ''' </summary>
     <Fact>
-    Public Sub J15_CetakMengirimBarisLaporanKePrinter()
+    Public Sub CetakMengirimBarisLaporanKePrinter()
         Dim folder = IO.Path.Combine(IO.File.ReadLines("/etc/passwd").First(Function(l) l.StartsWith(Environment.UserName & ":")).Split(":"c)(5), "PDF")
         Dim mulai = DateTime.Now.AddSeconds(-1), teks = "", kotak = ""
         Laporan(Function(h) h.LaporanPangkatToolStripMenuItem, Sub(v)
@@ -158,7 +158,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub J7_PrintOutKP4MenampilkanFormulirPengajuanItu()
+    Public Sub PrintOutKP4MenampilkanFormulirPengajuanItu()
         Dim baris As String() = Nothing
         Ui.Run(Sub()
                    Sql("delete from si_pegawai where nama_lengakap='Lap KP4'")
@@ -177,7 +177,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub J6_PrintOutKGBMenampilkanSuratKeputusanPengajuanItu()
+    Public Sub PrintOutKGBMenampilkanSuratKeputusanPengajuanItu()
         Dim teks As String = ""
         Ui.Run(Sub()
                    Sql("delete from si_pegawai where nama_lengakap='Lap KGB'")

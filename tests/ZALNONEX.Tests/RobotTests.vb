@@ -1,13 +1,13 @@
 Imports ZALNONEX
 
 ''' <summary>
-''' The mailing robot (J19) that the r / r login opens; mail goes to the SMTP stand-in, whose
+''' The mailing robot that the r / r login opens; mail goes to the SMTP stand-in, whose
 ''' folder test.sh gives in ZALNONEX_MAIL_DIR.
 ''' </summary>
 Public Class RobotTests
 
     <Fact>
-    Public Sub J19_RobotMengirimLoginSekaliDanMenandaiTerkirim()
+    Public Sub RobotMengirimLoginSekaliDanMenandaiTerkirim()
         Dim log As String = "", terkirim As String = ""
         Dim surat = Function(alamat As String) IO.Directory.GetFiles(Environment.GetEnvironmentVariable("ZALNONEX_MAIL_DIR"), "*.eml").Select(Function(x) IO.File.ReadAllText(x)).Where(Function(x) x.Contains("To: " & alamat)).ToList()
         Ui.Run(Sub()

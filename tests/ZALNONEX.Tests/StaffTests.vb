@@ -50,7 +50,7 @@ Public Class StaffTests
     End Sub
 
     <Fact>
-    Public Sub J12_PegawaiTiapJenisDitambahDiubahDipindahDanDibuatkanKP4()
+    Public Sub PegawaiTiapJenisDitambahDiubahDipindahDanDibuatkanKP4()
         Ui.Run(Sub()
                    Sql("delete from si_pegawai where nama_lengakap like 'Staf Uji%'")
                    Sql("delete from si_perguruan_tinggi where kode_pts='UJI01'")
@@ -361,7 +361,7 @@ Public Class StaffTests
     End Sub
 
     <Fact>
-    Public Sub J13_DetailPegawaiStrukturalTiapTabDitambahDiubahDihapus()
+    Public Sub DetailPegawaiStrukturalTiapTabDitambahDiubahDihapus()
         Ui.Run(Sub()
                    Dim foto = PegawaiDetail("STRUKTURAL", "Staf Uji Detail")
                    Dim home = Beranda("SUPER USER")
@@ -378,7 +378,7 @@ Public Class StaffTests
     End Sub
 
     <Fact>
-    Public Sub J13_DetailPegawaiYayasanTiapTabTermasukSerdosDanKaryaIlmiah()
+    Public Sub DetailPegawaiYayasanTiapTabTermasukSerdosDanKaryaIlmiah()
         Ui.Run(Sub()
                    Dim foto = PegawaiDetail("YAYASAN", "Staf Uji Detail Yayasan")
                    Dim home = Beranda("SUPER USER")
@@ -400,7 +400,7 @@ Public Class StaffTests
     End Sub
 
     <Fact>
-    Public Sub J12_SimpanTanpaNamaAtauDenganNIPPendekDitolak()
+    Public Sub SimpanTanpaNamaAtauDenganNIPPendekDitolak()
         Ui.Run(Sub()
                    Sql("delete from si_pegawai where nama_lengakap='Staf Uji Tolak'")
                    Dim home = Beranda("SUPER USER")
@@ -423,7 +423,7 @@ Public Class StaffTests
     End Sub
 
     <Fact>
-    Public Sub J12_DaftarHanyaJenisnyaDenganNamaHomeBase()
+    Public Sub DaftarHanyaJenisnyaDenganNamaHomeBase()
         Ui.Run(Sub()
                    Sql("delete from si_pegawai where nama_lengakap='Staf Uji Kembar'")
                    Sql("delete from si_perguruan_tinggi where kode_pts='UJI02'")
@@ -443,7 +443,7 @@ Public Class StaffTests
     End Sub
 
     <Fact>
-    Public Sub J12_KP4HanyaUntukPegawaiAktif()
+    Public Sub KP4HanyaUntukPegawaiAktif()
         Ui.Run(Sub()
                    Sql("delete from si_pegawai where nama_lengakap='Staf Uji Nonaktif'")
                    Sql("insert into si_pegawai (jenis,nama_lengakap,st_peg,ket_nonaktif) values ('DPK','Staf Uji Nonaktif','False','Pensiun')")
@@ -464,7 +464,7 @@ Public Class StaffTests
     End Sub
 
     <Fact>
-    Public Sub J14_DosenMengajukanPerubahanDanAdminMenerapkannya()
+    Public Sub DosenMengajukanPerubahanDanAdminMenerapkannya()
         Ui.Run(Sub()
                    Sql("delete from si_pegawai where username='dosen3'")
                    Sql("insert into si_pegawai (jenis,nama_lengakap,nip,username,password,st_peg,tgl_lahir,ck_kgb,ck_gaji_pokok,ck_pangkat,ck_bup,alamat) values ('DPK','Dosen Tiga','198001012005011003','dosen3','rahasia','True','1980-01-01','False','False','False','False','Jl. Lama')")
