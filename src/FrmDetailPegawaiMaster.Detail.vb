@@ -260,9 +260,9 @@ Partial Public Class FrmDetailPegawaiMaster
             ' If the download or the image decode fails, the rest is skipped and no image is
             ' handed on, so the photo is cleared when the worker completes.
             On Error Resume Next
-            Dim fleXcel As String = Domain & "file_apps/" & Nama_File_Gambar
+            Dim urlAddress As String = Domain & "file_apps/" & Nama_File_Gambar
             Dim webClient As System.Net.WebClient = New System.Net.WebClient
-            Dim imageBte As Byte() = webClient.DownloadData(fleXcel)
+            Dim imageBte As Byte() = webClient.DownloadData(urlAddress)
             webClient.Dispose()
             Dim ms As IO.MemoryStream = New MemoryStream(imageBte)
             e.Result = New Bitmap(ms)

@@ -37,7 +37,7 @@ Partial Class FrmMasterData
         Me.BtnSebelumnya = New System.Windows.Forms.Button()
         Me.BtnBerikutnya = New System.Windows.Forms.Button()
         Me.LblHalaman = New System.Windows.Forms.Label()
-        Me.DgPenjualan = New System.Windows.Forms.DataGridView()
+        Me.DgData = New System.Windows.Forms.DataGridView()
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.ProsesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
@@ -55,7 +55,7 @@ Partial Class FrmMasterData
         CType(Me.BtnRefresh, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BtnExport, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Panel2.SuspendLayout()
-        CType(Me.DgPenjualan, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DgData, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ContextMenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -198,23 +198,23 @@ Partial Class FrmMasterData
         Me.LblHalaman.Size = New System.Drawing.Size(0, 13)
         Me.LblHalaman.TabIndex = 2
         '
-        'DgPenjualan
+        'DgData
         '
-        Me.DgPenjualan.AllowUserToAddRows = False
-        Me.DgPenjualan.AllowUserToDeleteRows = False
+        Me.DgData.AllowUserToAddRows = False
+        Me.DgData.AllowUserToDeleteRows = False
         DataGridViewCellStyle1.BackColor = System.Drawing.Color.LightGoldenrodYellow
-        Me.DgPenjualan.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
-        Me.DgPenjualan.BackgroundColor = System.Drawing.Color.WhiteSmoke
-        Me.DgPenjualan.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DgPenjualan.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.DgPenjualan.Location = New System.Drawing.Point(0, 40)
-        Me.DgPenjualan.MultiSelect = False
-        Me.DgPenjualan.Name = "DgPenjualan"
-        Me.DgPenjualan.ReadOnly = True
-        Me.DgPenjualan.RowHeadersWidth = 10
-        Me.DgPenjualan.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.DgPenjualan.Size = New System.Drawing.Size(884, 481)
-        Me.DgPenjualan.TabIndex = 1
+        Me.DgData.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
+        Me.DgData.BackgroundColor = System.Drawing.Color.WhiteSmoke
+        Me.DgData.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DgData.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.DgData.Location = New System.Drawing.Point(0, 40)
+        Me.DgData.MultiSelect = False
+        Me.DgData.Name = "DgData"
+        Me.DgData.ReadOnly = True
+        Me.DgData.RowHeadersWidth = 10
+        Me.DgData.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.DgData.Size = New System.Drawing.Size(884, 481)
+        Me.DgData.TabIndex = 1
         '
         'ContextMenuStrip1
         '
@@ -269,7 +269,7 @@ Partial Class FrmMasterData
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(884, 555)
-        Me.Controls.Add(Me.DgPenjualan)
+        Me.Controls.Add(Me.DgData)
         Me.Controls.Add(Me.Panel2)
         Me.Controls.Add(Me.Panel1)
         Me.KeyPreview = True
@@ -286,7 +286,7 @@ Partial Class FrmMasterData
         CType(Me.BtnExport, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Panel2.ResumeLayout(False)
         Me.Panel2.PerformLayout()
-        CType(Me.DgPenjualan, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DgData, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ContextMenuStrip1.ResumeLayout(False)
         Me.ResumeLayout(False)
 
@@ -304,7 +304,7 @@ Partial Class FrmMasterData
     Friend WithEvents BtnSebelumnya As System.Windows.Forms.Button
     Friend WithEvents BtnBerikutnya As System.Windows.Forms.Button
     Friend WithEvents LblHalaman As System.Windows.Forms.Label
-    Friend WithEvents DgPenjualan As System.Windows.Forms.DataGridView
+    Friend WithEvents DgData As System.Windows.Forms.DataGridView
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents ProsesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem

@@ -9,14 +9,14 @@ Public Class FrmMasterData
     Private Sub FrmMasterData_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Cursor = Cursors.WaitCursor
         Select Case Number_Menu
-            Case "1" : Me.Text = "Data Pengguna" : QueryDataUser(DgPenjualan)
-            Case "2" : Me.Text = "Data Gaji Berkala" : QueryDataGajiBerkala(DgPenjualan)
-            Case "3" : Me.Text = "Data KP4" : QueryDataGajiKP(DgPenjualan)
-            Case "4" : Me.Text = "Data Koreksi" : QueryDataPengaduan(DgPenjualan)
-            Case "5" : Me.Text = "Data Pegawai Honorer" : QueryDataHonor(DgPenjualan)
-            Case "6" : Me.Text = "Data Pendataan Dosen" : QueryDataPendataanDosenYayasan(DgPenjualan)
-            Case "10" : Me.Text = "Data Combo Box" : QueryDataPendukung(DgPenjualan)
-            Case "7", "8", "9" : Me.Text = "Data Pegawai " & JenisPegawai() : QueryDataPegawai(DgPenjualan)
+            Case "1" : Me.Text = "Data Pengguna" : QueryDataUser(DgData)
+            Case "2" : Me.Text = "Data Gaji Berkala" : QueryDataGajiBerkala(DgData)
+            Case "3" : Me.Text = "Data KP4" : QueryDataGajiKP(DgData)
+            Case "4" : Me.Text = "Data Koreksi" : QueryDataPengaduan(DgData)
+            Case "5" : Me.Text = "Data Pegawai Honorer" : QueryDataHonor(DgData)
+            Case "6" : Me.Text = "Data Pendataan Dosen" : QueryDataPendataanDosenYayasan(DgData)
+            Case "10" : Me.Text = "Data Combo Box" : QueryDataPendukung(DgData)
+            Case "7", "8", "9" : Me.Text = "Data Pegawai " & JenisPegawai() : QueryDataPegawai(DgData)
         End Select
         Me.Cursor = Cursors.Default
     End Sub
@@ -25,16 +25,16 @@ Public Class FrmMasterData
     ''' Fills the grid from DtTable through the list's AddROwData*.
     ''' </summary>
     Public Sub Addrow()
-        DgPenjualan.Rows.Clear()
+        DgData.Rows.Clear()
         Select Case Number_Menu
-            Case "1" : AddROwDataUser(DgPenjualan)
-            Case "2" : AddROwDataGajiBerkala(DgPenjualan)
-            Case "3" : AddROwDataGajiKP(DgPenjualan)
-            Case "4" : AddROwDataPengaduan(DgPenjualan)
-            Case "5" : AddROwDataHonor(DgPenjualan)
-            Case "6" : AddROwDataPendataanDosenYayasan(DgPenjualan)
-            Case "10" : AddROwDataPendukung(DgPenjualan)
-            Case "7", "8", "9" : AddROwDataPegawai(DgPenjualan)
+            Case "1" : AddROwDataUser(DgData)
+            Case "2" : AddROwDataGajiBerkala(DgData)
+            Case "3" : AddROwDataGajiKP(DgData)
+            Case "4" : AddROwDataPengaduan(DgData)
+            Case "5" : AddROwDataHonor(DgData)
+            Case "6" : AddROwDataPendataanDosenYayasan(DgData)
+            Case "10" : AddROwDataPendukung(DgData)
+            Case "7", "8", "9" : AddROwDataPegawai(DgData)
         End Select
         LblHalaman.Text = "Halaman " & Page & " dari " & JumPage & "  |  Jumlah data : " & JumROw
     End Sub
@@ -44,14 +44,14 @@ Public Class FrmMasterData
     ''' </summary>
     Public Sub AddrowPage()
         Select Case Number_Menu
-            Case "1" : DataUser(QueryUJI, DgPenjualan, QueryCt)
-            Case "2" : DataGajiBerkala(QueryUJI, DgPenjualan, QueryCt)
-            Case "3" : DataGajiKP(QueryUJI, DgPenjualan, QueryCt)
-            Case "4" : DataPengaduan(QueryUJI, DgPenjualan, QueryCt)
-            Case "5" : DataHonor(QueryUJI, DgPenjualan, QueryCt)
-            Case "6" : DataPendataanDosenYayasan(QueryUJI, DgPenjualan, QueryCt)
-            Case "10" : DataPendukung(QueryUJI, DgPenjualan, QueryCt)
-            Case "7", "8", "9" : DataPegawai(QueryUJI, DgPenjualan, QueryCt)
+            Case "1" : DataUser(QueryUJI, DgData, QueryCt)
+            Case "2" : DataGajiBerkala(QueryUJI, DgData, QueryCt)
+            Case "3" : DataGajiKP(QueryUJI, DgData, QueryCt)
+            Case "4" : DataPengaduan(QueryUJI, DgData, QueryCt)
+            Case "5" : DataHonor(QueryUJI, DgData, QueryCt)
+            Case "6" : DataPendataanDosenYayasan(QueryUJI, DgData, QueryCt)
+            Case "10" : DataPendukung(QueryUJI, DgData, QueryCt)
+            Case "7", "8", "9" : DataPegawai(QueryUJI, DgData, QueryCt)
         End Select
     End Sub
 
@@ -62,14 +62,14 @@ Public Class FrmMasterData
     Private Sub TxtCari_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TxtCari.KeyDown
         If e.KeyCode <> Keys.Enter Then Exit Sub
         Select Case Number_Menu
-            Case "1" : QueryPencarianDataUser(DgPenjualan, TxtCari.Text)
-            Case "2" : QueryPencarianDataGajiBerkala(DgPenjualan, TxtCari.Text)
-            Case "3" : QueryPencarianDataGajiKP(DgPenjualan, TxtCari.Text)
-            Case "4" : QueryPencarianDataPengaduan(DgPenjualan, TxtCari.Text)
-            Case "5" : QueryPencarianDataHonor(DgPenjualan, TxtCari.Text)
-            Case "6" : QueryPencarianDataPendataanDosenYayasan(DgPenjualan, TxtCari.Text)
-            Case "10" : QueryPencarianDataPendukung(DgPenjualan, TxtCari.Text)
-            Case "7", "8", "9" : QueryPencarianDataPegawai(DgPenjualan, TxtCari.Text)
+            Case "1" : QueryPencarianDataUser(DgData, TxtCari.Text)
+            Case "2" : QueryPencarianDataGajiBerkala(DgData, TxtCari.Text)
+            Case "3" : QueryPencarianDataGajiKP(DgData, TxtCari.Text)
+            Case "4" : QueryPencarianDataPengaduan(DgData, TxtCari.Text)
+            Case "5" : QueryPencarianDataHonor(DgData, TxtCari.Text)
+            Case "6" : QueryPencarianDataPendataanDosenYayasan(DgData, TxtCari.Text)
+            Case "10" : QueryPencarianDataPendukung(DgData, TxtCari.Text)
+            Case "7", "8", "9" : QueryPencarianDataPegawai(DgData, TxtCari.Text)
         End Select
     End Sub
 
@@ -100,7 +100,7 @@ Public Class FrmMasterData
         Start = 0
         StExport = True
         AddrowPage()
-        Export_Excel(DgPenjualan, Me.Text)
+        Export_Excel(DgData, Me.Text)
         Start = Awal
         AddrowPage()
     End Sub
@@ -109,7 +109,7 @@ Public Class FrmMasterData
     ''' True when a row is picked; CekNoUrut clears the selection after each load.
     ''' </summary>
     Private Function BarisDipilih() As Boolean
-        Return DgPenjualan.CurrentRow IsNot Nothing AndAlso DgPenjualan.CurrentRow.Selected
+        Return DgData.CurrentRow IsNot Nothing AndAlso DgData.CurrentRow.Selected
     End Function
 
     Private Sub BtnTambah_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnTambah.Click
@@ -125,17 +125,17 @@ Public Class FrmMasterData
     Private Sub BtnUbah_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUbah.Click
         If Not BarisDipilih() Then Exit Sub
         Select Case Number_Menu
-            Case "1" : FrmPenngguna.CariDataUbah(DgPenjualan.CurrentRow.Tag, True)
-            Case "10" : FrmTambahComboBox.CariUbah(DgPenjualan.CurrentRow.Tag)
-            Case "7", "8" : FrmPegawai.CariUbah(DgPenjualan.CurrentRow.Tag, JenisPegawai(), DgPenjualan.CurrentRow.Cells(1).Tag, DgPenjualan.CurrentRow.Cells(2).Tag)
-            Case "9" : FrmPegwaiYaysan.CariUbah(DgPenjualan.CurrentRow.Tag, JenisPegawai(), DgPenjualan.CurrentRow.Cells(1).Tag, DgPenjualan.CurrentRow.Cells(2).Tag)
+            Case "1" : FrmPenngguna.CariDataUbah(DgData.CurrentRow.Tag, True)
+            Case "10" : FrmTambahComboBox.CariUbah(DgData.CurrentRow.Tag)
+            Case "7", "8" : FrmPegawai.CariUbah(DgData.CurrentRow.Tag, JenisPegawai(), DgData.CurrentRow.Cells(1).Tag, DgData.CurrentRow.Cells(2).Tag)
+            Case "9" : FrmPegwaiYaysan.CariUbah(DgData.CurrentRow.Tag, JenisPegawai(), DgData.CurrentRow.Cells(1).Tag, DgData.CurrentRow.Cells(2).Tag)
         End Select
         RefreshData()
     End Sub
 
     Private Sub BtnHapus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnHapus.Click
         If Not BarisDipilih() Then Exit Sub
-        Dim Baris As DataGridViewRow = DgPenjualan.CurrentRow
+        Dim Baris As DataGridViewRow = DgData.CurrentRow
         Select Case Number_Menu
             Case "1" : HapusDataUser(Baris.Tag)
             Case "2" : HapusDataGajiBerkala(Baris.Tag)
@@ -156,7 +156,7 @@ Public Class FrmMasterData
     ''' </summary>
     Private Sub ProsesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProsesToolStripMenuItem.Click, ToolStripMenuItem1.Click
         If Not BarisDipilih() Then Exit Sub
-        Dim Baris As DataGridViewRow = DgPenjualan.CurrentRow
+        Dim Baris As DataGridViewRow = DgData.CurrentRow
         Select Case Number_Menu
             Case "2" : FrmKoreksiGajiBerkala.Cari(Baris.Tag, Baris.Cells(2).Value, Baris.Cells(4).Value, Baris.Cells(5).Value, Baris.Cells(6).Value, Baris.Cells(11).Value, Baris.Cells(1).Tag, Baris.Cells(0).Tag, Baris.Cells(2).Tag)
             Case "3" : FrmKoreksiKP4.Cari(Baris.Tag, Baris.Cells(2).Value, Baris.Cells(4).Value)
@@ -166,13 +166,13 @@ Public Class FrmMasterData
 
     Private Sub RincianToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RincianToolStripMenuItem.Click
         If Not BarisDipilih() Then Exit Sub
-        FrmPegawai_update.CariUbah_Koreksi(DgPenjualan.CurrentRow.Tag)
+        FrmPegawai_update.CariUbah_Koreksi(DgData.CurrentRow.Tag)
         RefreshData()
     End Sub
 
     Private Sub ValidasiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ValidasiToolStripMenuItem.Click
         If Not BarisDipilih() Then Exit Sub
-        ValidasiDataPendataanDosenYayasan(DgPenjualan.CurrentRow.Tag)
+        ValidasiDataPendataanDosenYayasan(DgData.CurrentRow.Tag)
     End Sub
 
     ''' <summary>
@@ -180,23 +180,23 @@ Public Class FrmMasterData
     ''' the list (BtnUbah, as HakAksesTombol left it); the cells' tags are those AddROwDataPegawai
     ''' writes.
     ''' </summary>
-    Private Sub DgPenjualan_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DgPenjualan.CellDoubleClick
+    Private Sub DgData_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DgData.CellDoubleClick
         If e.RowIndex < 0 Then Exit Sub
         Select Case Number_Menu
-            Case "7", "8" : FrmDetailPegawaiMaster.Detail(DgPenjualan.Rows(e.RowIndex).Tag, BtnUbah.Enabled)
-            Case "9" : FrmDetailPegawaiYaysan.Detail(DgPenjualan.Rows(e.RowIndex).Tag, BtnUbah.Enabled)
+            Case "7", "8" : FrmDetailPegawaiMaster.Detail(DgData.Rows(e.RowIndex).Tag, BtnUbah.Enabled)
+            Case "9" : FrmDetailPegawaiYaysan.Detail(DgData.Rows(e.RowIndex).Tag, BtnUbah.Enabled)
         End Select
     End Sub
 
     Private Sub MutasiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MutasiToolStripMenuItem.Click
         If Not BarisDipilih() Then Exit Sub
-        FrmMutasiDosen.CariUbah(DgPenjualan.CurrentRow.Tag, DgPenjualan.CurrentRow.Cells(0).Tag, DgPenjualan.CurrentRow.Cells(1).Tag, DgPenjualan.CurrentRow.Cells(2).Tag)
+        FrmMutasiDosen.CariUbah(DgData.CurrentRow.Tag, DgData.CurrentRow.Cells(0).Tag, DgData.CurrentRow.Cells(1).Tag, DgData.CurrentRow.Cells(2).Tag)
         RefreshData()
     End Sub
 
     Private Sub KP4ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KP4ToolStripMenuItem.Click
         If Not BarisDipilih() Then Exit Sub
-        FrmKP4.BuatKP4(DgPenjualan.CurrentRow.Tag)
+        FrmKP4.BuatKP4(DgData.CurrentRow.Tag)
     End Sub
 
     ''' <summary>
@@ -207,7 +207,7 @@ Public Class FrmMasterData
     ''' </summary>
     Private Sub PrintOutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintOutToolStripMenuItem.Click
         If Not BarisDipilih() Then Exit Sub
-        Dim Id As Integer = CInt(Val(DgPenjualan.CurrentRow.Tag))
+        Dim Id As Integer = CInt(Val(DgData.CurrentRow.Tag))
         Dim Data As New DbReport
         Dim Laporan As CrystalDecisions.CrystalReports.Engine.ReportClass
         If Number_Menu = "2" Then
@@ -244,7 +244,7 @@ Public Class FrmMasterData
     ''' <summary>
     ''' A right click on a row picks it and opens the row's own menu (KlikKananBaris).
     ''' </summary>
-    Private Sub DgPenjualan_CellMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DgPenjualan.CellMouseDown
+    Private Sub DgData_CellMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DgData.CellMouseDown
         KlikKananBaris(sender, e)
     End Sub
 

@@ -28,14 +28,14 @@ Partial Class FrmMonitoring
         Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmMonitoring))
         Me.Panel1 = New System.Windows.Forms.Panel()
-        Me.DgPenjualan = New System.Windows.Forms.DataGridView()
+        Me.DgData = New System.Windows.Forms.DataGridView()
         Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Timer2 = New System.Windows.Forms.Timer(Me.components)
         Me.LoginCheck = New System.ComponentModel.BackgroundWorker()
         Me.Panel1.SuspendLayout()
-        CType(Me.DgPenjualan, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DgData, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'Panel1
@@ -43,34 +43,34 @@ Partial Class FrmMonitoring
         Me.Panel1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.Panel1.Controls.Add(Me.DgPenjualan)
+        Me.Panel1.Controls.Add(Me.DgData)
         Me.Panel1.Location = New System.Drawing.Point(-4, -5)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(331, 432)
         Me.Panel1.TabIndex = 0
         '
-        'DgPenjualan
+        'DgData
         '
-        Me.DgPenjualan.AllowUserToAddRows = False
-        Me.DgPenjualan.AllowUserToDeleteRows = False
-        Me.DgPenjualan.AllowUserToResizeColumns = False
-        Me.DgPenjualan.AllowUserToResizeRows = False
-        Me.DgPenjualan.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.DgData.AllowUserToAddRows = False
+        Me.DgData.AllowUserToDeleteRows = False
+        Me.DgData.AllowUserToResizeColumns = False
+        Me.DgData.AllowUserToResizeRows = False
+        Me.DgData.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.DgPenjualan.BackgroundColor = System.Drawing.Color.White
-        Me.DgPenjualan.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.DgPenjualan.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DgPenjualan.ColumnHeadersVisible = False
-        Me.DgPenjualan.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column2, Me.Column3})
-        Me.DgPenjualan.GridColor = System.Drawing.Color.White
-        Me.DgPenjualan.Location = New System.Drawing.Point(5, 239)
-        Me.DgPenjualan.Name = "DgPenjualan"
-        Me.DgPenjualan.RowHeadersVisible = False
-        Me.DgPenjualan.RowHeadersWidth = 10
-        Me.DgPenjualan.RowTemplate.Height = 25
-        Me.DgPenjualan.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.DgPenjualan.Size = New System.Drawing.Size(323, 179)
-        Me.DgPenjualan.TabIndex = 370
+        Me.DgData.BackgroundColor = System.Drawing.Color.White
+        Me.DgData.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.DgData.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DgData.ColumnHeadersVisible = False
+        Me.DgData.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column2, Me.Column3})
+        Me.DgData.GridColor = System.Drawing.Color.White
+        Me.DgData.Location = New System.Drawing.Point(5, 239)
+        Me.DgData.Name = "DgData"
+        Me.DgData.RowHeadersVisible = False
+        Me.DgData.RowHeadersWidth = 10
+        Me.DgData.RowTemplate.Height = 25
+        Me.DgData.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.DgData.Size = New System.Drawing.Size(323, 179)
+        Me.DgData.TabIndex = 370
         '
         'Column1
         '
@@ -127,12 +127,12 @@ Partial Class FrmMonitoring
         Me.Text = "Monitoring Pegawai Seluruh Wilayah Torlalio-I SUMUT "
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.Panel1.ResumeLayout(False)
-        CType(Me.DgPenjualan, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DgData, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
-    Friend WithEvents DgPenjualan As System.Windows.Forms.DataGridView
+    Friend WithEvents DgData As System.Windows.Forms.DataGridView
     Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column3 As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -8,18 +8,18 @@ Public Class FrmMonitoring
         Call Dg()
     End Sub
     Public Sub Dg()
-        DgPenjualan.Rows.Clear()
-        DgPenjualan.Rows.Add("Jum Perguruan Tinggi ", ":", "0 PTS")
-        DgPenjualan.Rows.Add("Jum Pegawai Struktural", ":", "0 Orang")
-        DgPenjualan.Rows.Add("Jum Dosen DPK", ":", "0 Orang")
-        DgPenjualan.Rows.Add("Jum Honorer", ":", "0 Orang")
-        DgPenjualan.Rows.Add("KGB Tahun " & CStr(SS_003_Pendukung.Tanggal_Server.Year), ":", "0 Orang")
-        DgPenjualan.Rows.Add("Kenaikan Pangkat " & CStr(SS_003_Pendukung.Tanggal_Server.Year), ":", "0 Orang")
-        DgPenjualan.Rows.Add("BUP Tahun " & CStr(SS_003_Pendukung.Tanggal_Server.Year), ":", "0 Orang")
+        DgData.Rows.Clear()
+        DgData.Rows.Add("Jum Perguruan Tinggi ", ":", "0 PTS")
+        DgData.Rows.Add("Jum Pegawai Struktural", ":", "0 Orang")
+        DgData.Rows.Add("Jum Dosen DPK", ":", "0 Orang")
+        DgData.Rows.Add("Jum Honorer", ":", "0 Orang")
+        DgData.Rows.Add("KGB Tahun " & CStr(SS_003_Pendukung.Tanggal_Server.Year), ":", "0 Orang")
+        DgData.Rows.Add("Kenaikan Pangkat " & CStr(SS_003_Pendukung.Tanggal_Server.Year), ":", "0 Orang")
+        DgData.Rows.Add("BUP Tahun " & CStr(SS_003_Pendukung.Tanggal_Server.Year), ":", "0 Orang")
 
         On Error GoTo lanjutdata
         ' With no current row this line throws, and the handler jumps to starting the timer.
-        DgPenjualan.CurrentRow.Selected = False
+        DgData.CurrentRow.Selected = False
 lanjutdata:
         Timer2.Enabled = True
         ' Starting at 18 lets the counter reach 20 after two ticks, so the first fetch starts on
@@ -60,36 +60,36 @@ Pass:
 
 
         On Error GoTo Pass
-        DgPenjualan.CurrentRow.Selected = False
+        DgData.CurrentRow.Selected = False
         Exit Sub
 Pass:
     End Sub
     Sub Warna(ByVal Ind As Integer)
 
-        DgPenjualan.Rows(0).DefaultCellStyle.ForeColor = FrmHome.Label2.ForeColor
-        DgPenjualan.Rows(1).DefaultCellStyle.ForeColor = FrmHome.Label2.ForeColor
-        DgPenjualan.Rows(2).DefaultCellStyle.ForeColor = FrmHome.Label2.ForeColor
-        DgPenjualan.Rows(3).DefaultCellStyle.ForeColor = FrmHome.Label2.ForeColor
-        DgPenjualan.Rows(4).DefaultCellStyle.ForeColor = FrmHome.Label2.ForeColor
-        DgPenjualan.Rows(5).DefaultCellStyle.ForeColor = FrmHome.Label2.ForeColor
-        DgPenjualan.Rows(6).DefaultCellStyle.ForeColor = FrmHome.Label2.ForeColor
+        DgData.Rows(0).DefaultCellStyle.ForeColor = FrmHome.Label2.ForeColor
+        DgData.Rows(1).DefaultCellStyle.ForeColor = FrmHome.Label2.ForeColor
+        DgData.Rows(2).DefaultCellStyle.ForeColor = FrmHome.Label2.ForeColor
+        DgData.Rows(3).DefaultCellStyle.ForeColor = FrmHome.Label2.ForeColor
+        DgData.Rows(4).DefaultCellStyle.ForeColor = FrmHome.Label2.ForeColor
+        DgData.Rows(5).DefaultCellStyle.ForeColor = FrmHome.Label2.ForeColor
+        DgData.Rows(6).DefaultCellStyle.ForeColor = FrmHome.Label2.ForeColor
 
-        DgPenjualan.Rows(Ind).DefaultCellStyle.ForeColor = Color.Red
+        DgData.Rows(Ind).DefaultCellStyle.ForeColor = Color.Red
         ' Index 6 moves the green mark to row 0.
         If Val(Ind + 1) >= 7 Then
-            DgPenjualan.Rows(0).DefaultCellStyle.ForeColor = Color.Green
+            DgData.Rows(0).DefaultCellStyle.ForeColor = Color.Green
         Else
-            DgPenjualan.Rows(Ind + 1).DefaultCellStyle.ForeColor = Color.Green
+            DgData.Rows(Ind + 1).DefaultCellStyle.ForeColor = Color.Green
         End If
     End Sub
     Sub DataLoadGrid()
-        DgPenjualan.Rows(0).Cells(2).Value = SS_003_Pendukung.ValueMoney(PTS) & " PTS"
-        DgPenjualan.Rows(1).Cells(2).Value = SS_003_Pendukung.ValueMoney(Peg_Struktural) & " Orang"
-        DgPenjualan.Rows(2).Cells(2).Value = SS_003_Pendukung.ValueMoney(peg_dpk) & " Orang"
-        DgPenjualan.Rows(3).Cells(2).Value = SS_003_Pendukung.ValueMoney(honor) & " Orang"
-        DgPenjualan.Rows(4).Cells(2).Value = SS_003_Pendukung.ValueMoney(KGB) & " Orang"
-        DgPenjualan.Rows(5).Cells(2).Value = SS_003_Pendukung.ValueMoney(Pangkat) & " Orang"
-        DgPenjualan.Rows(6).Cells(2).Value = SS_003_Pendukung.ValueMoney(BUP) & " Orang"
+        DgData.Rows(0).Cells(2).Value = SS_003_Pendukung.ValueMoney(PTS) & " PTS"
+        DgData.Rows(1).Cells(2).Value = SS_003_Pendukung.ValueMoney(Peg_Struktural) & " Orang"
+        DgData.Rows(2).Cells(2).Value = SS_003_Pendukung.ValueMoney(peg_dpk) & " Orang"
+        DgData.Rows(3).Cells(2).Value = SS_003_Pendukung.ValueMoney(honor) & " Orang"
+        DgData.Rows(4).Cells(2).Value = SS_003_Pendukung.ValueMoney(KGB) & " Orang"
+        DgData.Rows(5).Cells(2).Value = SS_003_Pendukung.ValueMoney(Pangkat) & " Orang"
+        DgData.Rows(6).Cells(2).Value = SS_003_Pendukung.ValueMoney(BUP) & " Orang"
         ' Tag cycles 1 to 6 and then 0, so each of the seven rows turns red in turn. Warna needs
         ' an index from 0 to 6.
         Me.Tag = Me.Tag + 1

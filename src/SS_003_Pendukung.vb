@@ -405,7 +405,7 @@ Module SS_003_Pendukung
     ''' Headers go in row 1 and data from row 2. A cell whose Value is Nothing is written as empty
     ''' text.
     ''' </summary>
-    Sub Export_Excel(ByVal dgvCityDetails As DataGridView, ByVal NamaKolom As String)
+    Sub Export_Excel(ByVal DgData As DataGridView, ByVal NamaKolom As String)
         Dim Exl As New Microsoft.Office.Interop.Excel.Application
         Dim wb As Microsoft.Office.Interop.Excel.Workbook = Exl.Workbooks.Add
         Dim sheet As Microsoft.Office.Interop.Excel.Worksheet = Nothing
@@ -414,16 +414,16 @@ Module SS_003_Pendukung
             Dim startColumnIndex As Integer = 1
             sheet = DirectCast(wb.ActiveSheet, Microsoft.Office.Interop.Excel.Worksheet)
             sheet.Name = NamaKolom
-            For j As Integer = 0 To dgvCityDetails.Columns.Count - 1  '' write column name first
-                sheet.Cells(startRowIndex, startColumnIndex) = dgvCityDetails.Columns(j).HeaderText
+            For j As Integer = 0 To DgData.Columns.Count - 1  '' write column name first
+                sheet.Cells(startRowIndex, startColumnIndex) = DgData.Columns(j).HeaderText
                 startColumnIndex += 1
             Next
             startColumnIndex = 1 : startRowIndex += 1
-            For i As Integer = 0 To dgvCityDetails.Rows.Count - 1
-                For j As Integer = 0 To dgvCityDetails.Columns.Count - 1
+            For i As Integer = 0 To DgData.Rows.Count - 1
+                For j As Integer = 0 To DgData.Columns.Count - 1
                     ' The leading apostrophe makes Excel store the cell as text, keeping leading
                     ' zeros and long digit strings intact.
-                    sheet.Cells(startRowIndex, startColumnIndex) = "'" & Convert.ToString(dgvCityDetails.Rows(i).Cells(j).Value)
+                    sheet.Cells(startRowIndex, startColumnIndex) = "'" & Convert.ToString(DgData.Rows(i).Cells(j).Value)
                     startColumnIndex += 1
                 Next
                 startColumnIndex = 1 : startRowIndex += 1

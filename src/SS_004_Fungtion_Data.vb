@@ -11,7 +11,7 @@ Module SS_004_Fungtion_Data
     Public ST_Pencarian As Boolean
 
     Sub StartPaggin()
-        FrmMasterData.DgPenjualan.Cursor = Cursors.Default
+        FrmMasterData.DgData.Cursor = Cursors.Default
         Start = 0
         Page = 1
     End Sub

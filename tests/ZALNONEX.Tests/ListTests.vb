@@ -6,7 +6,7 @@ Imports ZALNONEX
 Public Class ListTests
 
     Private Shared Function Kolom(ByVal m As FrmMasterData, ByVal i As Integer) As List(Of String)
-        Return m.DgPenjualan.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(i).Value)).ToList()
+        Return m.DgData.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(i).Value)).ToList()
     End Function
 
     Private Shared Function PegawaiBaru(ByVal nama As String) As String
@@ -38,7 +38,7 @@ Public Class ListTests
                                                            End Sub)
                                   KlikKontrol(m.BtnTambah)
                                   ditambah = Kolom(m, 1)
-                                  Pilih(m.DgPenjualan, "Pengguna Uji", 1)
+                                  Pilih(m.DgData, "Pengguna Uji", 1)
                                   SaatForm("FrmPenngguna", Sub(f)
                                                                DirectCast(f, FrmPenngguna).TxtNama.Text = "Pengguna Uji Ubah"
                                                                JawabPesan("Yes")
@@ -48,7 +48,7 @@ Public Class ListTests
                                   KlikKontrol(m.BtnUbah)
                                   diubah = Kolom(m, 1)
                                   sandi = Nilai("select concat(username,' ',password) from si_pengguna where nama='Pengguna Uji Ubah'")
-                                  Pilih(m.DgPenjualan, "Pengguna Uji Ubah", 1)
+                                  Pilih(m.DgData, "Pengguna Uji Ubah", 1)
                                   JawabPesan("Yes")
                                   JawabPesan("OK")
                                   KlikKontrol(m.BtnHapus)
@@ -136,14 +136,14 @@ Public Class ListTests
                    BukaDaftar(Sub() home.BtnPengguna.PerformClick(),
                               Sub(m)
                                   CariDi(m, 0, "cari uji")
-                                  halaman1 = m.DgPenjualan.Rows.Count
+                                  halaman1 = m.DgData.Rows.Count
                                   m.BtnBerikutnya.PerformClick()
-                                  halaman2 = m.DgPenjualan.Rows.Count
+                                  halaman2 = m.DgData.Rows.Count
                                   label = m.LblHalaman.Text
                                   m.BtnBerikutnya.PerformClick()
-                                  lebih = m.DgPenjualan.Rows.Count
+                                  lebih = m.DgData.Rows.Count
                                   CariDi(m, 1, "peneliti")
-                                  peran = m.DgPenjualan.Rows.Count
+                                  peran = m.DgData.Rows.Count
                               End Sub)
                End Sub)
         Assert.Equal(20, halaman1)
@@ -227,7 +227,7 @@ Public Class ListTests
                               Sub(m)
                                   For Each teks In {"KGB" & aiu & ".", "pegawai kgb", "unit kgb", "uji admin"}
                                       CariDi(m, hasil.Count, teks)
-                                      hasil.Add(m.DgPenjualan.Rows.Count)
+                                      hasil.Add(m.DgData.Rows.Count)
                                   Next
                               End Sub)
                End Sub)
@@ -243,7 +243,7 @@ Public Class ListTests
                    Dim home = Beranda("KEUANGAN")
                    BukaDaftar(Sub() home.GajiBerkalaToolStripMenuItem.PerformClick(),
                               Sub(m)
-                                  Pilih(m.DgPenjualan, "Prihal PROSES", 6)
+                                  Pilih(m.DgData, "Prihal PROSES", 6)
                                   SaatForm("FrmKoreksiGajiBerkala", Sub(f)
                                                                         Dim k = DirectCast(f, FrmKoreksiGajiBerkala)
                                                                         k.ComboBox1.Text = "DISETUJUI"
@@ -270,7 +270,7 @@ Public Class ListTests
                    Dim home = Beranda("SUPER USER")
                    BukaDaftar(Sub() home.GajiBerkalaToolStripMenuItem.PerformClick(),
                               Sub(m)
-                                  Pilih(m.DgPenjualan, "Prihal DISETUJUI", 6)
+                                  Pilih(m.DgData, "Prihal DISETUJUI", 6)
                                   JawabPesan("Yes")
                                   JawabPesan("OK")
                                   KlikKontrol(m.BtnHapus)
@@ -293,8 +293,8 @@ Public Class ListTests
                    BukaDaftar(Sub() home.KP4ToolStripMenuItem.PerformClick(),
                               Sub(m)
                                   CariDi(m, 2, "unit kp4")
-                                  analis = m.DgPenjualan.Rows.Count
-                                  Pilih(m.DgPenjualan, "Pegawai KP4", 2)
+                                  analis = m.DgData.Rows.Count
+                                  Pilih(m.DgData, "Pegawai KP4", 2)
                                   SaatForm("FrmKoreksiKP4", Sub(f)
                                                                 Dim k = DirectCast(f, FrmKoreksiKP4)
                                                                 k.ComboBox1.Text = "PROSES"
@@ -311,7 +311,7 @@ Public Class ListTests
                    Dim home = Beranda("KEUANGAN")
                    BukaDaftar(Sub() home.KP4ToolStripMenuItem.PerformClick(), Sub(m)
                                                                                   CariDi(m, 2, "unit kp4")
-                                                                                  keuangan = m.DgPenjualan.Rows.Count
+                                                                                  keuangan = m.DgData.Rows.Count
                                                                               End Sub)
                End Sub)
         Ui.Run(Sub()
@@ -319,8 +319,8 @@ Public Class ListTests
                    BukaDaftar(Sub() home.KP4ToolStripMenuItem.PerformClick(),
                               Sub(m)
                                   CariDi(m, 2, "unit kp4")
-                                  sebelum = m.DgPenjualan.Rows.Count
-                                  Pilih(m.DgPenjualan, "Pegawai KP4", 2)
+                                  sebelum = m.DgData.Rows.Count
+                                  Pilih(m.DgData, "Pegawai KP4", 2)
                                   JawabPesan("Yes")
                                   JawabPesan("OK")
                                   KlikKontrol(m.BtnHapus)
@@ -350,8 +350,8 @@ Public Class ListTests
                    BukaDaftar(Sub() home.KoreksiDataToolStripMenuItem.PerformClick(),
                               Sub(m)
                                   CariDi(m, 0, "pegawai koreksi dua")
-                                  dilihat = m.DgPenjualan.Rows.Count
-                                  Pilih(m.DgPenjualan, "Pegawai Koreksi Dua Baru", 1)
+                                  dilihat = m.DgData.Rows.Count
+                                  Pilih(m.DgData, "Pegawai Koreksi Dua Baru", 1)
                                   SaatForm("FrmPegawai_update", Sub(f)
                                                                     JawabPesan("Yes")
                                                                     JawabPesan("OK")
@@ -359,11 +359,11 @@ Public Class ListTests
                                                                 End Sub)
                                   m.RincianToolStripMenuItem.PerformClick()
                                   CariDi(m, 0, "pegawai koreksi")
-                                  Pilih(m.DgPenjualan, "Pegawai Koreksi Baru", 1)
+                                  Pilih(m.DgData, "Pegawai Koreksi Baru", 1)
                                   JawabPesan("Yes")
                                   JawabPesan("OK")
                                   KlikKontrol(m.BtnHapus)
-                                  kedua = m.DgPenjualan.Rows.Count
+                                  kedua = m.DgData.Rows.Count
                               End Sub)
                    nama = Nilai("select group_concat(nama_lengakap order by nama_lengakap) from si_pegawai where nama_lengakap like 'Pegawai Koreksi%'")
                    sisa = Nilai("select count(*) from si_pegawai_update where nama_lengakap like 'Pegawai Koreksi%'")
@@ -386,8 +386,8 @@ Public Class ListTests
                    BukaDaftar(Sub() KlikKontrol(home.PictureBox4),
                               Sub(m)
                                   CariDi(m, 1, "satpam uji")
-                                  dicari = m.DgPenjualan.Rows.Count
-                                  Pilih(m.DgPenjualan, "Honorer Dua", 1)
+                                  dicari = m.DgData.Rows.Count
+                                  Pilih(m.DgData, "Honorer Dua", 1)
                                   JawabPesan("Yes")
                                   JawabPesan("OK")
                                   KlikKontrol(m.BtnHapus)
@@ -414,11 +414,11 @@ Public Class ListTests
                               Sub(m)
                                   CariDi(m, 0, "dosen")
                                   dicari = Kolom(m, 6).Where(Function(x) x = "Prodi Uji").Count()
-                                  Pilih(m.DgPenjualan, "Dosen Sensus", 1)
+                                  Pilih(m.DgData, "Dosen Sensus", 1)
                                   JawabPesan("Yes")
                                   JawabPesan("OK")
                                   m.ValidasiToolStripMenuItem.PerformClick()
-                                  Pilih(m.DgPenjualan, "Dosen Hapus", 1)
+                                  Pilih(m.DgData, "Dosen Hapus", 1)
                                   JawabPesan("Yes")
                                   JawabPesan("OK")
                                   KlikKontrol(m.BtnHapus)

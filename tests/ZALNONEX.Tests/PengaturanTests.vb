@@ -90,7 +90,7 @@ Public Class PengaturanTests
                                         Sub(m)
                                             simpan("AGAMA", "Uji Agama")
                                             KlikKontrol(m.BtnTambah)
-                                            ditambah = Baris(m.DgPenjualan, 1, 2)
+                                            ditambah = Baris(m.DgData, 1, 2)
                                         End Sub)
                    BukaDaftar(Sub() KlikKontrol(home.PictureBox1),
                                         Sub(m)
@@ -103,10 +103,10 @@ Public Class PengaturanTests
                    BukaDaftar(Sub() home.ComboBoxToolStripMenuItem.PerformClick(),
                                         Sub(m)
                                             CariDi(m, 0, "uji agama")
-                                            Pilih(m.DgPenjualan, "Uji Agama", 2)
+                                            Pilih(m.DgData, "Uji Agama", 2)
                                             simpan(Nothing, "Uji Agama Ubah")
                                             KlikKontrol(m.BtnUbah)
-                                            diubah = Baris(m.DgPenjualan, 1, 2)
+                                            diubah = Baris(m.DgData, 1, 2)
                                         End Sub)
                End Sub)
         Assert.Contains("AG|Uji Agama", ditambah)
@@ -128,13 +128,13 @@ Public Class PengaturanTests
                    Dim home = Beranda("SUPER USER")
                    buat("1")
                    SaatForm("FrmMonitoring", Sub(f)
-                                                 Dim angka = Function() Baris(DirectCast(f, FrmMonitoring).DgPenjualan, 2).Select(Function(x) CInt(Val(x))).ToList()
+                                                 Dim angka = Function() Baris(DirectCast(f, FrmMonitoring).DgData, 2).Select(Function(x) CInt(Val(x))).ToList()
                                                  Tunggu(Function() angka().All(Function(x) x > 0))
                                                  awal = angka()
                                                  buat("2")
                                                  Tunggu(Function() angka().SequenceEqual(awal.Select(Function(x) x + 1)))
                                                  akhir = angka()
-                                                 Dim g = DirectCast(f, FrmMonitoring).DgPenjualan
+                                                 Dim g = DirectCast(f, FrmMonitoring).DgData
                                                  ' The row after the red one is marked green: after row 5, row 6.
                                                  Tunggu(Function() g.Rows(5).DefaultCellStyle.ForeColor = Drawing.Color.Red)
                                                  Assert.Equal(Drawing.Color.Green, g.Rows(6).DefaultCellStyle.ForeColor)

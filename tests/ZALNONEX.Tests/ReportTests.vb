@@ -47,7 +47,7 @@ Public Class ReportTests
         Dim home = Beranda("KEUANGAN")
         BukaDaftar(Sub() menu(home).PerformClick(),
                    Sub(m)
-                       Pilih(m.DgPenjualan, nama, 2)
+                       Pilih(m.DgData, nama, 2)
                        SaatForm("FrmReportViewer", Sub(v)
                                                        baris = Cari(Of TextBox)(v).First().Lines
                                                        v.Close()

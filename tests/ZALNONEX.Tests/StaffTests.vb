@@ -22,8 +22,8 @@ Public Class StaffTests
     ''' Double-clicks the list's row of this staff member, which opens the detail.
     ''' </summary>
     Private Shared Sub Rinci(ByVal md As FrmMasterData, ByVal nama As String)
-        Dim r = Pilih(md.DgPenjualan, nama)
-        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(md.DgPenjualan, New Object() {New DataGridViewCellEventArgs(1, r.Index)})
+        Dim r = Pilih(md.DgData, nama)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(md.DgData, New Object() {New DataGridViewCellEventArgs(1, r.Index)})
     End Sub
 
     ''' <summary>
@@ -45,7 +45,7 @@ Public Class StaffTests
                                             f.Close()
                                         End Sub)
                          KlikKontrol(md.BtnTambah)
-                         Pilih(md.DgPenjualan, nama)
+                         Pilih(md.DgData, nama)
                      End Sub)
     End Sub
 
@@ -68,13 +68,13 @@ Public Class StaffTests
                    Assert.Equal(IO.File.ReadAllBytes(foto), New Net.WebClient().DownloadData(Domain & "file_apps/" & img))
 
                    BukaDaftar(Sub() KlikKontrol(home.PictureBox1), Sub(md)
-                                                Pilih(md.DgPenjualan, "Staf Uji Struktural")
+                                                Pilih(md.DgData, "Staf Uji Struktural")
                                                 SaatForm("FrmPegawai", Sub(x)
                                                                            Tunggu(Function() DirectCast(x, FrmPegawai).Img.Image IsNot Nothing AndAlso DirectCast(x, FrmPegawai).Img.Image.Size = New Drawing.Bitmap(foto).Size)
                                                                            x.Close()
                                                                        End Sub)
                                                 KlikKontrol(md.BtnUbah)
-                                                Pilih(md.DgPenjualan, "Staf Uji Struktural")
+                                                Pilih(md.DgData, "Staf Uji Struktural")
                                                 SaatForm("FrmPegawai", Sub(x)
                                                                            Dim f = DirectCast(x, FrmPegawai)
                                                                            Tunggu(Function() f.Img.Image IsNot Nothing AndAlso f.Img.Image.Size = New Drawing.Bitmap(foto).Size)
@@ -86,7 +86,7 @@ Public Class StaffTests
                    Assert.Equal("Jl. Uji 1", Nilai("select alamat from si_pegawai where nama_lengakap='Staf Uji Struktural'"))
 
                    BukaDaftar(Sub() KlikKontrol(home.PictureBox2), Sub(md)
-                                                Pilih(md.DgPenjualan, "Staf Uji DPK")
+                                                Pilih(md.DgData, "Staf Uji DPK")
                                                 SaatForm("FrmMutasiDosen", Sub(x)
                                                                                Dim f = DirectCast(x, FrmMutasiDosen)
                                                                                f.TxtKodePTS.Text = "UJI01"
@@ -95,7 +95,7 @@ Public Class StaffTests
                                                                                Simpan(f.Button1)
                                                                            End Sub)
                                                 md.MutasiToolStripMenuItem.PerformClick()
-                                                Assert.Equal("Universitas Uji", Pilih(md.DgPenjualan, "Staf Uji DPK").Cells(6).Value)
+                                                Assert.Equal("Universitas Uji", Pilih(md.DgData, "Staf Uji DPK").Cells(6).Value)
                                                 SaatForm("FrmKP4", Sub(x)
                                                                        Dim f = DirectCast(x, FrmKP4)
                                                                        Assert.Equal("Universitas Uji", f.txt_unit_kp4.Text)
@@ -117,7 +117,7 @@ Public Class StaffTests
                                                 md.KP4ToolStripMenuItem.PerformClick()
                                                 Sql("delete from si_kp4 where status='DISETUJUI' and masa_kerja_awal_tahun='18'")
                                             End Sub)
-                   BukaDaftar(Sub() KlikKontrol(home.PictureBox6), Sub(md) Assert.Equal("KOREKSI", Pilih(md.DgPenjualan, "Staf Uji DPK", 2).Cells(7).Value))
+                   BukaDaftar(Sub() KlikKontrol(home.PictureBox6), Sub(md) Assert.Equal("KOREKSI", Pilih(md.DgData, "Staf Uji DPK", 2).Cells(7).Value))
                    Assert.Contains("Proses pindah home base DPK telah dilakukan dengan baik !", Pesan)
                    Assert.Equal("2750000 Istri Uji KP4", Nilai("select concat(penghasilan,' ',nama_keluarga) from si_kp4 join si_kp4_detail on id_relasi=si_kp4.aiu where id_peg=(select aiu from si_pegawai where nama_lengakap='Staf Uji DPK')"))
                End Sub, 180)
@@ -435,7 +435,7 @@ Public Class StaffTests
                                            md.CbFilter.SelectedIndex = uji(1)
                                            md.TxtCari.Text = uji(2)
                                            TekanTombol(md.TxtCari, Keys.Enter)
-                                           Dim r = md.DgPenjualan.Rows.Cast(Of DataGridViewRow).Where(Function(x) CStr(x.Cells(1).Value) = "Staf Uji Kembar").ToList()
+                                           Dim r = md.DgData.Rows.Cast(Of DataGridViewRow).Where(Function(x) CStr(x.Cells(1).Value) = "Staf Uji Kembar").ToList()
                                            Assert.Equal(uji(3), Assert.Single(r).Cells(6).Value)
                                        End Sub)
                    Next
@@ -450,7 +450,7 @@ Public Class StaffTests
                    Dim home = Beranda("SUPER USER")
                    Dim dibuka = False
                    BukaDaftar(Sub() KlikKontrol(home.PictureBox2), Sub(md)
-                                                Pilih(md.DgPenjualan, "Staf Uji Nonaktif")
+                                                Pilih(md.DgData, "Staf Uji Nonaktif")
                                                 SaatForm("FrmKP4", Sub(f)
                                                                        dibuka = True
                                                                        f.Close()
@@ -490,7 +490,7 @@ Public Class StaffTests
                    Sql("update si_pegawai set id_opt=" & ID_User & " where aiu=" & aiu)
                    BukaDaftar(Sub() KlikKontrol(home.PictureBox7), Sub(md)
                                                 CariDi(md, 0, "dosen tiga")
-                                                Pilih(md.DgPenjualan, "Dosen Tiga")
+                                                Pilih(md.DgData, "Dosen Tiga")
                                                 SaatForm("FrmPegawai_update", Sub(u) Simpan(DirectCast(u, FrmPegawai_update).Button1))
                                                 md.RincianToolStripMenuItem.PerformClick()
                                             End Sub)
