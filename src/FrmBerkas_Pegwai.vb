@@ -83,7 +83,6 @@ Public Class FrmBerkas_Pegwai
         ' TextBox1.Tag is only set after a PDF is picked, so the upload runs only then and only
         ' after the database write succeeded; otherwise the form closes only if that write succeeded.
         If StAksi = True AndAlso TextBox1.Tag <> "" Then
-            If ProgresUploadLogo.IsBusy Then ProgresUploadLogo.CancelAsync()
             Do While ProgresUploadLogo.IsBusy : Application.DoEvents() : Loop
             ProgresUploadLogo.WorkerReportsProgress = True
             ProgresUploadLogo.RunWorkerAsync()

@@ -94,12 +94,7 @@ Partial Public Class FrmDetailPegawaiMaster
                 TxtJeniskelamin.Text = DtTable.Rows(0).Item("jekel").ToString
 
 
-                If ProgresLogo.IsBusy = True Then
-                    ProgresLogo.CancelAsync()
-                    Do While ProgresLogo.IsBusy
-                        Application.DoEvents()
-                    Loop
-                End If
+                Do While ProgresLogo.IsBusy : Application.DoEvents() : Loop
 
                 ProgresLogo.WorkerReportsProgress = True
                 Img.Cursor = Cursors.WaitCursor

@@ -64,7 +64,6 @@ Partial Public Class FrmDetailPegawaiMaster
 
         Else
             STLoad = 1
-            If ProgressJabatan.IsBusy Then ProgressJabatan.CancelAsync()
             Do While ProgressJabatan.IsBusy : Application.DoEvents() : Loop
             ProgressJabatan.WorkerReportsProgress = True
             ProgressJabatan.RunWorkerAsync()
@@ -245,10 +244,7 @@ Partial Public Class FrmDetailPegawaiMaster
 
         Else
             STLoad = 1
-            If ProgressDiklat.IsBusy = True Then
-                ProgressDiklat.CancelAsync()
-                Do While ProgressDiklat.IsBusy : Application.DoEvents() : Loop
-            End If
+            Do While ProgressDiklat.IsBusy : Application.DoEvents() : Loop
             ProgressDiklat.WorkerReportsProgress = True
             ProgressDiklat.RunWorkerAsync()
         End If

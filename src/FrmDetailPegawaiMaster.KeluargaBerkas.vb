@@ -85,7 +85,6 @@ Partial Public Class FrmDetailPegawaiMaster
     Sub CariDataSuami_istri()
         If STLoad = 1 Then Exit Sub
         STLoad = 1
-        If ProgresSuami_Istri.IsBusy Then ProgresSuami_Istri.CancelAsync()
         Do While ProgresSuami_Istri.IsBusy : Application.DoEvents() : Loop
         ProgresSuami_Istri.WorkerReportsProgress = True
         ProgresSuami_Istri.RunWorkerAsync()
@@ -346,7 +345,6 @@ Partial Public Class FrmDetailPegawaiMaster
     Public Sub DataPendidikan()
         If STLoad = 1 Then Exit Sub
         STLoad = 1
-        If ProgresPendidikanPegawai.IsBusy Then ProgresPendidikanPegawai.CancelAsync()
         Do While ProgresPendidikanPegawai.IsBusy : Application.DoEvents() : Loop
         ProgresPendidikanPegawai.WorkerReportsProgress = True
         ProgresPendidikanPegawai.RunWorkerAsync()

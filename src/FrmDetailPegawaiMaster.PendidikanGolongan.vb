@@ -258,7 +258,6 @@ Partial Public Class FrmDetailPegawaiMaster
         Else
             STLoad = 1
 
-            If ProgressGolonganPegawai.IsBusy Then ProgressGolonganPegawai.CancelAsync()
             Do While ProgressGolonganPegawai.IsBusy : Application.DoEvents() : Loop
 
             ProgressGolonganPegawai.WorkerReportsProgress = True

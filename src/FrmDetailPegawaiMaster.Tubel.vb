@@ -55,10 +55,7 @@ Partial Public Class FrmDetailPegawaiMaster
 
         STLoad = 1
 
-        If ProgresTubel.IsBusy = True Then
-            ProgresTubel.CancelAsync()
-            Do While ProgresTubel.IsBusy : Application.DoEvents() : Loop
-        End If
+        Do While ProgresTubel.IsBusy : Application.DoEvents() : Loop
         ProgresTubel.WorkerReportsProgress = True
         ProgresTubel.RunWorkerAsync()
     End Sub

@@ -85,7 +85,6 @@ Partial Public Class FrmDetailPegawaiYaysan
                 TxtAgama.Text = DtTable.Rows(0).Item("agama").ToString
                 TxtstatusSosial.Text = DtTable.Rows(0).Item("status_sosial").ToString
                 TxtJeniskelamin.Text = DtTable.Rows(0).Item("jekel").ToString
-                If ProgresLogo.IsBusy Then ProgresLogo.CancelAsync()
                 Do While ProgresLogo.IsBusy : Application.DoEvents() : Loop
                 ProgresLogo.WorkerReportsProgress = True
                 ProgresLogo.RunWorkerAsync()

@@ -169,7 +169,6 @@ Partial Public Class FrmDetailPegawaiYaysan
     Public Sub DataJabatanPegawai()
         If STLoad = 1 Then Exit Sub
         STLoad = 1
-        If ProgressJabatan.IsBusy = True Then ProgressJabatan.CancelAsync()
         Do While ProgressJabatan.IsBusy : Application.DoEvents() : Loop
         ProgressJabatan.WorkerReportsProgress = True
         ProgressJabatan.RunWorkerAsync()
@@ -324,7 +323,6 @@ Partial Public Class FrmDetailPegawaiYaysan
     Public Sub DataDiklatPegawai()
         If STLoad = 1 Then Exit Sub
         STLoad = 1
-        If ProgressDiklat.IsBusy = True Then ProgressDiklat.CancelAsync()
         Do While ProgressDiklat.IsBusy : Application.DoEvents() : Loop
         ProgressDiklat.WorkerReportsProgress = True
         ProgressDiklat.RunWorkerAsync()

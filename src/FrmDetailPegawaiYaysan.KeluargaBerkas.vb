@@ -177,10 +177,7 @@ Partial Public Class FrmDetailPegawaiYaysan
             Exit Sub
         End If
         STLoad = 1
-        If ProgresSuami_Istri.IsBusy Then
-            ProgresSuami_Istri.CancelAsync()
-            Do While ProgresSuami_Istri.IsBusy : Application.DoEvents() : Loop
-        End If
+        Do While ProgresSuami_Istri.IsBusy : Application.DoEvents() : Loop
         ProgresSuami_Istri.WorkerReportsProgress = True
         ProgresSuami_Istri.RunWorkerAsync()
     End Sub

@@ -53,7 +53,6 @@ Partial Public Class FrmDetailPegawaiYaysan
     Sub DataPendidikan()
         If STLoad = 1 Then Exit Sub
         STLoad = 1
-        If ProgresPendidikanPegawai.IsBusy = True Then ProgresPendidikanPegawai.CancelAsync()
         Do While ProgresPendidikanPegawai.IsBusy : Application.DoEvents() : Loop
         ProgresPendidikanPegawai.WorkerReportsProgress = True
         ProgresPendidikanPegawai.RunWorkerAsync()
@@ -277,7 +276,6 @@ Partial Public Class FrmDetailPegawaiYaysan
     Sub DataGlonganPegawai()
         If STLoad = 1 Then Exit Sub
         STLoad = 1
-        If ProgressGolonganPegawai.IsBusy = True Then ProgressGolonganPegawai.CancelAsync()
         Do While ProgressGolonganPegawai.IsBusy : Application.DoEvents() : Loop
         ProgressGolonganPegawai.WorkerReportsProgress = True
         ProgressGolonganPegawai.RunWorkerAsync()

@@ -180,7 +180,6 @@ Partial Public Class FrmDetailPegawaiYaysan
     Sub DataTubelPegawai()
         If STLoad = 1 Then Exit Sub
         STLoad = 1
-        If ProgresTubel.IsBusy Then ProgresTubel.CancelAsync()
         Do While ProgresTubel.IsBusy : Application.DoEvents() : Loop
         ProgresTubel.WorkerReportsProgress = True
         ProgresTubel.RunWorkerAsync()
@@ -349,7 +348,6 @@ Partial Public Class FrmDetailPegawaiYaysan
     Public Sub DataSerdoos()
         If STLoad = 1 Then Exit Sub
         STLoad = 1
-        If Serdos.IsBusy Then Serdos.CancelAsync()
         Do While Serdos.IsBusy : Application.DoEvents() : Loop
         Serdos.WorkerReportsProgress = True
         Serdos.RunWorkerAsync()
@@ -358,7 +356,6 @@ Partial Public Class FrmDetailPegawaiYaysan
     Public Sub DataKaryaIlmia()
         If STLoad = 1 Then Exit Sub
         STLoad = 1
-        If KaryaIlmiah.IsBusy Then KaryaIlmiah.CancelAsync()
         Do While KaryaIlmiah.IsBusy : Application.DoEvents() : Loop
         KaryaIlmiah.WorkerReportsProgress = True
         KaryaIlmiah.RunWorkerAsync()

@@ -134,18 +134,12 @@ Public Class FrmLogin
         Me.TopMost = False
         PictureBox7.Visible = True
         If Me.Tag = True Then
-            If Me.ProgresDosen.IsBusy Then
-                Me.ProgresDosen.CancelAsync()
-                Do While Me.ProgresDosen.IsBusy : Application.DoEvents() : Loop
-            End If
+            Do While Me.ProgresDosen.IsBusy : Application.DoEvents() : Loop
 
             Me.ProgresDosen.WorkerReportsProgress = True
             Me.ProgresDosen.RunWorkerAsync()
         Else
-            If Me.ProgresAdmin.IsBusy Then
-                Me.ProgresAdmin.CancelAsync()
-                Do While Me.ProgresAdmin.IsBusy : Application.DoEvents() : Loop
-            End If
+            Do While Me.ProgresAdmin.IsBusy : Application.DoEvents() : Loop
 
             Me.ProgresAdmin.WorkerReportsProgress = True
             Me.ProgresAdmin.RunWorkerAsync()

@@ -49,7 +49,6 @@ Pass:
 
         ElseIf login_check = 20 Then
             login_check = 0
-            If LoginCheck.IsBusy Then LoginCheck.CancelAsync()
             Do While LoginCheck.IsBusy : Application.DoEvents() : Loop
             LoginCheck.WorkerReportsProgress = True
             LoginCheck.RunWorkerAsync()

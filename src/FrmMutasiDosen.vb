@@ -41,12 +41,7 @@ Public Class FrmMutasiDosen
                 CkPegawai.Tag = DtTable.Rows(0).Item("ket_nonaktif").ToString
                 CkPegawai.Checked = DtTable.Rows(0).Item("st_peg").ToString
 
-                If ProgresLogo.IsBusy = True Then
-                    ProgresLogo.CancelAsync()
-                    Do While ProgresLogo.IsBusy
-                        Application.DoEvents()
-                    Loop
-                End If
+                Do While ProgresLogo.IsBusy : Application.DoEvents() : Loop
                 ProgresLogo.WorkerReportsProgress = True
                 ProgresLogo.RunWorkerAsync()
 

@@ -69,10 +69,7 @@ Public Class FrmPegawai
                 CkPegawai.Tag = DtTable.Rows(0)("ket_nonaktif").ToString
                 CkPegawai.Checked = DtTable.Rows(0)("st_peg").ToString
 
-                If ProgresLogo.IsBusy Then
-                    ProgresLogo.CancelAsync()
-                    Do While ProgresLogo.IsBusy : Application.DoEvents() : Loop
-                End If
+                Do While ProgresLogo.IsBusy : Application.DoEvents() : Loop
                 ProgresLogo.WorkerReportsProgress = True
                 ProgresLogo.RunWorkerAsync()
                 Me.ShowDialog()
@@ -191,10 +188,7 @@ Public Class FrmPegawai
             If ExecuteNonQuery("INSERT into si_pegawai (jenis,nip,nama_lengakap	,st_peg,nidn_nidk,	nik_karpeg,jekel,	status_sosial,npwp,agama,ket_cuti,tgl_lahir,kota_lahir,alamat,no_telpon,	email,bup,bup_awal,bup_akhir,ck_kgb,kgb_yad,ck_pangkat,	pangkat_yad,id_opt,	last_update,unit_kerja,	img,ck_bup,ket_nonaktif,ck_gaji_pokok,golongan_aktif,gaji_pokok,keteragan,	username,	password) values ('" & KarakterInjection(JenisData) & "','" & KarakterInjection(TXTNIPP.Text) & "','" & KarakterInjection(TxtNamaLengkap.Text) & "','" & CkPegawai.Checked.ToString & "','" & KarakterInjection(TxtNIDN.Text) & "','" & KarakterInjection(TxtKAREPG.Text) & "','" & KarakterInjection(CmbJenisKelamin.Text) & "','" & KarakterInjection(CbStatusSosial.Text) & "','" & KarakterInjection(TxtNPWP.Text) & "','" & KarakterInjection(CbAgama.Text) & "','" & KarakterInjection(TxtCuti.Text) & "','" & ReplaceTangganentry(DtTglLahir.Value) & "','" & KarakterInjection(TxtKotaLahir.Text) & "','" & KarakterInjection(TxtAlamat.Text) & "','" & KarakterInjection(TxtNoTelpon.Text) & "','" & KarakterInjection(TxtEmail.Text) & "','" & KarakterInjection(CbBUP.Text) & "','" & ReplaceTangganentry(DtBUPAwal.Value) & "','" & ReplaceTangganentry(DtBupAkhir.Value) & "','" & DTKGBYAD.Checked.ToString & "','" & ReplaceTangganentry(DTKGBYAD.Value) & "','" & DTTglPAngkatYAD.Checked.ToString & "','" & ReplaceTangganentry(DTTglPAngkatYAD.Value) & "','" & KarakterInjection(ID_User) & "','" & ReplaceTangganentry(Tanggal_Server) & "','" & UnitKerja & "','" & KarakterInjection(Nama_File_Gambar) & "','" & CkBUP.Checked.ToString & "','" & KarakterInjection(CkPegawai.Tag) & "','" & CkGajiPokok.Checked.ToString & "','" & KarakterInjection(CmbGolongan.Text) & "','" & ValueNumeric(TXtGajiPokok.Text) & "','" & KarakterInjection(TxtKet.Text) & "','" & KarakterInjection(TXTNIPP.Text) & "','123456')") = True Then
                 If Lokasi_File_gambar <> "" Then
                     If MsgBox("Data pegawai " & JenisData & " berhasil ditambahkan, kami akan melanjutkan proses upload foto pegawai ?", vbQuestion + vbYesNo, "Konfirmasi") = MsgBoxResult.Yes Then
-                        If ProgresUploadLogo.IsBusy Then
-                            ProgresUploadLogo.CancelAsync()
-                            Do While ProgresUploadLogo.IsBusy : Application.DoEvents() : Loop
-                        End If
+                        Do While ProgresUploadLogo.IsBusy : Application.DoEvents() : Loop
                         ProgresUploadLogo.WorkerReportsProgress = True
                         ProgresUploadLogo.RunWorkerAsync()
                         Timer1.Enabled = True
@@ -213,10 +207,7 @@ Public Class FrmPegawai
             If ExecuteNonQuery("update si_pegawai set ck_gaji_pokok='" & CkGajiPokok.Checked & "',golongan_aktif='" & KarakterInjection(CmbGolongan.Text) & "',gaji_pokok='" & ValueNumeric(TXtGajiPokok.Text) & "',keteragan='" & KarakterInjection(TxtKet.Text) & "',nip='" & KarakterInjection(TXTNIPP.Text) & "',ket_nonaktif='" & KarakterInjection(CkPegawai.Tag) & "',nama_lengakap='" & KarakterInjection(TxtNamaLengkap.Text) & "',st_peg='" & CkPegawai.Checked.ToString & "',nidn_nidk='" & KarakterInjection(TxtNIDN.Text) & "',nik_karpeg='" & KarakterInjection(TxtKAREPG.Text) & "',jekel='" & KarakterInjection(CmbJenisKelamin.Text) & "',status_sosial='" & KarakterInjection(CbStatusSosial.Text) & "',npwp='" & KarakterInjection(TxtNPWP.Text) & "',agama='" & KarakterInjection(CbAgama.Text) & "',ket_cuti='" & KarakterInjection(TxtCuti.Text) & "',tgl_lahir='" & ReplaceTangganentry(DtTglLahir.Value) & "',kota_lahir='" & KarakterInjection(TxtKotaLahir.Text) & "',alamat='" & KarakterInjection(TxtAlamat.Text) & "',no_telpon='" & KarakterInjection(TxtNoTelpon.Text) & "',email='" & KarakterInjection(TxtEmail.Text) & "',bup='" & KarakterInjection(CbBUP.Text) & "',bup_awal='" & ReplaceTangganentry(DtBUPAwal.Value) & "',bup_akhir='" & ReplaceTangganentry(DtBupAkhir.Value) & "',ck_kgb='" & DTKGBYAD.Checked.ToString & "',kgb_yad='" & ReplaceTangganentry(DTKGBYAD.Value) & "',ck_pangkat='" & DTTglPAngkatYAD.Checked.ToString & "',pangkat_yad='" & ReplaceTangganentry(DTTglPAngkatYAD.Value) & "',id_opt='" & KarakterInjection(ID_post) & "',last_update='" & ReplaceTangganentry(Tanggal_Server) & "',img='" & KarakterInjection(Nama_File_Gambar) & "',ck_bup='" & CkBUP.Checked.ToString & "' where aiu='" & KarakterInjection(TxtNamaLengkap.Tag) & "'") = True Then
                 If Lokasi_File_gambar <> "" Then
                     If MsgBox("Data pegawai " & JenisData & " berhasil diubah, kami akan melanjutkan proses upload foto pegawai ?", vbQuestion + vbYesNo, "Konfirmasi") = MsgBoxResult.Yes Then
-                        If ProgresUploadLogo.IsBusy Then
-                            ProgresUploadLogo.CancelAsync()
-                            Do While ProgresUploadLogo.IsBusy : Application.DoEvents() : Loop
-                        End If
+                        Do While ProgresUploadLogo.IsBusy : Application.DoEvents() : Loop
                         ProgresUploadLogo.WorkerReportsProgress = True
                         ProgresUploadLogo.RunWorkerAsync()
                         Timer1.Enabled = True

@@ -95,10 +95,7 @@ Public Class FrmPegawai_update
             DtBupAkhir.Value = DtTable.Rows(0).Item("bup_akhir").ToString
             CkPegawai.Tag = DtTable.Rows(0).Item("ket_nonaktif").ToString
             CkPegawai.Checked = DtTable.Rows(0).Item("st_peg").ToString
-            If ProgresLogo.IsBusy = True Then
-                ProgresLogo.CancelAsync()
-                Do While ProgresLogo.IsBusy : Application.DoEvents() : Loop
-            End If
+            Do While ProgresLogo.IsBusy : Application.DoEvents() : Loop
             ProgresLogo.WorkerReportsProgress = True
             ProgresLogo.RunWorkerAsync()
 
@@ -170,10 +167,7 @@ Public Class FrmPegawai_update
             CkPegawai.Tag = DtTable.Rows(0).Item("ket_nonaktif").ToString
             CkPegawai.Checked = DtTable.Rows(0).Item("st_peg").ToString
             ID_post = ID_User
-            If ProgresLogo.IsBusy = True Then
-                ProgresLogo.CancelAsync()
-                Do While ProgresLogo.IsBusy : Application.DoEvents() : Loop
-            End If
+            Do While ProgresLogo.IsBusy : Application.DoEvents() : Loop
             ProgresLogo.WorkerReportsProgress = True
             ProgresLogo.RunWorkerAsync()
 
@@ -301,10 +295,7 @@ Public Class FrmPegawai_update
 
                 If Lokasi_File_gambar <> "" Then
                     If MsgBox("Perubahan data pegawai " & JenisData & " berhasil diajukan, kami akan melanjutkan proses upload foto pegawai ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Konfirmasi") = MsgBoxResult.Yes Then
-                        If ProgresUploadLogo.IsBusy = True Then
-                            ProgresUploadLogo.CancelAsync()
-                            Do While ProgresUploadLogo.IsBusy : Application.DoEvents() : Loop
-                        End If
+                        Do While ProgresUploadLogo.IsBusy : Application.DoEvents() : Loop
                         ProgresUploadLogo.WorkerReportsProgress = True
                         ProgresUploadLogo.RunWorkerAsync()
                         Timer1.Enabled = True
@@ -327,10 +318,7 @@ Public Class FrmPegawai_update
 
                 If Lokasi_File_gambar <> "" Then
                     If MsgBox("Data pegawai " & JenisData & " berhasil diubah, kami akan melanjutkan proses upload foto pegawai ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Konfirmasi") = MsgBoxResult.Yes Then
-                        If ProgresUploadLogo.IsBusy = True Then
-                            ProgresUploadLogo.CancelAsync()
-                            Do While ProgresUploadLogo.IsBusy : Application.DoEvents() : Loop
-                        End If
+                        Do While ProgresUploadLogo.IsBusy : Application.DoEvents() : Loop
                         ProgresUploadLogo.WorkerReportsProgress = True
                         ProgresUploadLogo.RunWorkerAsync()
                         Timer1.Enabled = True

@@ -57,7 +57,6 @@ Public Class FrmPegwaiYaysan
                 Me.CkPegawai.Tag = DtTable.Rows(0).Item("ket_nonaktif").ToString
                 Me.CkPegawai.Checked = DtTable.Rows(0).Item("st_peg").ToString
 
-                If Me.ProgresLogo.IsBusy = True Then Me.ProgresLogo.CancelAsync()
                 Do While Me.ProgresLogo.IsBusy : Application.DoEvents() : Loop
                 Me.ProgresLogo.WorkerReportsProgress = True
                 Me.ProgresLogo.RunWorkerAsync()
@@ -202,7 +201,6 @@ Public Class FrmPegwaiYaysan
 
                     If MsgBox("Data pegawai " + JenisData + " berhasil ditambahkan, kami akan melanjutkan proses upload foto pegawai ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Konfirmasi") = MsgBoxResult.Yes Then
 
-                        If Me.ProgresUploadLogo.IsBusy = True Then ProgresUploadLogo.CancelAsync()
                         Do While Me.ProgresUploadLogo.IsBusy : Application.DoEvents() : Loop
                         Me.ProgresUploadLogo.WorkerReportsProgress = True
                         Me.ProgresUploadLogo.RunWorkerAsync()
@@ -225,7 +223,6 @@ Public Class FrmPegwaiYaysan
 
                 If Lokasi_File_gambar <> "" Then
                     If MsgBox("Data pegawai " + JenisData + " berhasil diubah, kami akan melanjutkan proses upload foto pegawai ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Konfirmasi") = MsgBoxResult.Yes Then
-                        If Me.ProgresUploadLogo.IsBusy = True Then ProgresUploadLogo.CancelAsync()
                         Do While Me.ProgresUploadLogo.IsBusy : Application.DoEvents() : Loop
                         Me.ProgresUploadLogo.WorkerReportsProgress = True
                         Me.ProgresUploadLogo.RunWorkerAsync()
