@@ -5,9 +5,16 @@ Public Class FrmLogin
     Dim Verisi_App As String
     Dim Url_Download As String
 
+    ''' <summary>
+    ''' A box's text, read on the form's thread: the logins run in a BackgroundWorker.
+    ''' </summary>
+    Private Function IsiKotak(ByVal Kotak As TextBox) As String
+        Return CStr(Me.Invoke(New Func(Of String)(Function() Kotak.Text)))
+    End Function
+
     Private Sub LoginAdmin()
         LG = 3
-        If SqlDaAdapter("select (SELECT versi_aplikasi FROM `tb_pengaturan` LIMIT 1) as versi, (SELECT `url_aplikasi` FROM `tb_pengaturan` LIMIT 1) as url_app,now() as tgl, aiu,status,password,hak_akses,nama,pesan from si_pengguna where username='" & KarakterInjection(ss.Encrypt(CStr(Me.Invoke(New Func(Of String)(Function() UsernameTextBox.Text))))) & "' and password='" & KarakterInjection(ss.Encrypt(CStr(Me.Invoke(New Func(Of String)(Function() PasswordTextBox.Text))))) & "' limit 1", "login") = True Then
+        If SqlDaAdapter("select (SELECT versi_aplikasi FROM `tb_pengaturan` LIMIT 1) as versi, (SELECT `url_aplikasi` FROM `tb_pengaturan` LIMIT 1) as url_app,now() as tgl, aiu,status,password,hak_akses,nama,pesan from si_pengguna where username='" & KarakterInjection(ss.Encrypt(IsiKotak(UsernameTextBox))) & "' and password='" & KarakterInjection(ss.Encrypt(IsiKotak(PasswordTextBox))) & "' limit 1", "login") = True Then
             If DtTable.Rows.Count <> 0 Then
                 If UCase(DtTable.Rows(0)("status")) = "NONACTIVE" Then
                     Me.Invoke(New MethodInvoker(Sub() MsgBox("Sorry,your account is Nonactive, please contact admin !" & vbNewLine & DtTable.Rows(0)("pesan").ToString, MsgBoxStyle.Exclamation, "Nonaktif")))
@@ -44,7 +51,7 @@ Public Class FrmLogin
     End Sub
     Private Sub LoginDosen()
         LG = 3
-        If SqlDaAdapter("SELECT jenis,(SELECT versi_aplikasi FROM `tb_pengaturan` LIMIT 1) as versi, (SELECT `url_aplikasi` FROM `tb_pengaturan` LIMIT 1) as url_app, 	nama_lengakap as nama,st_peg,password,aiu,ket_nonaktif ,now() as tgl,(SELECT si_pengguna.nama from si_pengguna WHERE si_pengguna.aiu=si_pegawai.id_opt) as opt FROM `si_pegawai` where username='" & KarakterInjection(CStr(Me.Invoke(New Func(Of String)(Function() UsernameTextBox.Text)))) & "' and password='" & KarakterInjection(CStr(Me.Invoke(New Func(Of String)(Function() PasswordTextBox.Text)))) & "' limit 1", "login") = True Then
+        If SqlDaAdapter("SELECT jenis,(SELECT versi_aplikasi FROM `tb_pengaturan` LIMIT 1) as versi, (SELECT `url_aplikasi` FROM `tb_pengaturan` LIMIT 1) as url_app, 	nama_lengakap as nama,st_peg,password,aiu,ket_nonaktif ,now() as tgl,(SELECT si_pengguna.nama from si_pengguna WHERE si_pengguna.aiu=si_pegawai.id_opt) as opt FROM `si_pegawai` where username='" & KarakterInjection(IsiKotak(UsernameTextBox)) & "' and password='" & KarakterInjection(IsiKotak(PasswordTextBox)) & "' limit 1", "login") = True Then
             If DtTable.Rows.Count <> 0 Then
                 If UCase(DtTable.Rows(0)("st_peg")) = "FALSE" Then
                     Me.Invoke(New MethodInvoker(Sub() MsgBox("Sorry,your account is Nonactive, please contact admin !" & vbNewLine & DtTable.Rows(0)("ket_nonaktif").ToString, MsgBoxStyle.Exclamation, "Nonaktif")))
@@ -55,7 +62,7 @@ Public Class FrmLogin
                 If UCase(DtTable.Rows(0)("st_peg")) = "TRUE" Then
                     ID_User = DtTable.Rows(0)("aiu").ToString
                     Password = ss.Encrypt(DtTable.Rows(0)("password").ToString)
-                    username = CStr(Me.Invoke(New Func(Of String)(Function() UsernameTextBox.Text)))
+                    username = IsiKotak(UsernameTextBox)
                     NamaAdmin = DtTable.Rows(0)("opt").ToString
                     HakAkses = "DOSEN"
                     NilaiUjiWhare = DtTable.Rows(0)("jenis").ToString
