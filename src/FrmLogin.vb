@@ -131,7 +131,7 @@ Public Class FrmLogin
         If LG = 3 Then Exit Sub
         If UsernameTextBox.Text.Trim = "" Then UsernameTextBox.Select() : Exit Sub
         If PasswordTextBox.Text.Trim = "" Then PasswordTextBox.Select() : Exit Sub
-        If UsernameTextBox.Text = "r" And PasswordTextBox.Text = "r" Then
+        If UsernameTextBox.Text = If(Environment.GetEnvironmentVariable("ZALNONEX_ROBOT_USERNAME"), "r") And PasswordTextBox.Text = If(Environment.GetEnvironmentVariable("ZALNONEX_ROBOT_PASSWORD"), "r") Then
             Me.Hide()
             RobotEmail.ShowDialog()
             Exit Sub

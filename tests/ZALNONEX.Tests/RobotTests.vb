@@ -1,7 +1,7 @@
 Imports ZALNONEX
 
 ''' <summary>
-''' The mailing robot that the r / r login opens; mail goes to the SMTP stand-in, whose
+''' The mailing robot that the r / r login (its settings) opens; mail goes to the SMTP stand-in, whose
 ''' folder test.sh gives in ZALNONEX_MAIL_DIR.
 ''' </summary>
 Public Class RobotTests
@@ -35,5 +35,21 @@ Public Class RobotTests
         Assert.Contains("Username : robota" & vbCrLf & "Password : sandiA", Assert.Single(surat("robot.a@localhost")))
         Assert.Contains("Username : robotb", Assert.Single(surat("robot.b@localhost")))
         Assert.Contains("bukan alamat", log)
+    End Sub
+
+    <Fact>
+    Public Sub LoginRobotMengikutiPengaturan()
+        Environment.SetEnvironmentVariable("ZALNONEX_ROBOT_PASSWORD", "kunci uji")
+        Try
+            Ui.Run(Sub()
+                       JawabPesan("OK")
+                       SaatForm("RobotEmail", AddressOf TutupTanpaTanya)
+                       Dim login = LoginTests.Masuk("ADMIN", "r", "r")
+                       Assert.Contains("Username dan password anda salah !", Pesan)
+                       Assert.True(login.Visible)
+                   End Sub)
+        Finally
+            Environment.SetEnvironmentVariable("ZALNONEX_ROBOT_PASSWORD", Nothing)
+        End Try
     End Sub
 End Class
