@@ -184,10 +184,11 @@ Public Class FrmPegawai
 
     End Sub
     Public Sub SImpan()
+        Dim PasswordBaru As String = PasswordAwal()
         If Konfirmasi("simpan") = True Then
-            If ExecuteNonQuery("INSERT into si_pegawai (jenis,nip,nama_lengakap	,st_peg,nidn_nidk,	nik_karpeg,jekel,	status_sosial,npwp,agama,ket_cuti,tgl_lahir,kota_lahir,alamat,no_telpon,	email,bup,bup_awal,bup_akhir,ck_kgb,kgb_yad,ck_pangkat,	pangkat_yad,id_opt,	last_update,unit_kerja,	img,ck_bup,ket_nonaktif,ck_gaji_pokok,golongan_aktif,gaji_pokok,keteragan,	username,	password) values ('" & KarakterInjection(JenisData) & "','" & KarakterInjection(TXTNIPP.Text) & "','" & KarakterInjection(TxtNamaLengkap.Text) & "','" & CkPegawai.Checked.ToString & "','" & KarakterInjection(TxtNIDN.Text) & "','" & KarakterInjection(TxtKAREPG.Text) & "','" & KarakterInjection(CmbJenisKelamin.Text) & "','" & KarakterInjection(CbStatusSosial.Text) & "','" & KarakterInjection(TxtNPWP.Text) & "','" & KarakterInjection(CbAgama.Text) & "','" & KarakterInjection(TxtCuti.Text) & "','" & ReplaceTangganentry(DtTglLahir.Value) & "','" & KarakterInjection(TxtKotaLahir.Text) & "','" & KarakterInjection(TxtAlamat.Text) & "','" & KarakterInjection(TxtNoTelpon.Text) & "','" & KarakterInjection(TxtEmail.Text) & "','" & KarakterInjection(CbBUP.Text) & "','" & ReplaceTangganentry(DtBUPAwal.Value) & "','" & ReplaceTangganentry(DtBupAkhir.Value) & "','" & DTKGBYAD.Checked.ToString & "','" & ReplaceTangganentry(DTKGBYAD.Value) & "','" & DTTglPAngkatYAD.Checked.ToString & "','" & ReplaceTangganentry(DTTglPAngkatYAD.Value) & "','" & KarakterInjection(ID_User) & "','" & ReplaceTangganentry(Tanggal_Server) & "','" & UnitKerja & "','" & KarakterInjection(Nama_File_Gambar) & "','" & CkBUP.Checked.ToString & "','" & KarakterInjection(CkPegawai.Tag) & "','" & CkGajiPokok.Checked.ToString & "','" & KarakterInjection(CmbGolongan.Text) & "','" & ValueNumeric(TXtGajiPokok.Text) & "','" & KarakterInjection(TxtKet.Text) & "','" & KarakterInjection(TXTNIPP.Text) & "','123456')") = True Then
+            If ExecuteNonQuery("INSERT into si_pegawai (jenis,nip,nama_lengakap	,st_peg,nidn_nidk,	nik_karpeg,jekel,	status_sosial,npwp,agama,ket_cuti,tgl_lahir,kota_lahir,alamat,no_telpon,	email,bup,bup_awal,bup_akhir,ck_kgb,kgb_yad,ck_pangkat,	pangkat_yad,id_opt,	last_update,unit_kerja,	img,ck_bup,ket_nonaktif,ck_gaji_pokok,golongan_aktif,gaji_pokok,keteragan,	username,	password) values ('" & KarakterInjection(JenisData) & "','" & KarakterInjection(TXTNIPP.Text) & "','" & KarakterInjection(TxtNamaLengkap.Text) & "','" & CkPegawai.Checked.ToString & "','" & KarakterInjection(TxtNIDN.Text) & "','" & KarakterInjection(TxtKAREPG.Text) & "','" & KarakterInjection(CmbJenisKelamin.Text) & "','" & KarakterInjection(CbStatusSosial.Text) & "','" & KarakterInjection(TxtNPWP.Text) & "','" & KarakterInjection(CbAgama.Text) & "','" & KarakterInjection(TxtCuti.Text) & "','" & ReplaceTangganentry(DtTglLahir.Value) & "','" & KarakterInjection(TxtKotaLahir.Text) & "','" & KarakterInjection(TxtAlamat.Text) & "','" & KarakterInjection(TxtNoTelpon.Text) & "','" & KarakterInjection(TxtEmail.Text) & "','" & KarakterInjection(CbBUP.Text) & "','" & ReplaceTangganentry(DtBUPAwal.Value) & "','" & ReplaceTangganentry(DtBupAkhir.Value) & "','" & DTKGBYAD.Checked.ToString & "','" & ReplaceTangganentry(DTKGBYAD.Value) & "','" & DTTglPAngkatYAD.Checked.ToString & "','" & ReplaceTangganentry(DTTglPAngkatYAD.Value) & "','" & KarakterInjection(ID_User) & "','" & ReplaceTangganentry(Tanggal_Server) & "','" & UnitKerja & "','" & KarakterInjection(Nama_File_Gambar) & "','" & CkBUP.Checked.ToString & "','" & KarakterInjection(CkPegawai.Tag) & "','" & CkGajiPokok.Checked.ToString & "','" & KarakterInjection(CmbGolongan.Text) & "','" & ValueNumeric(TXtGajiPokok.Text) & "','" & KarakterInjection(TxtKet.Text) & "','" & KarakterInjection(TXTNIPP.Text) & "','" & PasswordBaru & "')") = True Then
                 If Lokasi_File_gambar <> "" Then
-                    If MsgBox("Data pegawai " & JenisData & " berhasil ditambahkan, kami akan melanjutkan proses upload foto pegawai ?", vbQuestion + vbYesNo, "Konfirmasi") = MsgBoxResult.Yes Then
+                    If MsgBox("Data pegawai " & JenisData & " berhasil ditambahkan (password awal: " & PasswordBaru & "), kami akan melanjutkan proses upload foto pegawai ?", vbQuestion + vbYesNo, "Konfirmasi") = MsgBoxResult.Yes Then
                         Do While ProgresUploadLogo.IsBusy : Application.DoEvents() : Loop
                         ProgresUploadLogo.WorkerReportsProgress = True
                         ProgresUploadLogo.RunWorkerAsync()
@@ -195,7 +196,7 @@ Public Class FrmPegawai
                         FrmLoading.ShowDialog()
                     End If
                 Else
-                    MsgBox("Data pegawai " & JenisData & " berhasil ditambahkan!", vbInformation, "Pesan")
+                    MsgBox("Data pegawai " & JenisData & " berhasil ditambahkan (password awal: " & PasswordBaru & ")!", vbInformation, "Pesan")
                 End If
                 Bersih()
             End If
@@ -276,7 +277,7 @@ Public Class FrmPegawai
 
     Private Sub CkPegawai_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CkPegawai.CheckedChanged
         If CkPegawai.Checked = False Then
-            CkPegawai.Tag = InputBox("Silahkan tuliskan keterngan pegawai nonaktif ", "Status Nonaktif", CkPegawai.Tag)
+            If Visible Then CkPegawai.Tag = InputBox("Silahkan tuliskan keterngan pegawai nonaktif ", "Status Nonaktif", CkPegawai.Tag)
             ToolTip1.SetToolTip(CkPegawai, CkPegawai.Tag)
         End If
     End Sub

@@ -192,6 +192,7 @@ Public Class FrmPegawai_update
 
     Sub Bersih()
         TxtNamaLengkap.Clear()
+        TxtNamaLengkap.Tag = Nothing
         CkPegawai.Checked = True
         TXTNIPP.Clear()
         TxtKAREPG.Clear()
@@ -395,7 +396,7 @@ Public Class FrmPegawai_update
 
     Private Sub CkPegawai_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CkPegawai.CheckedChanged
         If CkPegawai.Checked = False Then
-            CkPegawai.Tag = InputBox("Silahkan tuliskan keterngan pegawai nonaktif ", "Status Nonaktif", CkPegawai.Tag)
+            If Visible Then CkPegawai.Tag = InputBox("Silahkan tuliskan keterngan pegawai nonaktif ", "Status Nonaktif", CkPegawai.Tag)
             ToolTip1.SetToolTip(CkPegawai, CkPegawai.Tag)
         End If
     End Sub

@@ -28,15 +28,22 @@ Public Class FrmPegwaiYaysan
                 Me.TxtNamaLengkap.Tag = Id
                 Nama_File_Gambar = DtTable.Rows(0).Item("img").ToString
                 Me.TxtCuti.Text = DtTable.Rows(0).Item("ket_cuti").ToString
-                Me.TxtNIDN.Text = DtTable.Rows(0).Item("nip").ToString
+                Me.TxtNIDN.Text = DtTable.Rows(0).Item("nidn_nidk").ToString
                 Me.TXTNIPP.Text = DtTable.Rows(0).Item("nip").ToString
+                Me.TxtKAREPG.Text = DtTable.Rows(0).Item("nik_karpeg").ToString
                 Me.TxtEmail.Text = DtTable.Rows(0).Item("email").ToString
                 Me.TxtKotaLahir.Text = DtTable.Rows(0).Item("kota_lahir").ToString
                 Me.TxtNPWP.Text = DtTable.Rows(0).Item("npwp").ToString
-                Me.DtTglLahir.Value = DtTable.Rows(0).Item("tgl_lahir").ToString
+                If Not IsDBNull(DtTable.Rows(0).Item("tgl_lahir")) Then Me.DtTglLahir.Value = DtTable.Rows(0).Item("tgl_lahir").ToString
                 Me.TxtAlamat.Text = DtTable.Rows(0).Item("alamat").ToString
                 Me.TxtNoTelpon.Text = DtTable.Rows(0).Item("no_telpon").ToString
                 CekData(DtTable.Rows(0).Item("pekerjaan_lain_lain").ToString)
+                Me.DTKGBYAD.Checked = UCase(DtTable.Rows(0).Item("ck_kgb").ToString) = "TRUE"
+                If Not IsDBNull(DtTable.Rows(0).Item("kgb_yad")) Then Me.DTKGBYAD.Value = DtTable.Rows(0).Item("kgb_yad").ToString
+                Me.DTTglPAngkatYAD.Checked = UCase(DtTable.Rows(0).Item("ck_pangkat").ToString) = "TRUE"
+                If Not IsDBNull(DtTable.Rows(0).Item("pangkat_yad")) Then Me.DTTglPAngkatYAD.Value = DtTable.Rows(0).Item("pangkat_yad").ToString
+                Me.TxtKet.Text = DtTable.Rows(0).Item("keteragan").ToString
+                Me.CkGajiPokok.Checked = UCase(DtTable.Rows(0).Item("ck_gaji_pokok").ToString) = "TRUE"
 
                 If Me.CkGajiPokok.Checked = True Then
                     On Error Resume Next
@@ -52,6 +59,12 @@ Public Class FrmPegwaiYaysan
                 Me.CbAgama.Text = DtTable.Rows(0).Item("agama").ToString
                 Me.CbStatusSosial.Text = DtTable.Rows(0).Item("status_sosial").ToString
                 Me.CmbJenisKelamin.Text = DtTable.Rows(0).Item("jekel").ToString
+                Me.CkBUP.Checked = UCase(DtTable.Rows(0).Item("ck_bup").ToString) = "TRUE"
+                Me.CbBUP.Text = DtTable.Rows(0).Item("bup").ToString
+                Me.DtBUPAwal.Checked = Me.CkBUP.Checked
+                Me.DtBupAkhir.Checked = Me.CkBUP.Checked
+                If Not IsDBNull(DtTable.Rows(0).Item("bup_awal")) Then Me.DtBUPAwal.Value = DtTable.Rows(0).Item("bup_awal").ToString
+                If Not IsDBNull(DtTable.Rows(0).Item("bup_akhir")) Then Me.DtBupAkhir.Value = DtTable.Rows(0).Item("bup_akhir").ToString
                 Me.CmbFaultasLain.Text = DtTable.Rows(0).Item("fakultas").ToString
                 Me.cmbProdi.Text = DtTable.Rows(0).Item("prodi").ToString
                 Me.CkPegawai.Tag = DtTable.Rows(0).Item("ket_nonaktif").ToString
@@ -196,7 +209,7 @@ Public Class FrmPegwaiYaysan
     End Sub
     Sub SImpan()
         If Konfirmasi("simpan") = True Then
-            If ExecuteNonQuery("INSERT into si_pegawai (jenis,nip,nama_lengakap	,st_peg,nidn_nidk,	nik_karpeg,jekel,	status_sosial,npwp,agama,ket_cuti,tgl_lahir,kota_lahir,alamat,no_telpon,	email,bup,bup_awal,bup_akhir,ck_kgb,kgb_yad,ck_pangkat,	pangkat_yad,id_opt,	last_update,unit_kerja,	img,ck_bup,ket_nonaktif,ck_gaji_pokok,golongan_aktif,gaji_pokok,keteragan,	username,	password,pekerjaan_lain_lain,fakultas,prodi) values ('" + JenisData + "','" + KarakterInjection(TxtNIDN.Text) + "','" + KarakterInjection(TxtNamaLengkap.Text) + "','" + CkPegawai.Checked.ToString + "','" + KarakterInjection(TxtNIDN.Text) + "','" + KarakterInjection(TxtKAREPG.Text) + "','" + KarakterInjection(CmbJenisKelamin.Text) + "','" + KarakterInjection(CbStatusSosial.Text) + "','" + KarakterInjection(TxtNPWP.Text) + "','" + KarakterInjection(CbAgama.Text) + "','" + KarakterInjection(TxtCuti.Text) + "','" + ReplaceTangganentry(DtTglLahir.Value) + "','" + KarakterInjection(TxtKotaLahir.Text) + "','" + KarakterInjection(TxtAlamat.Text) + "','" + KarakterInjection(TxtNoTelpon.Text) + "','" + KarakterInjection(TxtEmail.Text) + "','" + KarakterInjection(CbBUP.Text) + "','" + ReplaceTangganentry(Me.DtBUPAwal.Value) + "','" + ReplaceTangganentry(Me.DtBupAkhir.Value) + "','" + Me.DTKGBYAD.Checked.ToString + "','" + ReplaceTangganentry(Me.DTKGBYAD.Value) + "','" + Me.DTTglPAngkatYAD.Checked.ToString + "','" + ReplaceTangganentry(Me.DTTglPAngkatYAD.Value) + "','" + ID_User + "','" + ReplaceTangganentry(Tanggal_Server) + "','" + UnitKerja + "','" + Nama_File_Gambar + "','" + Me.CkBUP.Checked.ToString + "','" + KarakterInjection(Me.CkPegawai.Tag) + "','" + Me.CkGajiPokok.Checked.ToString + "','" + KarakterInjection(Me.CmbGolongan.Text) + "','" + CStr(ValueNumeric(Me.TXtGajiPokok.Text)) + "','" + KarakterInjection(Me.TxtKet.Text) + "','" + KarakterInjection(Me.TxtNIDN.Text) + "','123456','" + KarakterInjection(Me.DataGridView1.Tag) + "','" + KarakterInjection(Me.CmbFaultasLain.Text) + "','" + KarakterInjection(Me.cmbProdi.Text) + "')") = True Then
+            If ExecuteNonQuery("INSERT into si_pegawai (jenis,nip,nama_lengakap	,st_peg,nidn_nidk,	nik_karpeg,jekel,	status_sosial,npwp,agama,ket_cuti,tgl_lahir,kota_lahir,alamat,no_telpon,	email,bup,bup_awal,bup_akhir,ck_kgb,kgb_yad,ck_pangkat,	pangkat_yad,id_opt,	last_update,unit_kerja,	img,ck_bup,ket_nonaktif,ck_gaji_pokok,golongan_aktif,gaji_pokok,keteragan,	username,	password,pekerjaan_lain_lain,fakultas,prodi) values ('" + JenisData + "','" + KarakterInjection(TxtNIDN.Text) + "','" + KarakterInjection(TxtNamaLengkap.Text) + "','" + CkPegawai.Checked.ToString + "','" + KarakterInjection(TxtNIDN.Text) + "','" + KarakterInjection(TxtKAREPG.Text) + "','" + KarakterInjection(CmbJenisKelamin.Text) + "','" + KarakterInjection(CbStatusSosial.Text) + "','" + KarakterInjection(TxtNPWP.Text) + "','" + KarakterInjection(CbAgama.Text) + "','" + KarakterInjection(TxtCuti.Text) + "','" + ReplaceTangganentry(DtTglLahir.Value) + "','" + KarakterInjection(TxtKotaLahir.Text) + "','" + KarakterInjection(TxtAlamat.Text) + "','" + KarakterInjection(TxtNoTelpon.Text) + "','" + KarakterInjection(TxtEmail.Text) + "','" + KarakterInjection(CbBUP.Text) + "','" + ReplaceTangganentry(Me.DtBUPAwal.Value) + "','" + ReplaceTangganentry(Me.DtBupAkhir.Value) + "','" + Me.DTKGBYAD.Checked.ToString + "','" + ReplaceTangganentry(Me.DTKGBYAD.Value) + "','" + Me.DTTglPAngkatYAD.Checked.ToString + "','" + ReplaceTangganentry(Me.DTTglPAngkatYAD.Value) + "','" + ID_User + "','" + ReplaceTangganentry(Tanggal_Server) + "','" + UnitKerja + "','" + Nama_File_Gambar + "','" + Me.CkBUP.Checked.ToString + "','" + KarakterInjection(Me.CkPegawai.Tag) + "','" + Me.CkGajiPokok.Checked.ToString + "','" + KarakterInjection(Me.CmbGolongan.Text) + "','" + CStr(ValueNumeric(Me.TXtGajiPokok.Text)) + "','" + KarakterInjection(Me.TxtKet.Text) + "','" + KarakterInjection(Me.TxtNIDN.Text) + "','" + PasswordAwal() + "','" + KarakterInjection(Me.DataGridView1.Tag) + "','" + KarakterInjection(Me.CmbFaultasLain.Text) + "','" + KarakterInjection(Me.cmbProdi.Text) + "')") = True Then
                 If Lokasi_File_gambar <> "" Then
 
                     If MsgBox("Data pegawai " + JenisData + " berhasil ditambahkan, kami akan melanjutkan proses upload foto pegawai ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Konfirmasi") = MsgBoxResult.Yes Then
@@ -219,7 +232,7 @@ Public Class FrmPegwaiYaysan
     Sub Ubah()
         If Konfirmasi("update") = True Then
 
-            If ExecuteNonQuery("update si_pegawai set prodi='" + KarakterInjection(Me.cmbProdi.Text) + "', fakultas='" + KarakterInjection(Me.CmbFaultasLain.Text) + "', pekerjaan_lain_lain='" + KarakterInjection(DataGridView1.Tag) + "',ck_gaji_pokok='" + Me.CkGajiPokok.Checked.ToString + "',golongan_aktif='" + KarakterInjection(Me.CmbGolongan.Text) + "',gaji_pokok='" + CStr(ValueNumeric(Me.TXtGajiPokok.Text)) + "',keteragan='" + KarakterInjection(Me.TxtKet.Text) + "',nip='" + KarakterInjection(Me.TxtNIDN.Text) + "',ket_nonaktif='" + KarakterInjection(Me.CkPegawai.Tag) + "',nama_lengakap='" + KarakterInjection(TxtNamaLengkap.Text) + "',st_peg='" + CkPegawai.Checked.ToString + "',nidn_nidk='" + KarakterInjection(TxtNIDN.Text) + "',nik_karpeg='" + KarakterInjection(TxtKAREPG.Text) + "',jekel='" + KarakterInjection(CmbJenisKelamin.Text) + "',status_sosial='" + KarakterInjection(CbStatusSosial.Text) + "',npwp='" + KarakterInjection(TxtNPWP.Text) + "',agama='" + KarakterInjection(CbAgama.Text) + "',ket_cuti='" + KarakterInjection(TxtCuti.Text) + "',tgl_lahir='" + ReplaceTangganentry(Me.DtTglLahir.Value) + "',kota_lahir='" + KarakterInjection(TxtKotaLahir.Text) + "',alamat='" + KarakterInjection(TxtAlamat.Text) + "',no_telpon='" + KarakterInjection(TxtNoTelpon.Text) + "',email='" + KarakterInjection(TxtEmail.Text) + "',bup='" + KarakterInjection(CbBUP.Text) + "',bup_awal='" + ReplaceTangganentry(Me.DtBUPAwal.Value) + "',bup_akhir='" + ReplaceTangganentry(Me.DtBupAkhir.Value) + "',ck_kgb='" + Me.DTKGBYAD.Checked.ToString + "',kgb_yad='" + ReplaceTangganentry(Me.DTKGBYAD.Value) + "',ck_pangkat='" + Me.DTTglPAngkatYAD.Checked.ToString + "',pangkat_yad='" + ReplaceTangganentry(Me.DTTglPAngkatYAD.Value) + "',last_update='" + ReplaceTangganentry(Tanggal_Server) + "',img='" + Nama_File_Gambar + "',ck_bup='" + Me.CkBUP.Checked.ToString + "' where aiu='" + KarakterInjection(Me.TxtNamaLengkap.Tag) + "'") = True Then
+            If ExecuteNonQuery("update si_pegawai set prodi='" + KarakterInjection(Me.cmbProdi.Text) + "', fakultas='" + KarakterInjection(Me.CmbFaultasLain.Text) + "', pekerjaan_lain_lain='" + KarakterInjection(DataGridView1.Tag) + "',ck_gaji_pokok='" + Me.CkGajiPokok.Checked.ToString + "',golongan_aktif='" + KarakterInjection(Me.CmbGolongan.Text) + "',gaji_pokok='" + CStr(ValueNumeric(Me.TXtGajiPokok.Text)) + "',keteragan='" + KarakterInjection(Me.TxtKet.Text) + "',nip='" + KarakterInjection(Me.TXTNIPP.Text) + "',ket_nonaktif='" + KarakterInjection(Me.CkPegawai.Tag) + "',nama_lengakap='" + KarakterInjection(TxtNamaLengkap.Text) + "',st_peg='" + CkPegawai.Checked.ToString + "',nidn_nidk='" + KarakterInjection(TxtNIDN.Text) + "',nik_karpeg='" + KarakterInjection(TxtKAREPG.Text) + "',jekel='" + KarakterInjection(CmbJenisKelamin.Text) + "',status_sosial='" + KarakterInjection(CbStatusSosial.Text) + "',npwp='" + KarakterInjection(TxtNPWP.Text) + "',agama='" + KarakterInjection(CbAgama.Text) + "',ket_cuti='" + KarakterInjection(TxtCuti.Text) + "',tgl_lahir='" + ReplaceTangganentry(Me.DtTglLahir.Value) + "',kota_lahir='" + KarakterInjection(TxtKotaLahir.Text) + "',alamat='" + KarakterInjection(TxtAlamat.Text) + "',no_telpon='" + KarakterInjection(TxtNoTelpon.Text) + "',email='" + KarakterInjection(TxtEmail.Text) + "',bup='" + KarakterInjection(CbBUP.Text) + "',bup_awal='" + ReplaceTangganentry(Me.DtBUPAwal.Value) + "',bup_akhir='" + ReplaceTangganentry(Me.DtBupAkhir.Value) + "',ck_kgb='" + Me.DTKGBYAD.Checked.ToString + "',kgb_yad='" + ReplaceTangganentry(Me.DTKGBYAD.Value) + "',ck_pangkat='" + Me.DTTglPAngkatYAD.Checked.ToString + "',pangkat_yad='" + ReplaceTangganentry(Me.DTTglPAngkatYAD.Value) + "',last_update='" + ReplaceTangganentry(Tanggal_Server) + "',img='" + Nama_File_Gambar + "',ck_bup='" + Me.CkBUP.Checked.ToString + "' where aiu='" + KarakterInjection(Me.TxtNamaLengkap.Tag) + "'") = True Then
 
                 If Lokasi_File_gambar <> "" Then
                     If MsgBox("Data pegawai " + JenisData + " berhasil diubah, kami akan melanjutkan proses upload foto pegawai ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Konfirmasi") = MsgBoxResult.Yes Then
@@ -284,7 +297,7 @@ Public Class FrmPegwaiYaysan
     Private Sub CkPegawai_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CkPegawai.CheckedChanged
 
         If Me.CkPegawai.Checked = False Then
-            Me.CkPegawai.Tag = InputBox("Silahkan tuliskan keterngan pegawai nonaktif ", "Status Nonaktif", Me.CkPegawai.Tag)
+            If Me.Visible Then Me.CkPegawai.Tag = InputBox("Silahkan tuliskan keterngan pegawai nonaktif ", "Status Nonaktif", Me.CkPegawai.Tag)
             Me.ToolTip1.SetToolTip(Me.CkPegawai, Me.CkPegawai.Tag)
         End If
     End Sub

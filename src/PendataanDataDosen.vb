@@ -128,7 +128,7 @@ Module PendataanDataDosen
     Sub ValidasiDataPendataanDosenYayasan(ByVal Id As String)
         If Konfirmasi("validasi data dosen") Then
             Dim IdAman As String = Replace(Replace(Id, "\", "\\"), "'", "''")
-            If ExecuteNonQuery("insert into si_pegawai (jenis,nama_lengakap,nidn_nidk,email,no_telpon,unit_kerja,prodi,st_peg,username,password,st_email,id_opt,last_update) select 'YAYASAN',nama,nidn,email,nohp,IFNULL((SELECT si_perguruan_tinggi.aiu FROM si_perguruan_tinggi WHERE si_perguruan_tinggi.kode_pts=tb_pendataan_dosen_yayasan.home_base_pt LIMIT 1),0),prodi,'True',nidn,'123456','0','" & ID_User & "','" & ReplaceTangganentry(Tanggal_Server) & "' from tb_pendataan_dosen_yayasan where aiu='" & IdAman & "'") Then
+            If ExecuteNonQuery("insert into si_pegawai (jenis,nama_lengakap,nidn_nidk,email,no_telpon,unit_kerja,prodi,st_peg,username,password,st_email,id_opt,last_update) select 'YAYASAN',nama,nidn,email,nohp,IFNULL((SELECT si_perguruan_tinggi.aiu FROM si_perguruan_tinggi WHERE si_perguruan_tinggi.kode_pts=tb_pendataan_dosen_yayasan.home_base_pt LIMIT 1),0),prodi,'True',nidn,'" & PasswordAwal() & "','0','" & ID_User & "','" & ReplaceTangganentry(Tanggal_Server) & "' from tb_pendataan_dosen_yayasan where aiu='" & IdAman & "'") Then
                 If ExecuteNonQuery("delete from tb_pendataan_dosen_yayasan where aiu='" & IdAman & "'") Then
                     MsgBox("Data dosen berhasil divalidasi!", vbOKOnly + vbInformation, "Pesan")
                     FrmMasterData.RefreshData()

@@ -113,6 +113,20 @@ Module SS_003_Pendukung
         Return Hasil
     End Function
 
+    ''' <summary>
+    ''' A new staff account's first password: eight random letters and digits, each account its own.
+    ''' </summary>
+    Function PasswordAwal() As String
+        Dim Acak(7) As Byte
+        Using Rng As New System.Security.Cryptography.RNGCryptoServiceProvider()
+            Rng.GetBytes(Acak)
+        End Using
+        PasswordAwal = ""
+        For Each b As Byte In Acak
+            PasswordAwal &= "abcdefghijklmnopqrstuvwxyz0123456789"(b Mod 36)
+        Next
+    End Function
+
     Function Konfirmasi(ByVal value As String) As Boolean
         If MsgBox("Apakah anda ingin melanjutkan proses " + value + "?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Konfirmasi") = MsgBoxResult.Yes Then
             Return True

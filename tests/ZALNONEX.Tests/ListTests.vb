@@ -423,11 +423,20 @@ Public Class ListTests
                                   JawabPesan("OK")
                                   KlikKontrol(m.BtnHapus)
                               End Sub)
-                   dosen = Nilai("select concat(p.jenis,' ',p.nama_lengakap,' ',p.username,' ',p.st_peg,' ',p.st_email,' ',t.nama) from si_pegawai p join si_perguruan_tinggi t on t.aiu=p.unit_kerja where p.nidn_nidk='0011223344'")
+                   dosen = Nilai("select concat(p.jenis,' ',p.nama_lengakap,' ',p.username,' ',p.st_peg,' ',p.st_email,' ',t.nama,' ',p.password<>'123456') from si_pegawai p join si_perguruan_tinggi t on t.aiu=p.unit_kerja where p.nidn_nidk='0011223344'")
+                   ' The lecturer taken in opens for editing, though the census gave no dates.
+                   BukaDaftar(Sub() KlikKontrol(home.PictureBox3), Sub(m)
+                                                                       Pilih(m.DgData, "Dosen Sensus")
+                                                                       SaatForm("FrmPegwaiYaysan", Sub(f)
+                                                                                                       dosen &= " " & DirectCast(f, FrmPegwaiYaysan).TxtNIDN.Text
+                                                                                                       f.Close()
+                                                                                                   End Sub)
+                                                                       KlikKontrol(m.BtnUbah)
+                                                                   End Sub)
                    sisa = Nilai("select count(*) from tb_pendataan_dosen_yayasan where prodi='Prodi Uji'")
                End Sub)
         Assert.Equal(2, dicari)
-        Assert.Equal("YAYASAN Dosen Sensus 0011223344 True 0 Universitas Uji", dosen)
+        Assert.Equal("YAYASAN Dosen Sensus 0011223344 True 0 Universitas Uji 1 0011223344", dosen)
         Assert.Equal("0", sisa)
     End Sub
 End Class

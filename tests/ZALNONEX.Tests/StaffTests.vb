@@ -66,6 +66,16 @@ Public Class StaffTests
                    Dim img = Nilai("select img from si_pegawai where nama_lengakap='Staf Uji Yayasan'")
                    Assert.StartsWith("PEG.YAYASAN.", img)
                    Assert.Equal(IO.File.ReadAllBytes(foto), New Net.WebClient().DownloadData(Domain & "file_apps/" & img))
+                   ' Each new account has a first password of its own, which the add message shows.
+                   Dim sandi = Nilai("select group_concat(password order by nama_lengakap) from si_pegawai where nama_lengakap like 'Staf Uji%'").Split(","c)
+                   Assert.Equal(3, sandi.Distinct().Count())
+                   Assert.DoesNotContain("123456", sandi)
+                   Assert.Contains(Pesan, Function(p) p.Contains("(password awal: " & sandi(0) & ")"))
+
+                   ' An inactive member opens without asking for the note again.
+                   Sql("update si_pegawai set st_peg='False',ket_nonaktif='Cuti Uji' where nama_lengakap='Staf Uji Struktural'")
+                   Saat(Function(f) f.Text = "Status Nonaktif", Sub(f) f.Close())
+                   Saat(Function(f) f.Text = "Status Nonaktif", Sub(f) f.Close())
 
                    BukaDaftar(Sub() KlikKontrol(home.PictureBox1), Sub(md)
                                                 Pilih(md.DgData, "Staf Uji Struktural")
@@ -83,7 +93,26 @@ Public Class StaffTests
                                                                        End Sub)
                                                 KlikKontrol(md.BtnUbah)
                                             End Sub)
-                   Assert.Equal("Jl. Uji 1", Nilai("select alamat from si_pegawai where nama_lengakap='Staf Uji Struktural'"))
+                   Assert.Equal("Jl. Uji 1 False Cuti Uji", Nilai("select concat_ws(' ',alamat,st_peg,ket_nonaktif) from si_pegawai where nama_lengakap='Staf Uji Struktural'"))
+
+                   ' A Yayasan edit keeps what it does not change: the NIP and NIDN each in its own column.
+                   Sql("delete from si_pendukung where jenis='BP'")
+                   Sql("insert into si_pendukung (`values`,jenis) values ('65','BP')")
+                   Sql("delete from si_gaji_pkok where golongan='UjiGA.a.01'")
+                   Sql("insert into si_gaji_pkok (golongan,nominal) values ('UjiGA.a.01',1000000)")
+                   Sql("update si_pegawai set nip='198001012005011009',nik_karpeg='KARPEG UJI',keteragan='Ket Uji',ck_gaji_pokok='True',golongan_aktif='UjiGA.a.01',gaji_pokok=1000000,ck_bup='True',bup='65',bup_awal='1980-01-01',bup_akhir='2045-01-01',ck_kgb='True',kgb_yad='2027-04-01',ck_pangkat='True',pangkat_yad='2028-04-01' where nama_lengakap='Staf Uji Yayasan'")
+                   Dim kolom = "concat_ws('|',nip,nidn_nidk,nik_karpeg,keteragan,ck_gaji_pokok,golongan_aktif,gaji_pokok,ck_bup,bup,date(bup_awal),date(bup_akhir),ck_kgb,date(kgb_yad),ck_pangkat,date(pangkat_yad))"
+                   Dim sebelum = Nilai("select " & kolom & " from si_pegawai where nama_lengakap='Staf Uji Yayasan'")
+                   BukaDaftar(Sub() KlikKontrol(home.PictureBox3), Sub(md)
+                                                Pilih(md.DgData, "Staf Uji Yayasan")
+                                                SaatForm("FrmPegwaiYaysan", Sub(x)
+                                                                                Dim f = DirectCast(x, FrmPegwaiYaysan)
+                                                                                f.TxtAlamat.Text = "Jl. Uji 3"
+                                                                                Simpan(f.Button1)
+                                                                            End Sub)
+                                                KlikKontrol(md.BtnUbah)
+                                            End Sub)
+                   Assert.Equal(sebelum & " Jl. Uji 3", Nilai("select concat(" & kolom & ",' ',alamat) from si_pegawai where nama_lengakap='Staf Uji Yayasan'"))
 
                    BukaDaftar(Sub() KlikKontrol(home.PictureBox2), Sub(md)
                                                 Pilih(md.DgData, "Staf Uji DPK")
